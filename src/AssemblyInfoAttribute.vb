@@ -1,0 +1,7 @@
+Imports System
+
+Class AssemblyInfoAttribute
+    Inherits Attribute
+    Public Sub New(str As String)
+    End Sub
+End Class

@@ -1,0 +1,524 @@
+Imports System.IO
+Imports System.Security.Cryptography
+Partial Public NotInheritable Class DialogDictionary
+    Inherits DevComponents.DotNetBar.Metro.MetroForm
+
+    Public ReadOnly Property Progress As PaneQueue
+
+    Public Shared Function HexToBytes(ByVal Data As String) As Byte()
+        Data = SelectionContext.ResolveProcess(Data, BitmapStack.ResolveProcess(2257), "")
+        Dim num As Integer = ReferenceType.ResolveProcess(Data)
+        Dim val As Byte() = XmlFileEditor.ResolveProcess(CInt(ConfigSite.ResolveProcess(num / TextFileInvoker.fb(7096) - TextFileInvoker.fb(7104))) + TextFileInvoker.ResolveProcess(7112))
+        Dim GG As Integer = TextFileInvoker.ResolveProcess(7116)
+        While GG < num
+            val(CInt(ConfigSite.ResolveProcess(GG / TextFileInvoker.fb(7120)))) = EditorAttribute.ResolveProcess(MemoryDictionary.ResolveProcess(Data, GG, TextFileInvoker.ResolveProcess(7128)), TextFileInvoker.ResolveProcess(7132))
+            GG = GG + TextFileInvoker.ResolveProcess(7136)
+        End While
+        Return val
+    End Function
+
+    ''' <summary>
+    ''' Returns True only when baseDir joined with all parts resolves to a location below baseDir.
+    ''' GetFullPath throws on an empty or malformed path, and both callers run inside the outer Try
+    ''' of OPEN_PACKAGE, so such a throw ends the whole install.
+    ''' </summary>
+    Private Shared Function StaysInside(ByVal baseDir As String, ByVal ParamArray parts As String()) As Boolean
+        ' The root gets exactly one trailing separator so that a sibling sharing the prefix is
+        ' rejected. With baseDir "C:\Games", "C:\Games2\x" fails the StartsWith test while
+        ' "C:\Games\x" passes.
+        Dim root As String = Path.GetFullPath(baseDir).TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar) & Path.DirectorySeparatorChar
+        Dim combined As String = baseDir
+        For Each part As String In parts
+            ' Leading separators are trimmed because Path.Combine drops everything before a rooted
+            ' part, and a null part counts as empty. A part carrying a drive, such as "D:\x",
+            ' still replaces the whole path and is then rejected by the comparison below.
+            combined = Path.Combine(combined, If(part, "").TrimStart(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar))
+        Next
+        ' GetFullPath resolves ".." before the comparison, so "C:\Games" with "..\Other" and
+        ' "a.txt" gives "C:\Other\a.txt" and returns False. The comparison ignores case, as
+        ' Windows paths do. When baseDir has no trailing separator and every part is empty, the
+        ' full path is the root without its separator, so the result is False.
+        Return Path.GetFullPath(combined).StartsWith(root, StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    ''' <summary>
+    ''' Pushes pFile through the decryptor into the location held in myPass and hands that location
+    ''' to mpkg. On success it returns before the cleanup at the end, so the written file is left
+    ''' for mpkg. Every exception is swallowed, mpkg is set to Nothing and the final value is
+    ''' returned.
+    ''' </summary>
+    Public Shared Function ResolveProcess(ByVal proc As PaneQueue, ByVal pFile As String, ByRef mpkg As MemoryDesigner.AssemblyTree) As Boolean
+        Dim fullPackageStream As FileStream = BuilderQueue.addressHandle
+        Dim packageDefinitionStream As FileStream = BuilderQueue.addressHandle
+        Dim myPass As String = DomainAttribute.ResolveProcess()
+
+        Try
+            ' The same call on myPass is repeated on the failure path below. Each call is wrapped
+            ' so that its failure does not stop the open.
+            GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), myPass)
+        Catch op As Exception
+        End Try
+
+        If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), pFile) Then
+
+            Try
+
+                fullPackageStream = XmlFileProvider.ResolveProcess(pFile, CType(TextFileInvoker.ResolveProcess(7140), FileMode), CType(TextFileInvoker.ResolveProcess(7144), FileAccess), CType(TextFileInvoker.ResolveProcess(7148), FileShare))
+                ActionHelper.ResolveProcess(fullPackageStream, TextFileInvoker.ResolveProcess(7152))
+
+                packageDefinitionStream = XmlFileProvider.ResolveProcess(myPass, CType(TextFileInvoker.ResolveProcess(7156), FileMode), CType(TextFileInvoker.ResolveProcess(7160), FileAccess), CType(TextFileInvoker.ResolveProcess(7164), FileShare))
+                ActionHelper.ResolveProcess(packageDefinitionStream, TextFileInvoker.ResolveProcess(7168))
+
+                Dim decryptor As RijndaelManaged = OptionsSet.ResolveProcess()
+                EmulatorDesigner.ResolveProcess(decryptor, TextFileInvoker.ResolveProcess(7172))
+                StreamManager.ResolveProcess(decryptor, TextFileInvoker.ResolveProcess(7176))
+                FunctionHelper.ResolveProcess(decryptor, CType(TextFileInvoker.ResolveProcess(7180), CipherMode))
+
+                ' Mode, key and IV are all set on decryptor before the transform is taken from it
+                ' for the CryptoStream. A RijndaelManaged transform keeps the key and IV it was
+                ' created with.
+                ConfigCollection.ResolveProcess(decryptor, HexToBytes(BitmapStack.ResolveProcess(12517)))
+                MemoryService.ResolveProcess(decryptor, HexToBytes(BitmapStack.ResolveProcess(12647)))
+
+                Dim decryptStream As CryptoStream = TemplateEventArgs.ResolveProcess(packageDefinitionStream, PageLayout.ResolveProcess(decryptor), CType(TextFileInvoker.ResolveProcess(7184), CryptoStreamMode))
+
+                Dim bufferSize As Integer = TextFileInvoker.ResolveProcess(7188)
+                Dim TotalBytesRead As Integer = TextFileInvoker.ResolveProcess(7192)
+                Dim filebuffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(7196))
+
+                Try
+                    proc.ResolveProcess = TextFileInvoker.ResolveProcess(7200)
+                    ' If this conversion or the progress setup throws, only the progress display
+                    ' is skipped and decryption continues.
+                    proc.ReplaceDisk = CInt(IconLoader.ResolveProcess(fullPackageStream))
+                    FileEditor.er()
+                Catch oft As Exception
+                End Try
+
+                Do
+                    ' The count passed is filebuffer's length, and only bufferSize bytes go on to
+                    ' decryptStream. The loop ends on the pass where bufferSize is 0, which writes
+                    ' nothing.
+                    bufferSize = GroupLoader.ResolveProcess(fullPackageStream, filebuffer, TextFileInvoker.ResolveProcess(7204), CInt(RegistryEditor.ResolveProcess(filebuffer)))
+                    ToolbarResolver.ResolveProcess(decryptStream, filebuffer, TextFileInvoker.ResolveProcess(7208), bufferSize)
+                    TotalBytesRead = TotalBytesRead + bufferSize
+
+                    Try
+                        proc.ResolveProcess = TotalBytesRead
+                    Catch oft As Exception
+                    End Try
+
+                    FileEditor.er()
+
+                Loop While bufferSize <> 0
+
+                ' The decryptStream calls come before those on packageDefinitionStream, because a
+                ' CryptoStream emits its last padded block only when it is finished, and that
+                ' needs the file still open. Each call has its own Try so that one failure does
+                ' not skip the rest.
+                Try
+                    ConfigResolver.ResolveProcess(decryptStream)
+                Catch oft As Exception
+                End Try
+
+                Try
+                    PathResolver.ResolveProcess(decryptStream)
+                Catch oft As Exception
+                End Try
+
+                Try
+                    TreeNodeInvoker.ResolveProcess(decryptStream)
+                Catch oft As Exception
+                End Try
+
+                Try
+                    TreeNodeInvoker.ResolveProcess(packageDefinitionStream)
+                Catch oft As Exception
+                End Try
+
+                Try
+                    TreeNodeInvoker.ResolveProcess(fullPackageStream)
+                Catch oft As Exception
+                End Try
+
+                ' myPass is handed to mpkg, and the file at that location is left in place on this
+                ' path.
+                mpkg = New MemoryDesigner.AssemblyTree(myPass, CBool(TextFileInvoker.ResolveProcess(7212)), CBool(TextFileInvoker.ResolveProcess(7216)))
+                Return CBool(TextFileInvoker.ResolveProcess(7220))
+
+            Catch ex As Exception
+            End Try
+        End If
+
+        Try
+            GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), myPass)
+        Catch op As Exception
+        End Try
+
+        ' The streams are closed again on the failure path. Each Try tolerates a stream that was
+        ' never opened or was already closed.
+        Try
+            TreeNodeInvoker.ResolveProcess(fullPackageStream)
+        Catch oft As Exception
+        End Try
+
+        Try
+            TreeNodeInvoker.ResolveProcess(packageDefinitionStream)
+        Catch oft As Exception
+        End Try
+
+        ' Callers must treat mpkg as Nothing whenever this final value is returned.
+        mpkg = Nothing
+
+        Return CBool(TextFileInvoker.ResolveProcess(7224))
+
+    End Function
+
+    ''' <summary>
+    ''' bSuc is set on every path that returns normally. An exception raised while installing
+    ''' reaches the caller only after bSuc is set.
+    ''' </summary>
+    Private Sub OPEN_PACKAGE(ByVal strFile As String, ByRef bSuc As Boolean)
+
+        Dim net As Exception = ImageCollection.addressHandle
+        Dim tDir As String = DomainAttribute.ResolveProcess()
+
+        Dim added As Boolean = FileEditor.ep(tDir)
+
+        Dim myPkg As MemoryDesigner.AssemblyTree
+        Dim declaration_table As Integer
+        Dim ed As Dictionary(Of String, RegistryType)
+        Dim DIA As Icon
+        Dim PN As String
+        Dim sn As String
+        Dim tn As String
+        Dim pfix As String
+        Dim utn As String
+        Dim ecount As Integer
+        Dim appDir As String
+        Dim OK As Boolean
+        Dim removed As Boolean
+
+        If Not AddinProvider.ResolveProcess(strFile) Then
+
+            If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), strFile) Then
+
+                myPkg = Nothing
+
+                Try
+
+                    Dim NomOK As Boolean = ck.ey(BitmapStack.ResolveProcess(12865))
+
+                    If ResolveProcess(Progress, strFile, myPkg) Then
+
+                        OK = ck.ey(BitmapStack.ResolveProcess(12912))
+
+                        Dim packageLength As Long = myPkg.ResolveProcess
+                        ' The position is set to a fixed start before the count is read, and every
+                        ' later read and every cu offset depends on it.
+                        myPkg.ReplaceDisk = CLng(TextFileInvoker.ResolveProcess(7268))
+                        declaration_table = myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7272), MemoryDesigner.AssemblyTree.NodeInvoker))
+
+                        ' A count at or below this bound throws. The outer Catch stores the
+                        ' exception, and it is rethrown only after bSuc is set and the final call
+                        ' on tDir has run.
+                        If declaration_table <= TextFileInvoker.ResolveProcess(7276) Then
+                            Throw StoreScope.ResolveProcess(BitmapStack.ResolveProcess(12959))
+                        End If
+
+                        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(7280)
+                        Progress.ReplaceDisk = declaration_table + TextFileInvoker.ResolveProcess(7284)
+
+                        ed = OutlineTree.ResolveProcess()
+                        Dim d As Integer
+                        For d = TextFileInvoker.ResolveProcess(7288) To declaration_table Step TextFileInvoker.ResolveProcess(7316)
+
+                            Dim myDataHolder As New RegistryType
+                            myDataHolder.cw = myPkg
+                            myDataHolder.addressHandle = myPkg.ReplaceDisk(myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7292), MemoryDesigner.AssemblyTree.NodeInvoker)), CType(TextFileInvoker.ResolveProcess(7296), MemoryDesigner.AssemblyTree.NodeInvoker))
+                            myDataHolder.dataInstance = myPkg.ReplaceDisk(myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7300), MemoryDesigner.AssemblyTree.NodeInvoker)), CType(TextFileInvoker.ResolveProcess(7304), MemoryDesigner.AssemblyTree.NodeInvoker))
+                            myDataHolder.cv = myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7308), MemoryDesigner.AssemblyTree.NodeInvoker))
+
+                            ' cu records the position before it is advanced by cv, so the next
+                            ' entry is read cv bytes further on. For example, at position 120 with
+                            ' cv 30, cu is 120 and reading resumes at 150.
+                            myDataHolder.cu = myPkg.ReplaceDisk
+
+                            myPkg.ReplaceDisk = myPkg.ReplaceDisk + myDataHolder.cv
+
+                            ' Entries whose dataInstance passes this check are keyed by
+                            ' dataInstance joined with the name; all others are keyed by the name
+                            ' alone.
+                            If PcitureResolver.ResolveProcess(myDataHolder.dataInstance, BitmapStack.ResolveProcess(1300)) Then
+                                PackageCollection.ResolveProcess(ed, ConditionEditor.ResolveProcess(myDataHolder.dataInstance, myDataHolder.addressHandle), myDataHolder)
+                            Else
+                                PackageCollection.ResolveProcess(ed, myDataHolder.addressHandle, myDataHolder)
+                            End If
+                            Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7312)
+                            FileEditor.er()
+                        Next
+
+                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7320)
+
+                        DIA = ActivitySerializer.ResolveProcess()
+
+                        ' Each special entry is read and then removed from ed, so the install
+                        ' loops below, which walk every remaining entry, never see it. Removal
+                        ' stays outside the For Each loops because a Dictionary throws
+                        ' InvalidOperationException when it changes during enumeration.
+                        If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)) Then
+
+                            If ResolveProcess(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).ResolveProcess(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
+                                ' DIA keeps the default from ActivitySerializer unless this call
+                                ' returns True.
+                                DIA = OutlineFactory.ResolveProcess(tDir)
+                            End If
+                            added = FileEditor.ep(tDir)
+                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13002))
+                        End If
+
+                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7328)
+
+                        PN = TextFileAttribute.addressHandle
+
+                        If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13017)) Then
+                            PN = SelectionContext.ResolveProcess(AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13017)).ResolveProcess()), BitmapStack.ResolveProcess(10400), "")
+                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13017))
+                        End If
+
+                        sn = PN
+
+                        ' The two fixed values swap, so an sn equal to the first becomes the
+                        ' second and the reverse. Any other PN passes through unchanged.
+                        If PluginProvider.ResolveProcess(sn, BitmapStack.ResolveProcess(13032), CBool(TextFileInvoker.ResolveProcess(7332))) = 0 Then
+                            sn = BitmapStack.ResolveProcess(13089)
+                        ElseIf PluginProvider.ResolveProcess(sn, BitmapStack.ResolveProcess(13089), CBool(TextFileInvoker.ResolveProcess(7336))) = 0 Then
+                            sn = BitmapStack.ResolveProcess(13032)
+                        End If
+
+                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7340)
+
+                        tn = TextFileAttribute.addressHandle
+
+                        If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)) Then
+                            tn = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)).ResolveProcess())
+                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13146))
+                        End If
+
+                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7344)
+
+                        If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)) Then
+                            Dim eID As String = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)).ResolveProcess())
+                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13161))
+                        End If
+
+                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7348)
+
+                        If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)) Then
+                            Dim img As Image = fl(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).ResolveProcess())
+                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13176))
+                        End If
+
+                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7352)
+
+                        added = FileEditor.ep(tDir)
+
+                        pfix = ConditionEditor.ResolveProcess(MethodConverter.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7356), Environment.SpecialFolder)), SelectionContext.ReplaceDisk(BitmapStack.ResolveProcess(2805), BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300)))
+
+                        If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), pfix) Then
+                            ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), pfix)
+                        End If
+
+                        ' pfix is created at both levels, first the base and then the sn folder
+                        ' under it, before utn is built from it.
+                        pfix = SelectionSettings.ResolveProcess(pfix, BitmapStack.ResolveProcess(1300), sn)
+
+                        If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), pfix) Then
+                            ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), pfix)
+                        End If
+
+                        utn = MemorySite.ResolveProcess(pfix, BitmapStack.ResolveProcess(1300), sn, BitmapStack.ResolveProcess(10400))
+
+                        ecount = TextFileInvoker.ResolveProcess(7360)
+
+                        ' ecount sums cv over the entries still in ed, after the special entries
+                        ' were removed, and becomes the progress maximum for the install phase.
+                        For Each tvp As KeyValuePair(Of String, RegistryType) In ed
+                            ecount = CInt(ecount + tvp.Value.cv)
+                            FileEditor.er()
+                        Next
+
+                        OK = ck.ey(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
+                        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(7364)
+                        Progress.ReplaceDisk = ecount
+
+                        appDir = SelectionContext.ResolveProcess(MenuItemManager.ResolveProcess(), BitmapStack.ResolveProcess(11295), "")
+
+                        For Each pbd As KeyValuePair(Of String, RegistryType) In ed
+
+                            ' Entries named exactly PN are skipped here.
+                            If PluginProvider.ResolveProcess(DeploymentManager.ResolveProcess(pbd.Value.addressHandle), DeploymentManager.ResolveProcess(PN), CBool(TextFileInvoker.ResolveProcess(7368))) <> 0 Then
+
+                                Dim found As Boolean = CBool(TextFileInvoker.ResolveProcess(7372))
+                                Dim targets As String() = ActionToken.ResolveProcess(TextFileInvoker.ResolveProcess(7376))
+                                targets(TextFileInvoker.ResolveProcess(7380)) = BitmapStack.ResolveProcess(13236)
+                                targets(TextFileInvoker.ResolveProcess(7384)) = BitmapStack.ResolveProcess(13247)
+                                targets(TextFileInvoker.ResolveProcess(7388)) = BitmapStack.ResolveProcess(13262)
+                                targets(TextFileInvoker.ResolveProcess(7392)) = BitmapStack.ResolveProcess(13279)
+                                targets(TextFileInvoker.ResolveProcess(7396)) = BitmapStack.ResolveProcess(13300)
+                                targets(TextFileInvoker.ResolveProcess(7400)) = BitmapStack.ResolveProcess(13317)
+                                targets(TextFileInvoker.ResolveProcess(7404)) = BitmapStack.ResolveProcess(2257)
+
+                                ' The loop has no Exit For, so an entry is installed once for
+                                ' every target it matches, and found stays True after the first
+                                ' match.
+                                For Each target As String In targets
+
+                                    If Toolbar.ResolveProcess(AspectCollection.ResolveProcess(pbd.Value.dataInstance), AspectCollection.ResolveProcess(target)) Then
+
+                                        found = CBool(TextFileInvoker.ResolveProcess(7412))
+                                        Dim targetDir As String = TextFileAttribute.addressHandle
+
+                                        ' This chain maps each target to a base folder. A target
+                                        ' matching none of them leaves targetDir at its initial
+                                        ' value.
+                                        If PluginProvider.ResolveProcess(target, BitmapStack.ResolveProcess(13236), CBool(TextFileInvoker.ResolveProcess(7416))) = 0 Then
+                                            targetDir = ConditionEditor.ResolveProcess(appDir, BitmapStack.ResolveProcess(11295))
+                                        ElseIf PluginProvider.ResolveProcess(target, BitmapStack.ResolveProcess(13262), CBool(TextFileInvoker.ResolveProcess(7420))) = 0 Then
+                                            targetDir = appDir
+                                        ElseIf PluginProvider.ResolveProcess(target, BitmapStack.ResolveProcess(13279), CBool(TextFileInvoker.ResolveProcess(7424))) = 0 Then
+                                            targetDir = ConditionEditor.ResolveProcess(MethodConverter.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7428), Environment.SpecialFolder)), BitmapStack.ResolveProcess(1300))
+                                        ElseIf PluginProvider.ResolveProcess(target, BitmapStack.ResolveProcess(13300), CBool(TextFileInvoker.ResolveProcess(7432))) = 0 Then
+                                            targetDir = ConditionEditor.ResolveProcess(MethodConverter.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7436), Environment.SpecialFolder)), BitmapStack.ResolveProcess(1300))
+                                        ElseIf PluginProvider.ResolveProcess(target, BitmapStack.ResolveProcess(13317), CBool(TextFileInvoker.ResolveProcess(7440))) = 0 Then
+                                            targetDir = ConditionEditor.ResolveProcess(pfix, BitmapStack.ResolveProcess(1300))
+                                        ElseIf PluginProvider.ResolveProcess(target, BitmapStack.ResolveProcess(2257), CBool(TextFileInvoker.ResolveProcess(7444))) = 0 Then
+                                            targetDir = ConditionEditor.ResolveProcess(pfix, BitmapStack.ResolveProcess(1300))
+                                        End If
+
+                                        ' The containment check is given the same pieces that the
+                                        ' writes below use: targetDir, the same SelectionContext
+                                        ' result and the entry name. If a write path is built from
+                                        ' anything else, this check no longer covers it.
+                                        If Not AddinProvider.ResolveProcess(targetDir) AndAlso StaysInside(targetDir, SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""), pbd.Value.addressHandle) Then
+
+                                            OK = ck.ey(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), pbd.Value.addressHandle))
+
+                                            If AddinProvider.ResolveProcess(SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")) Then
+                                                pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(targetDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7448)))
+                                            ElseIf PcitureResolver.ResolveProcess(pbd.Value.dataInstance, BitmapStack.ResolveProcess(1300)) Then
+                                                Dim subPath As String = SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")
+                                                ' subPath is split on these separators and each
+                                                ' level is created in turn, so nested folders exist
+                                                ' before the write.
+                                                Dim separators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(7452))
+                                                separators(TextFileInvoker.ResolveProcess(7456)) = ChrW(TextFileInvoker.ResolveProcess(7460))
+                                                For Each folderPart As String In IconSite.ResolveProcess(subPath, separators)
+                                                    targetDir = ConditionEditor.ResolveProcess(targetDir, folderPart)
+                                                    ' Each level has its own Try, so a failure creating
+                                                    ' one level does not stop the loop or the write that
+                                                    ' follows.
+                                                    Try
+                                                        If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), targetDir) Then
+                                                            ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), targetDir)
+                                                        End If
+                                                    Catch dirEx As Exception
+                                                    End Try
+                                                    targetDir = ConditionEditor.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300))
+                                                    FileEditor.er()
+                                                Next
+                                                pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(targetDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7472)))
+                                            Else
+                                                Try
+                                                    If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), SelectionSettings.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300), SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""))) Then
+                                                        ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), SelectionSettings.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300), SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")))
+                                                    End If
+                                                Catch dirEx As Exception
+                                                End Try
+                                                pbd.Value.ResolveProcess(MemorySite.ResolveProcess(targetDir, SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""), BitmapStack.ResolveProcess(1300), pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7476)))
+                                            End If
+                                        End If
+                                    End If
+                                    FileEditor.er()
+                                Next
+
+                                ' Only entries that matched at least one target, and are not the
+                                ' PN-with-suffix entry, get a second copy under the local folder.
+                                If found Then
+                                    If PluginProvider.ResolveProcess(DeploymentManager.ResolveProcess(pbd.Value.addressHandle), DeploymentManager.ResolveProcess(ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))), CBool(TextFileInvoker.ResolveProcess(7484))) <> 0 Then
+                                        If Not AddinProvider.ResolveProcess(pbd.Value.dataInstance) Then
+                                            Dim localDir As String = SelectionContext.ResolveProcess(MethodConverter.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7488), Environment.SpecialFolder)), BitmapStack.ResolveProcess(13349), "")
+                                            ' Same rule as the target check above: these arguments
+                                            ' must match the pieces the writes below join onto
+                                            ' localDir.
+                                            If Not StaysInside(localDir, pbd.Value.dataInstance, pbd.Value.addressHandle) Then
+                                                ' Entries that resolve outside the local folder are not installed.
+                                            ElseIf PcitureResolver.ResolveProcess(pbd.Value.dataInstance, BitmapStack.ResolveProcess(1300)) Then
+                                                Dim dataPath As String = pbd.Value.dataInstance
+                                                Dim pathSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(7492))
+                                                pathSeparators(TextFileInvoker.ResolveProcess(7496)) = ChrW(TextFileInvoker.ResolveProcess(7500))
+                                                For Each folderPart As String In IconSite.ResolveProcess(dataPath, pathSeparators)
+                                                    localDir = ConditionEditor.ResolveProcess(localDir, folderPart)
+                                                    Try
+                                                        If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localDir) Then
+                                                            ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localDir)
+                                                        End If
+                                                    Catch dirEx As Exception
+                                                    End Try
+                                                    localDir = ConditionEditor.ResolveProcess(localDir, BitmapStack.ResolveProcess(1300))
+                                                    FileEditor.er()
+                                                Next
+                                                pbd.Value.ResolveProcess(localDir, Progress, CBool(TextFileInvoker.ResolveProcess(7512)))
+                                            Else
+                                                localDir = ConditionEditor.ResolveProcess(localDir, pbd.Value.dataInstance)
+                                                Try
+                                                    If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localDir) Then
+                                                        ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localDir)
+                                                    End If
+                                                Catch dirEx As Exception
+                                                End Try
+                                                pbd.Value.ResolveProcess(SelectionSettings.ResolveProcess(localDir, BitmapStack.ResolveProcess(1300), pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7516)))
+                                            End If
+                                        End If
+                                    End If
+                                End If
+                            End If
+                            FileEditor.er()
+                        Next
+
+                        ' The PN-with-suffix entry, which the local copy above skips, is written
+                        ' to utn after all other entries.
+                        If BookmarkResolver.ResolveProcess(ed, ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))) Then
+                            PageContext.ResolveProcess(ed, ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))).ResolveProcess(utn, Progress, CBool(TextFileInvoker.ResolveProcess(7520)))
+                        End If
+
+                        Me.ResolveProcess(utn, sn, ecount, tn)
+                        Dim shortcutOK As Boolean = Me.ResolveProcess(utn, sn, DIA, Progress)
+
+                        ' The success path leaves here, so the statements after the outer If run
+                        ' only when the package did not open or an exception was caught.
+                        bSuc = CBool(TextFileInvoker.ResolveProcess(7524))
+                        Exit Sub
+                    End If
+
+                Catch ex As Exception
+                    ' The exception is held rather than thrown, so bSuc is set and the last call
+                    ' on tDir runs before the exception reaches the caller.
+                    net = ex
+                End Try
+
+            End If
+
+        End If
+
+        bSuc = CBool(TextFileInvoker.ResolveProcess(7528))
+
+        added = FileEditor.ep(tDir)
+
+        If net IsNot Nothing Then
+            Throw net
+        End If
+
+    End Sub
+
+End Class

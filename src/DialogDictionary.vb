@@ -1,0 +1,230 @@
+Partial Public NotInheritable Class DialogDictionary
+    Inherits DevComponents.DotNetBar.Metro.MetroForm
+
+    Private addressHandle As System.ComponentModel.IContainer
+    Friend WithEvents Label_CydeZo As DevComponents.DotNetBar.LabelX
+
+    Private ck As DomainOptions
+    Private cl As PaneQueue
+    Private cm As Dictionary(Of String, String)
+    Private cn As Boolean
+
+    Public ReadOnly Property Progress As PaneQueue
+        Get
+            Return cl
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The same height is applied to both panels so they stay level.
+    ''' </summary>
+    Private Sub SetPanelHeight(ByVal value As Integer)
+        ComponentConverter.ResolveProcess(OutlineSettings.ResolveProcess(Me), value)
+        ComponentConverter.ResolveProcess(AddinDesigner.ResolveProcess(Me), value)
+    End Sub
+
+    ''' <summary>
+    ''' The same width is applied to both panels so they stay aligned.
+    ''' </summary>
+    Private Sub SetPanelWidth(ByVal value As Integer)
+        PcitureEventArgs.ResolveProcess(OutlineSettings.ResolveProcess(Me), value)
+        PcitureEventArgs.ResolveProcess(AddinDesigner.ResolveProcess(Me), value)
+    End Sub
+
+    Public Sub InstallExternalDownload() Handles Button_InstallExternalDownload.Click
+        Try
+            Dim TempBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9310))
+            Dim ActiveConfigs As Dictionary(Of String, String) = Form.ResolveProcess()
+            Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(9395)))).ReplaceDisk()
+            If Not AddinProvider.ResolveProcess(ActiveLetter) Then
+                Dim PreviousHandle As Boolean = ck.ey(BitmapStack.ResolveProcess(9565))
+                Dim TotalHandle As Boolean = ck.ey(BitmapStack.ResolveProcess(9648))
+                If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(6850)) Then
+                    If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(9729)) Then
+                        Dim LineSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(6380))
+                        ' The separator array comes from Context first. Only then is one slot
+                        ' overwritten, so this order must be kept.
+                        LineSeparators(TextFileInvoker.ResolveProcess(6384)) = ChrW(TextFileInvoker.ResolveProcess(6388))
+                        Dim Lines As String() = IconSite.ResolveProcess(ActiveLetter, LineSeparators)
+                        Dim LineIndex As Integer = TextFileInvoker.ResolveProcess(6392)
+                        ' The line count is evaluated again on every pass of the loop.
+                        Do While LineIndex < CInt(DomainInvoker.ResolveProcess(Lines))
+                            Dim SubInfo As String = Lines(LineIndex)
+                            If Not AddinProvider.ResolveProcess(SubInfo) Then
+                                ' Three substrings are removed before the emptiness and marker
+                                ' checks. A line that holds nothing else is then skipped like a
+                                ' blank line.
+                                SubInfo = SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SubInfo, BitmapStack.ResolveProcess(1466), ""), BitmapStack.ResolveProcess(9746), ""), BitmapStack.ResolveProcess(9751), "")
+                                If Not AddinProvider.ResolveProcess(SubInfo) Then
+                                    If PcitureResolver.ResolveProcess(SubInfo, BitmapStack.ResolveProcess(6850)) Then
+                                        Dim KeyCheckSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(6396))
+                                        KeyCheckSeparators(TextFileInvoker.ResolveProcess(6400)) = ChrW(TextFileInvoker.ResolveProcess(6404))
+                                        ' A key already in the table is left alone, so when a key
+                                        ' repeats in the list the first line that has it wins.
+                                        If Not AssemblyEventArgs.ResolveProcess(ActiveConfigs, IconSite.ResolveProcess(SubInfo, KeyCheckSeparators)(TextFileInvoker.ResolveProcess(6408))) Then
+                                            Dim KeySeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(6412))
+                                            KeySeparators(TextFileInvoker.ResolveProcess(6416)) = ChrW(TextFileInvoker.ResolveProcess(6420))
+                                            Dim EntryKey As String = IconSite.ResolveProcess(SubInfo, KeySeparators)(TextFileInvoker.ResolveProcess(6424))
+                                            Dim ValueSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(6428))
+                                            ValueSeparators(TextFileInvoker.ResolveProcess(6432)) = ChrW(TextFileInvoker.ResolveProcess(6436))
+                                            Symbol.ResolveProcess(ActiveConfigs, EntryKey, IconSite.ResolveProcess(SubInfo, ValueSeparators)(TextFileInvoker.ResolveProcess(6440)))
+                                        End If
+                                    End If
+                                End If
+                            End If
+                            FileEditor.er()
+                            LineIndex += TextFileInvoker.ResolveProcess(6444)
+                        Loop
+                        ' cm is replaced only after every line has been read. An exception partway
+                        ' through leaves the previous table in place, and the package step is
+                        ' skipped.
+                        cm = ActiveConfigs
+                        Dim AnalyzeBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9754))
+                        Dim DevicesBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9833))
+                        DisposeXmlFile()
+                    Else
+                        Dim InvalidBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9930))
+                    End If
+                Else
+                    Dim InvalidBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(10045))
+                End If
+            Else
+                Dim EmptyBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(10160))
+            End If
+        Catch ex As Exception
+            Dim EnterData As Boolean = ck.ey(BitmapStack.ResolveProcess(10259))
+        End Try
+    End Sub
+
+    Private Sub DisposeXmlFile()
+        ' Nothing here runs unless the parsed table holds this key, so an empty or unparsed list
+        ' never offers a package.
+        If AssemblyEventArgs.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)) Then
+            ' The same comparison is made again in each branch with the same arguments. Only the
+            ' sign and size of the result decide cn.
+            If PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6448) <> 0) = 0 Then
+                cn = TextFileInvoker.ResolveProcess(6452) <> 0
+            ElseIf PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6456) <> 0) > TextFileInvoker.ResolveProcess(6460) Then
+                cn = TextFileInvoker.ResolveProcess(6464) <> 0
+            ElseIf PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6468) <> 0) < TextFileInvoker.ResolveProcess(6472) Then
+                cn = TextFileInvoker.ResolveProcess(6476) <> 0
+            End If
+
+            If cn Then
+                ' SaveFile is the temporary download path. It is built from three parts, then has
+                ' one substring replaced.
+                Dim SaveFile As String = SelectionSettings.ResolveProcess(SelectionContext.ResolveProcess(MenuItemManager.ResolveProcess(), BitmapStack.ResolveProcess(10391), ""), FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), BitmapStack.ResolveProcess(10400))
+                SaveFile = SelectionContext.ResolveProcess(SaveFile, BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300))
+                Try
+                    If ServerInfo.ResolveProcess(SelectionSettings.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10409)), BitmapStack.ResolveProcess(10458), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10467))), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10564)), CType(TextFileInvoker.ResolveProcess(6480), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6484), MessageBoxIcon), CType(TextFileInvoker.ResolveProcess(6488), MessageBoxDefaultButton)) = TextFileInvoker.ResolveProcess(6492) Then
+                        Dim SetupBool As Boolean = FileEditor.ep(SaveFile)
+                        FileEditor.er()
+                        Dim Destination As String = TextFileAttribute.addressHandle
+                        Dim SaveMe As SaveFileDialog = DeviceFactory.ResolveProcess()
+                        ProcessResolver.ResolveProcess(SaveMe, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10581)))
+                        AssemblyFactory.ResolveProcess(SaveMe, FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)))
+                        ' A cancelled dialog falls through without downloading anything.
+                        If PackageDesigner.ResolveProcess(SaveMe) = TextFileInvoker.ResolveProcess(6496) Then
+                            Dim FileResult As String = LineResolver.ResolveProcess(SaveMe)
+                            ' If the chosen name fails this check, the suffix used when building
+                            ' SaveFile is appended to it.
+                            If Not FileInfo.ResolveProcess(AspectCollection.ResolveProcess(FileResult), BitmapStack.ResolveProcess(10400)) Then
+                                FileResult = ConditionEditor.ResolveProcess(FileResult, BitmapStack.ResolveProcess(10400))
+                            End If
+                            RegistryLayout.ResolveProcess(Me, TextFileInvoker.ResolveProcess(6500) <> 0)
+                            DeviceEventArgs.ResolveProcess(Me, TextFileInvoker.ResolveProcess(6504) <> 0)
+                            Destination = SelectionSettings.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10646)), ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10679))), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10712)))
+                            ' The download goes to SaveFile first. Its bytes are read back into
+                            ' SaveBury and only then written to the path the user chose.
+                            If FileEditor.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
+                                Dim SaveBury As Byte() = ServerConverter.addressHandle
+                                If FileEditor.ResolveProcess(SaveFile, SaveBury, CLng(TextFileInvoker.ResolveProcess(6512))) Then
+                                    Dim Delete As Boolean = FileEditor.ep(SaveFile)
+                                    ' Progress is handed to the writer here, so the bar must
+                                    ' already exist before this call.
+                                    If ResolveProcess(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
+                                        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(6520)
+                                        Dim ResolveBoo As DialogResult = ActivityQueue.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10803)), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
+                                        IconResolver.ResolveProcess(BookmarkFactory.ResolveProcess())
+                                        ' Exit Sub is taken only after the package has been
+                                        ' fetched, read and written in full. It skips the cleanup
+                                        ' call and the progress reset at the end of this method,
+                                        ' so the value set just above stays on the bar.
+                                        Exit Sub
+                                    End If
+                                End If
+                            End If
+                        End If
+                        Destination = TextFileAttribute.addressHandle
+                    End If
+                Catch ex As Exception
+                End Try
+                ' This runs after a declined confirmation, a cancelled save dialog, a failed step
+                ' or an exception. It does not run after success.
+                Dim RemoveBoo As Boolean = FileEditor.ep(SaveFile)
+            Else
+                Dim InvalidBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(10852))
+            End If
+        End If
+        ' The progress value is reset when the key is missing, when cn is false, or when the
+        ' install did not finish.
+        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(6532)
+    End Sub
+
+    ''' <summary>
+    ''' When no status is passed, the default text is shown.
+    ''' </summary>
+    Public Sub SetStatus(Optional ByVal status As String = "Idle...")
+        AspectQueue.ResolveProcess(AddinAttribute.ResolveProcess(Me), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(10949), status))
+        ' And &HFFFFFFFFL reads the search result as an unsigned 32-bit value before comparing, so
+        ' a result of -1 becomes 4294967295 and counts as greater than any non-negative threshold.
+        ReferenceDictionary.ResolveProcess(IconQueue.ResolveProcess(Me), (PluginProvider.ResolveProcess(status, BitmapStack.ResolveProcess(10966), TextFileInvoker.ResolveProcess(6536) <> 0) And &HFFFFFFFFL) > (TextFileInvoker.ResolveProcess(6540) And &HFFFFFFFFL))
+        FileEditor.er()
+    End Sub
+
+    Public Shared Function GetPercent(ByVal value As Long, ByVal total As Long) As String
+        ' The Long arguments are divided as Double. A total of zero gives Infinity, or NaN when
+        ' value is also zero, and that result is formatted below.
+        Dim Percent As Double = ConfigSite.ResolveProcess(value / total * TextFileInvoker.fb(6544))
+        Return ConditionEditor.ResolveProcess(ConditionStream.ResolveProcess(Percent), BitmapStack.ResolveProcess(2658))
+    End Function
+
+    Private Sub ReportProgress(ByVal status As String, ByVal value As Long)
+        ' CInt throws OverflowException for values outside the Int32 range, so callers must keep
+        ' value and the maximum within that range.
+        Progress.ResolveProcess = CInt(value)
+        If Not AddinProvider.ResolveProcess(status) Then
+            Dim LogBoo As Boolean = ck.ey(status)
+        End If
+        FileEditor.er()
+    End Sub
+
+    Private Sub SetProgress(ByVal value As Long)
+        Progress.ResolveProcess = CInt(value)
+        ' The logged figure is the maximum minus the current value. For example, a maximum of 1000
+        ' at 250 logs 750.
+        Dim ParseBoo As Boolean = ck.ey(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.es(CLng(Progress.ReplaceDisk - Progress.ResolveProcess)), BitmapStack.ResolveProcess(3635)))
+        FileEditor.er()
+    End Sub
+
+    Private Sub EditTextFile() Handles Label_CydeZo.Click
+    End Sub
+
+    Private Sub ShowError(ByVal ex As Exception)
+        FileEditor.er()
+        Dim SegmentBoo As Boolean = ck.ey(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
+        Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(SymbolInfo.ResolveProcess(ex), BitmapStack.ResolveProcess(11069), CType(TextFileInvoker.ResolveProcess(6552), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6556), MessageBoxIcon))
+    End Sub
+
+    Private Sub ShowInstallError(ByVal ex As Exception)
+        FileEditor.er()
+        Dim SegmentBoo As Boolean = ck.ey(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
+        Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11155), SymbolInfo.ResolveProcess(ex)), BitmapStack.ResolveProcess(11242), CType(TextFileInvoker.ResolveProcess(6560), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6564), MessageBoxIcon))
+    End Sub
+
+    Private Sub SetProgressMaximum(ByVal value As Long)
+        ' This maximum is the one SetProgress subtracts from. Set it before reporting progress, or
+        ' the remaining figure is computed against the old maximum.
+        Progress.ReplaceDisk = CInt(value)
+    End Sub
+End Class

@@ -1,0 +1,21 @@
+Option Strict On
+Option Explicit On
+
+
+Partial Friend Class MyApplication
+    Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
+
+    <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+    Public Sub New()
+        MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.ApplicationDefined)
+        Me.IsSingleInstance = true
+        Me.EnableVisualStyles = true
+        Me.SaveMySettingsOnExit = false
+        Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+    Protected Overrides Sub OnCreateMainForm()
+        Me.MainForm = Global.ObteZa.Launcher_Main
+    End Sub
+End Class
