@@ -3,8 +3,6 @@ Imports System.Security.Cryptography
 Partial Public NotInheritable Class DialogDictionary
     Inherits DevComponents.DotNetBar.Metro.MetroForm
 
-    Public ReadOnly Property Progress As PaneQueue
-
     Public Shared Function HexToBytes(ByVal Data As String) As Byte()
         Data = SelectionContext.ResolveProcess(Data, BitmapStack.ResolveProcess(2257), "")
         Dim num As Integer = ReferenceType.ResolveProcess(Data)
@@ -47,9 +45,9 @@ Partial Public NotInheritable Class DialogDictionary
     ''' for mpkg. Every exception is swallowed, mpkg is set to Nothing and the final value is
     ''' returned.
     ''' </summary>
-    Public Shared Function ResolveProcess(ByVal proc As PaneQueue, ByVal pFile As String, ByRef mpkg As MemoryDesigner.AssemblyTree) As Boolean
-        Dim fullPackageStream As FileStream = BuilderQueue.addressHandle
-        Dim packageDefinitionStream As FileStream = BuilderQueue.addressHandle
+    Public Shared Function ResolveProcess(ByVal proc As PaneQueue, ByVal pFile As String, ByRef mpkg As EndianIO.EndianReader) As Boolean
+        Dim fullPackageStream As System.IO.FileStream = BuilderQueue.addressHandle
+        Dim packageDefinitionStream As System.IO.FileStream = BuilderQueue.addressHandle
         Dim myPass As String = DomainAttribute.ResolveProcess()
 
         Try
@@ -143,7 +141,7 @@ Partial Public NotInheritable Class DialogDictionary
 
                 ' myPass is handed to mpkg, and the file at that location is left in place on this
                 ' path.
-                mpkg = New MemoryDesigner.AssemblyTree(myPass, CBool(TextFileInvoker.ResolveProcess(7212)), CBool(TextFileInvoker.ResolveProcess(7216)))
+                mpkg = New EndianIO.EndianReader(myPass, CBool(TextFileInvoker.ResolveProcess(7212)), CBool(TextFileInvoker.ResolveProcess(7216)))
                 Return CBool(TextFileInvoker.ResolveProcess(7220))
 
             Catch ex As Exception
@@ -185,7 +183,7 @@ Partial Public NotInheritable Class DialogDictionary
 
         Dim added As Boolean = FileEditor.ep(tDir)
 
-        Dim myPkg As MemoryDesigner.AssemblyTree
+        Dim myPkg As EndianIO.EndianReader
         Dim declaration_table As Integer
         Dim ed As Dictionary(Of String, RegistryType)
         Dim DIA As Icon
@@ -207,17 +205,17 @@ Partial Public NotInheritable Class DialogDictionary
 
                 Try
 
-                    Dim NomOK As Boolean = ck.ey(BitmapStack.ResolveProcess(12865))
+                    Dim NomOK As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(12865))
 
                     If ResolveProcess(Progress, strFile, myPkg) Then
 
-                        OK = ck.ey(BitmapStack.ResolveProcess(12912))
+                        OK = ck.WriteLog(BitmapStack.ResolveProcess(12912))
 
-                        Dim packageLength As Long = myPkg.ResolveProcess
+                        Dim packageLength As Long = myPkg.Length
                         ' The position is set to a fixed start before the count is read, and every
                         ' later read and every cu offset depends on it.
-                        myPkg.ReplaceDisk = CLng(TextFileInvoker.ResolveProcess(7268))
-                        declaration_table = myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7272), MemoryDesigner.AssemblyTree.NodeInvoker))
+                        myPkg.Position = CLng(TextFileInvoker.ResolveProcess(7268))
+                        declaration_table = myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7272), EndianIO.EndianReader.EndianType))
 
                         ' A count at or below this bound throws. The outer Catch stores the
                         ' exception, and it is rethrown only after bSuc is set and the final call
@@ -235,16 +233,16 @@ Partial Public NotInheritable Class DialogDictionary
 
                             Dim myDataHolder As New RegistryType
                             myDataHolder.cw = myPkg
-                            myDataHolder.addressHandle = myPkg.ReplaceDisk(myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7292), MemoryDesigner.AssemblyTree.NodeInvoker)), CType(TextFileInvoker.ResolveProcess(7296), MemoryDesigner.AssemblyTree.NodeInvoker))
-                            myDataHolder.dataInstance = myPkg.ReplaceDisk(myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7300), MemoryDesigner.AssemblyTree.NodeInvoker)), CType(TextFileInvoker.ResolveProcess(7304), MemoryDesigner.AssemblyTree.NodeInvoker))
-                            myDataHolder.cv = myPkg.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7308), MemoryDesigner.AssemblyTree.NodeInvoker))
+                            myDataHolder.addressHandle = myPkg.ReadString(myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7292), EndianIO.EndianReader.EndianType)), CType(TextFileInvoker.ResolveProcess(7296), EndianIO.EndianReader.EndianType))
+                            myDataHolder.dataInstance = myPkg.ReadString(myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7300), EndianIO.EndianReader.EndianType)), CType(TextFileInvoker.ResolveProcess(7304), EndianIO.EndianReader.EndianType))
+                            myDataHolder.cv = myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7308), EndianIO.EndianReader.EndianType))
 
                             ' cu records the position before it is advanced by cv, so the next
                             ' entry is read cv bytes further on. For example, at position 120 with
                             ' cv 30, cu is 120 and reading resumes at 150.
-                            myDataHolder.cu = myPkg.ReplaceDisk
+                            myDataHolder.cu = myPkg.Position
 
-                            myPkg.ReplaceDisk = myPkg.ReplaceDisk + myDataHolder.cv
+                            myPkg.Position = myPkg.Position + myDataHolder.cv
 
                             ' Entries whose dataInstance passes this check are keyed by
                             ' dataInstance joined with the name; all others are keyed by the name
@@ -268,7 +266,7 @@ Partial Public NotInheritable Class DialogDictionary
                         ' InvalidOperationException when it changes during enumeration.
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)) Then
 
-                            If ResolveProcess(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).ResolveProcess(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
+                            If FileEditor.ResolveProcess(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).ResolveProcess(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
                                 ' DIA keeps the default from ActivitySerializer unless this call
                                 ' returns True.
                                 DIA = OutlineFactory.ResolveProcess(tDir)
@@ -315,7 +313,7 @@ Partial Public NotInheritable Class DialogDictionary
                         Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7348)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)) Then
-                            Dim img As Image = fl(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).ResolveProcess())
+                            Dim img As Image = FileEditor.ResolveProcess(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).ResolveProcess(), CType(Nothing, Exception))
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13176))
                         End If
 
@@ -348,7 +346,7 @@ Partial Public NotInheritable Class DialogDictionary
                             FileEditor.er()
                         Next
 
-                        OK = ck.ey(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
+                        OK = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
                         Progress.ResolveProcess = TextFileInvoker.ResolveProcess(7364)
                         Progress.ReplaceDisk = ecount
 
@@ -402,7 +400,7 @@ Partial Public NotInheritable Class DialogDictionary
                                         ' anything else, this check no longer covers it.
                                         If Not AddinProvider.ResolveProcess(targetDir) AndAlso StaysInside(targetDir, SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""), pbd.Value.addressHandle) Then
 
-                                            OK = ck.ey(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), pbd.Value.addressHandle))
+                                            OK = ck.WriteLog(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), pbd.Value.addressHandle))
 
                                             If AddinProvider.ResolveProcess(SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")) Then
                                                 pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(targetDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7448)))
@@ -520,5 +518,52 @@ Partial Public NotInheritable Class DialogDictionary
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' The local cache file of a downloaded address: the SHA1 of the address under the launcher's
+    ''' working folder. With keepExtension the name ends with the address's own extension.
+    ''' </summary>
+    Public Shared Function ResolveProcess(ByVal address As String, ByVal keepExtension As Boolean) As String
+        Dim cacheName As String = FileEditor.en(New FileEditor.ActivityStack().ResolveProcess(Encoding.UTF8.GetBytes(address)))
+        If keepExtension Then cacheName &= Path.GetExtension(address)
+        Return FileEditor.ResolveProcess() & cacheName
+    End Function
+
+    ''' <summary>
+    ''' Writes the installed editor's uninstall entry, under the key that IconFactory reads it from.
+    ''' </summary>
+    Private Sub ResolveProcess(ByVal exePath As String, ByVal name As String, ByVal size As Integer, ByVal version As String)
+        Using entry As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\" & name)
+            entry.SetValue("DisplayName", name)
+            entry.SetValue("DisplayIcon", exePath)
+            entry.SetValue("DisplayVersion", If(version, ""))
+            entry.SetValue("Publisher", "BrineTra")
+            entry.SetValue("InstallLocation", Path.GetDirectoryName(exePath))
+            entry.SetValue("InstallDate", Date.Now.ToString("yyyyMMdd"))
+            entry.SetValue("EstimatedSize", size \ 1024, Microsoft.Win32.RegistryValueKind.DWord)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Makes the editor's shortcut on the desktop as an Internet Shortcut file, which needs no COM,
+    ''' with the package's icon beside the executable. Says whether it was written.
+    ''' </summary>
+    Private Function ResolveProcess(ByVal exePath As String, ByVal name As String, ByVal icon As Icon, ByVal progress As PaneQueue) As Boolean
+        Try
+            Dim iconPath As String = exePath
+            If icon IsNot Nothing Then
+                iconPath = Path.ChangeExtension(exePath, ".ico")
+                Using iconFile As New System.IO.FileStream(iconPath, FileMode.Create)
+                    icon.Save(iconFile)
+                End Using
+            End If
+            Dim desktop As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+            Directory.CreateDirectory(desktop)
+            System.IO.File.WriteAllText(Path.Combine(desktop, name & ".url"), "[InternetShortcut]" & vbCrLf & "URL=" & New Uri(exePath).AbsoluteUri & vbCrLf & "IconFile=" & iconPath & vbCrLf)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
 
 End Class

@@ -33,12 +33,12 @@ Partial Public NotInheritable Class DialogDictionary
 
     Public Sub InstallExternalDownload() Handles Button_InstallExternalDownload.Click
         Try
-            Dim TempBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9310))
+            Dim TempBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9310))
             Dim ActiveConfigs As Dictionary(Of String, String) = Form.ResolveProcess()
             Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(9395)))).ReplaceDisk()
             If Not AddinProvider.ResolveProcess(ActiveLetter) Then
-                Dim PreviousHandle As Boolean = ck.ey(BitmapStack.ResolveProcess(9565))
-                Dim TotalHandle As Boolean = ck.ey(BitmapStack.ResolveProcess(9648))
+                Dim PreviousHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9565))
+                Dim TotalHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9648))
                 If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(6850)) Then
                     If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(9729)) Then
                         Dim LineSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(6380))
@@ -79,20 +79,20 @@ Partial Public NotInheritable Class DialogDictionary
                         ' through leaves the previous table in place, and the package step is
                         ' skipped.
                         cm = ActiveConfigs
-                        Dim AnalyzeBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9754))
-                        Dim DevicesBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9833))
+                        Dim AnalyzeBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9754))
+                        Dim DevicesBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9833))
                         DisposeXmlFile()
                     Else
-                        Dim InvalidBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(9930))
+                        Dim InvalidBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9930))
                     End If
                 Else
-                    Dim InvalidBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(10045))
+                    Dim InvalidBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10045))
                 End If
             Else
-                Dim EmptyBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(10160))
+                Dim EmptyBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10160))
             End If
         Catch ex As Exception
-            Dim EnterData As Boolean = ck.ey(BitmapStack.ResolveProcess(10259))
+            Dim EnterData As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10259))
         End Try
     End Sub
 
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class DialogDictionary
                                     Dim Delete As Boolean = FileEditor.ep(SaveFile)
                                     ' Progress is handed to the writer here, so the bar must
                                     ' already exist before this call.
-                                    If ResolveProcess(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
+                                    If FileEditor.ResolveProcess(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
                                         Progress.ResolveProcess = TextFileInvoker.ResolveProcess(6520)
                                         Dim ResolveBoo As DialogResult = ActivityQueue.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10803)), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
                                         IconResolver.ResolveProcess(BookmarkFactory.ResolveProcess())
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class DialogDictionary
                 ' or an exception. It does not run after success.
                 Dim RemoveBoo As Boolean = FileEditor.ep(SaveFile)
             Else
-                Dim InvalidBoo As Boolean = ck.ey(BitmapStack.ResolveProcess(10852))
+                Dim InvalidBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10852))
             End If
         End If
         ' The progress value is reset when the key is missing, when cn is false, or when the
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class DialogDictionary
         ' value and the maximum within that range.
         Progress.ResolveProcess = CInt(value)
         If Not AddinProvider.ResolveProcess(status) Then
-            Dim LogBoo As Boolean = ck.ey(status)
+            Dim LogBoo As Boolean = ck.WriteLog(status)
         End If
         FileEditor.er()
     End Sub
@@ -203,7 +203,7 @@ Partial Public NotInheritable Class DialogDictionary
         Progress.ResolveProcess = CInt(value)
         ' The logged figure is the maximum minus the current value. For example, a maximum of 1000
         ' at 250 logs 750.
-        Dim ParseBoo As Boolean = ck.ey(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.es(CLng(Progress.ReplaceDisk - Progress.ResolveProcess)), BitmapStack.ResolveProcess(3635)))
+        Dim ParseBoo As Boolean = ck.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.es(CLng(Progress.ReplaceDisk - Progress.ResolveProcess)), BitmapStack.ResolveProcess(3635)))
         FileEditor.er()
     End Sub
 
@@ -212,13 +212,13 @@ Partial Public NotInheritable Class DialogDictionary
 
     Private Sub ShowError(ByVal ex As Exception)
         FileEditor.er()
-        Dim SegmentBoo As Boolean = ck.ey(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
+        Dim SegmentBoo As Boolean = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
         Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(SymbolInfo.ResolveProcess(ex), BitmapStack.ResolveProcess(11069), CType(TextFileInvoker.ResolveProcess(6552), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6556), MessageBoxIcon))
     End Sub
 
     Private Sub ShowInstallError(ByVal ex As Exception)
         FileEditor.er()
-        Dim SegmentBoo As Boolean = ck.ey(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
+        Dim SegmentBoo As Boolean = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
         Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11155), SymbolInfo.ResolveProcess(ex)), BitmapStack.ResolveProcess(11242), CType(TextFileInvoker.ResolveProcess(6560), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6564), MessageBoxIcon))
     End Sub
 
@@ -226,5 +226,106 @@ Partial Public NotInheritable Class DialogDictionary
         ' This maximum is the one SetProgress subtracts from. Set it before reporting progress, or
         ' the remaining figure is computed against the old maximum.
         Progress.ReplaceDisk = CInt(value)
+    End Sub
+
+    ''' <summary>
+    ''' The start: the log shows each line in the status, the progress lives on the footer bar, and
+    ''' the editors are read once the window loads.
+    ''' </summary>
+    Private Sub DialogDictionary_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ck = New DomainOptions()
+        AddHandler ck.LogWritten, AddressOf SetStatus
+        cl = New PaneQueue(ProgressBar1)
+        Label_Version.Text = "Version " & Application.ProductVersion
+        LoadEditors()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the editor list from the list address, one editor a line: name|image|path|folder
+    ''' followed by the ten ServerInfo fields, all separated by "|". Each editor gets a tile and a
+    ''' node.
+    ''' </summary>
+    Public Sub LoadEditors()
+        icons = New List(Of IconFactory)
+        nodes = New Dictionary(Of String, DevComponents.AdvTree.Node)
+        FlowLayoutPanel_Editors.Controls.Clear()
+        AdvTree_Editors.Nodes.Clear()
+        Dim List As String = (New FileEditor.DriveStack(My.Settings.ListAddress)).ResolveProcess()
+        For Each Line As String In If(List, "").Split(New Char() {ChrW(13), ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+            Dim Fields() As String = Line.Split("|"c)
+            If Fields.Length >= 14 Then
+                Dim Art As Image = TryCast(My.Resources.ResourceManager.GetObject(Fields(1)), Image)
+                Dim ServerInfo(9) As String
+                Array.Copy(Fields, 4, ServerInfo, 0, 10)
+                Dim Tile As New IconFactory(If(Art, My.Resources.Unknown), Fields(0), Fields(2), Fields(3), CLng(Val(ServerInfo(1))), ServerInfo)
+                AddHandler Tile.InstallRequested, AddressOf InstallEditor
+                icons.Add(Tile)
+                FlowLayoutPanel_Editors.Controls.Add(Tile)
+                Dim EditorNode As New DevComponents.AdvTree.Node()
+                EditorNode.Text = Fields(0)
+                EditorNode.Tag = Tile
+                nodes(Fields(0)) = EditorNode
+                AdvTree_Editors.Nodes.Add(EditorNode)
+            End If
+        Next
+        If icons.Count = 0 Then
+            ck.WriteLog("No editors could be read from " & My.Settings.ListAddress)
+        Else
+            ck.WriteLog("Loaded " & icons.Count & " editors")
+        End If
+    End Sub
+
+    Private Sub AdvTree_Editors_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles AdvTree_Editors.AfterSelect
+        If e.Node IsNot Nothing Then FlowLayoutPanel_Editors.ScrollControlIntoView(CType(e.Node.Tag, System.Windows.Forms.Control))
+    End Sub
+
+    ''' <summary>
+    ''' Downloads the editor's package from ServerInfo(4) with the download dialog to a temporary
+    ''' file and installs it.
+    ''' </summary>
+    Friend Sub InstallEditor(ByVal Info As String(), ByRef Installed As Boolean)
+        Dim Package As String = IO.Path.GetTempFileName()
+        Try
+            Using Download As New StoreSite(Info(4), Package, Info(4), CInt(Val(Info(1))), False)
+                Download.ShowDialog(Me)
+            End Using
+            OPEN_PACKAGE(Package, Installed)
+            If Not Installed Then ck.WriteLog("Install failed: " & Info(4))
+        Catch ex As Exception
+            Installed = False
+            ShowInstallError(ex)
+        Finally
+            FileEditor.ep(Package)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Each change restarts the count; the filter runs once typing has paused for three ticks.
+    ''' </summary>
+    Private Sub TextBox_Search_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox_Search.TextChanged
+        counter = 0
+        searching = True
+        Timer_Search.Start()
+    End Sub
+
+    Private Sub Timer_Search_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer_Search.Tick
+        counter += 1
+        If searching AndAlso counter >= 3 Then
+            searching = False
+            Timer_Search.Stop()
+            FilterEditors(TextBox_Search.Text)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the tiles and nodes whose name holds the text, ignoring case.
+    ''' </summary>
+    Friend Sub FilterEditors(ByVal Text As String)
+        AdvTree_Editors.Nodes.Clear()
+        For Each EditorNode As DevComponents.AdvTree.Node In nodes.Values
+            Dim Match As Boolean = EditorNode.Text.IndexOf(Text, StringComparison.OrdinalIgnoreCase) >= 0
+            CType(EditorNode.Tag, System.Windows.Forms.Control).Visible = Match
+            If Match Then AdvTree_Editors.Nodes.Add(EditorNode)
+        Next
     End Sub
 End Class

@@ -46,7 +46,7 @@ Public NotInheritable Class EndianIO
 
         ' The stream starts at a placeholder, so the release steps below can run even when opening
         ' throws.
-        Dim stream As FileStream = BuilderQueue.addressHandle
+        Dim stream As System.IO.FileStream = BuilderQueue.addressHandle
         Try
             stream = XmlFileProvider.ResolveProcess(tempPath, CType(TextFileInvoker.ResolveProcess(2356), FileMode), CType(TextFileInvoker.ResolveProcess(2360), FileAccess), CType(TextFileInvoker.ResolveProcess(2364), FileShare))
             ActionHelper.ResolveProcess(stream, TextFileInvoker.ResolveProcess(2368))
@@ -91,7 +91,7 @@ Public NotInheritable Class EndianIO
         Private filePath As String
         Private mode As StreamMode
         Private baseStream As Stream
-        Private bufferStream As MemoryStream
+        Private bufferStream As System.IO.MemoryStream
         Private closed As Boolean
         Private lastError As String
         Private errorList As List(Of Exception)
@@ -134,9 +134,9 @@ Public NotInheritable Class EndianIO
                 ' shareAccess only chooses between two FileShare settings; mode and access are
                 ' fixed in both branches.
                 If shareAccess Then
-                    baseStream = New FileStream(path, CType(TextFileInvoker.ResolveProcess(8620), FileMode), CType(TextFileInvoker.ResolveProcess(8624), FileAccess), CType(TextFileInvoker.ResolveProcess(8628), FileShare))
+                    baseStream = New System.IO.FileStream(path, CType(TextFileInvoker.ResolveProcess(8620), FileMode), CType(TextFileInvoker.ResolveProcess(8624), FileAccess), CType(TextFileInvoker.ResolveProcess(8628), FileShare))
                 Else
-                    baseStream = New FileStream(path, CType(TextFileInvoker.ResolveProcess(8632), FileMode), CType(TextFileInvoker.ResolveProcess(8636), FileAccess), CType(TextFileInvoker.ResolveProcess(8640), FileShare))
+                    baseStream = New System.IO.FileStream(path, CType(TextFileInvoker.ResolveProcess(8632), FileMode), CType(TextFileInvoker.ResolveProcess(8636), FileAccess), CType(TextFileInvoker.ResolveProcess(8640), FileShare))
                 End If
                 reader = New BinaryReader(baseStream)
                 Position = TextFileInvoker.ResolveProcess(8644)
@@ -194,7 +194,7 @@ Public NotInheritable Class EndianIO
             ClearErrors()
             mode = CType(TextFileInvoker.ResolveProcess(8696), StreamMode)
             Try
-                bufferStream = New MemoryStream
+                bufferStream = New System.IO.MemoryStream
                 PathStack.ResolveProcess(bufferStream, TextFileInvoker.ResolveProcess(8700))
                 StubEditor.ResolveProcess(bufferStream, data, TextFileInvoker.ResolveProcess(8704), CInt(RegistryEditor.ResolveProcess(data)))
                 VectorDesigner.ResolveProcess(bufferStream)
@@ -967,7 +967,7 @@ Public NotInheritable Class EndianIO
         Private filePath As String
         Private mode As StreamMode
         Private baseStream As Stream
-        Private bufferStream As MemoryStream
+        Private bufferStream As System.IO.MemoryStream
         Private closed As Boolean
         Private deleteOnClose As Boolean
         Private errorList As List(Of Exception)
@@ -1019,7 +1019,7 @@ Public NotInheritable Class EndianIO
                 filePath = tempPath
 
                 Try
-                    baseStream = New FileStream(filePath, CType(TextFileInvoker.ResolveProcess(9096), FileMode), CType(TextFileInvoker.ResolveProcess(9100), FileAccess), CType(TextFileInvoker.ResolveProcess(9104), FileShare))
+                    baseStream = New System.IO.FileStream(filePath, CType(TextFileInvoker.ResolveProcess(9096), FileMode), CType(TextFileInvoker.ResolveProcess(9100), FileAccess), CType(TextFileInvoker.ResolveProcess(9104), FileShare))
                     ' The stream is positioned before data is written and positioned again after
                     ' the flush, before the BinaryWriter is attached.
                     TemplateContext.ResolveProcess(baseStream, TextFileInvoker.ResolveProcess(9108))
@@ -1040,7 +1040,7 @@ Public NotInheritable Class EndianIO
                 mode = CType(TextFileInvoker.ResolveProcess(9132), StreamMode)
                 deleteOnClose = TextFileInvoker.ResolveProcess(9136) <> 0
                 Try
-                    bufferStream = New MemoryStream
+                    bufferStream = New System.IO.MemoryStream
                     PathStack.ResolveProcess(bufferStream, TextFileInvoker.ResolveProcess(9140))
                     StubEditor.ResolveProcess(bufferStream, data, TextFileInvoker.ResolveProcess(9144), CInt(RegistryEditor.ResolveProcess(data)))
                     VectorDesigner.ResolveProcess(bufferStream)
@@ -1091,7 +1091,7 @@ Public NotInheritable Class EndianIO
                     Catch ex As Exception
                     End Try
 
-                    baseStream = New FileStream(filePath, CType(TextFileInvoker.ResolveProcess(9192), FileMode), CType(TextFileInvoker.ResolveProcess(9196), FileAccess), CType(TextFileInvoker.ResolveProcess(9200), FileShare))
+                    baseStream = New System.IO.FileStream(filePath, CType(TextFileInvoker.ResolveProcess(9192), FileMode), CType(TextFileInvoker.ResolveProcess(9196), FileAccess), CType(TextFileInvoker.ResolveProcess(9200), FileShare))
                     writer = New BinaryWriter(baseStream)
                     Position = TextFileInvoker.ResolveProcess(9204)
                     closed = TextFileInvoker.ResolveProcess(9208) <> 0
@@ -1107,7 +1107,7 @@ Public NotInheritable Class EndianIO
                 deleteOnClose = TextFileInvoker.ResolveProcess(9220) <> 0
 
                 Try
-                    bufferStream = New MemoryStream
+                    bufferStream = New System.IO.MemoryStream
                     PathStack.ResolveProcess(bufferStream, TextFileInvoker.ResolveProcess(9224))
                     writer = New BinaryWriter(bufferStream)
                     Position = TextFileInvoker.ResolveProcess(9228)
@@ -1137,7 +1137,7 @@ Public NotInheritable Class EndianIO
             deleteOnClose = TextFileInvoker.ResolveProcess(9260) <> 0
 
             Try
-                baseStream = New FileStream(path, CType(TextFileInvoker.ResolveProcess(9264), FileMode), CType(TextFileInvoker.ResolveProcess(9268), FileAccess))
+                baseStream = New System.IO.FileStream(path, CType(TextFileInvoker.ResolveProcess(9264), FileMode), CType(TextFileInvoker.ResolveProcess(9268), FileAccess))
                 writer = New BinaryWriter(baseStream)
                 Position = TextFileInvoker.ResolveProcess(9272)
                 closed = TextFileInvoker.ResolveProcess(9276) <> 0
@@ -1195,7 +1195,7 @@ Public NotInheritable Class EndianIO
             deleteOnClose = TextFileInvoker.ResolveProcess(9340) <> 0
 
             Try
-                bufferStream = New MemoryStream
+                bufferStream = New System.IO.MemoryStream
                 PathStack.ResolveProcess(bufferStream, TextFileInvoker.ResolveProcess(9344))
                 StubEditor.ResolveProcess(bufferStream, data, TextFileInvoker.ResolveProcess(9348), CInt(RegistryEditor.ResolveProcess(data)))
                 VectorDesigner.ResolveProcess(bufferStream)

@@ -125,11 +125,11 @@ Module FileEditor
     ''' <returns></returns>
     Private Function CreateAccessKey(addressHandle As Byte()) As Byte()
         Dim rijndael As RijndaelManaged = OptionsSet.ResolveProcess()
-        Dim outputStream As MemoryStream = WindowStack.addressHandle
+        Dim outputStream As System.IO.MemoryStream = WindowStack.addressHandle
         Dim encryptor As ICryptoTransform = StreamInvoker.addressHandle
         Dim cipherStream As CryptoStream = PackageStack.addressHandle
         Dim buffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(124))
-        Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
+        Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
         Dim reader As BinaryReader = PackageFactory.addressHandle
         Try
             outputStream = SymbolFactory.ResolveProcess()
@@ -365,20 +365,20 @@ Module FileEditor
     ''' <param name="dataInstance">Value found in the package</param>
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As String, ByRef dataInstance As String) As Boolean
-        Dim package As MemoryDesigner.AssemblyTree = Nothing
+        Dim package As EndianIO.EndianReader = Nothing
         Try
-            package = New MemoryDesigner.AssemblyTree(addressHandle, TextFileInvoker.ResolveProcess(288) <> 0, TextFileInvoker.ResolveProcess(292) <> 0)
-            If Not AddinProvider.ResolveProcess(package.ResolveProcess) Then
-                dataInstance = package.ResolveProcess
-                package.ReplaceDisk(TextFileInvoker.ResolveProcess(296) <> 0)
+            package = New EndianIO.EndianReader(addressHandle, TextFileInvoker.ResolveProcess(288) <> 0, TextFileInvoker.ResolveProcess(292) <> 0)
+            If Not AddinProvider.ResolveProcess(package.ErrorMessage) Then
+                dataInstance = package.ErrorMessage
+                package.Close(TextFileInvoker.ResolveProcess(296) <> 0)
                 Return TextFileInvoker.ResolveProcess(300) <> 0
             End If
-            package.ReplaceDisk(TextFileInvoker.ResolveProcess(304) <> 0)
+            package.Close(TextFileInvoker.ResolveProcess(304) <> 0)
             Return TextFileInvoker.ResolveProcess(308) <> 0
         Catch ex As Exception
         End Try
         Try
-            package.ReplaceDisk(TextFileInvoker.ResolveProcess(312) <> 0)
+            package.Close(TextFileInvoker.ResolveProcess(312) <> 0)
         Catch ex As Exception
         End Try
         dataInstance = BitmapStack.ResolveProcess(1303)
@@ -421,25 +421,25 @@ Module FileEditor
     ''' <param name="dataInstance">Time stamp to compare with</param>
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As String, dataInstance As Long) As QueueAttribute
-        Dim package As MemoryDesigner.AssemblyTree = Nothing
+        Dim package As EndianIO.EndianReader = Nothing
         Try
-            package = New MemoryDesigner.AssemblyTree(addressHandle, TextFileInvoker.ResolveProcess(340) <> 0, TextFileInvoker.ResolveProcess(344) <> 0)
-            If Not AddinProvider.ResolveProcess(package.ResolveProcess) Then
-                If PcitureResolver.ResolveProcess(package.ResolveProcess, BitmapStack.ResolveProcess(1349)) Then
+            package = New EndianIO.EndianReader(addressHandle, TextFileInvoker.ResolveProcess(340) <> 0, TextFileInvoker.ResolveProcess(344) <> 0)
+            If Not AddinProvider.ResolveProcess(package.ErrorMessage) Then
+                If PcitureResolver.ResolveProcess(package.ErrorMessage, BitmapStack.ResolveProcess(1349)) Then
                     Return CType(TextFileInvoker.ResolveProcess(348), QueueAttribute)
                 End If
             End If
-            package.ReplaceDisk = CLng(TextFileInvoker.ResolveProcess(352))
-            Dim timeStamp As Integer = package.ResolveProcess(CType(TextFileInvoker.ResolveProcess(356), MemoryDesigner.AssemblyTree.NodeInvoker))
+            package.Position = CLng(TextFileInvoker.ResolveProcess(352))
+            Dim timeStamp As Integer = package.ReadInt32(CType(TextFileInvoker.ResolveProcess(356), EndianIO.EndianReader.EndianType))
             If PluginProvider.ResolveProcess(ProjectSerializer.ResolveProcess(timeStamp, BitmapStack.ResolveProcess(1344)), PartitionHelper.ResolveProcess(dataInstance, BitmapStack.ResolveProcess(1344)), TextFileInvoker.ResolveProcess(360) <> 0) = 0 Then
-                package.ReplaceDisk(TextFileInvoker.ResolveProcess(364) <> 0)
+                package.Close(TextFileInvoker.ResolveProcess(364) <> 0)
                 Return CType(TextFileInvoker.ResolveProcess(368), QueueAttribute)
             End If
-            package.ReplaceDisk(TextFileInvoker.ResolveProcess(372) <> 0)
+            package.Close(TextFileInvoker.ResolveProcess(372) <> 0)
             Return CType(TextFileInvoker.ResolveProcess(376), QueueAttribute)
         Catch ex As Exception
             Try
-                package.ReplaceDisk(TextFileInvoker.ResolveProcess(380) <> 0)
+                package.Close(TextFileInvoker.ResolveProcess(380) <> 0)
             Catch closeError As Exception
             End Try
             If PcitureResolver.ResolveProcess(SymbolInfo.ResolveProcess(ex), BitmapStack.ResolveProcess(1349)) Then
@@ -447,7 +447,7 @@ Module FileEditor
             End If
         End Try
         Try
-            package.ReplaceDisk(TextFileInvoker.ResolveProcess(388) <> 0)
+            package.Close(TextFileInvoker.ResolveProcess(388) <> 0)
         Catch ex As Exception
         End Try
         Return CType(TextFileInvoker.ResolveProcess(392), QueueAttribute)
@@ -543,7 +543,7 @@ Module FileEditor
             MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1588))))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
-            Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             Dim cipherStream As CryptoStream = TemplateEventArgs.ResolveProcess(outputStream, transform, CType(TextFileInvoker.ResolveProcess(444), CryptoStreamMode))
 
             Dim readCount As Integer = TextFileInvoker.ResolveProcess(448)
@@ -551,7 +551,7 @@ Module FileEditor
 
             Dim buffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(456))
 
-            Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(460))
             StubEditor.ResolveProcess(inputStream, addressHandle, TextFileInvoker.ResolveProcess(464), CInt(RegistryEditor.ResolveProcess(addressHandle)))
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(468))
@@ -598,7 +598,7 @@ Module FileEditor
             MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1588))))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
-            Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
 
             Dim cipherStream As CryptoStream = TemplateEventArgs.ResolveProcess(outputStream, transform, CType(TextFileInvoker.ResolveProcess(508), CryptoStreamMode))
 
@@ -607,7 +607,7 @@ Module FileEditor
 
             Dim buffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(520))
 
-            Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(524))
             StubEditor.ResolveProcess(inputStream, addressHandle, TextFileInvoker.ResolveProcess(528), CInt(RegistryEditor.ResolveProcess(addressHandle)))
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(532))
@@ -648,7 +648,7 @@ Module FileEditor
             MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(572) <> 0))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
-            Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
 
             Dim cipherStream As CryptoStream = TemplateEventArgs.ResolveProcess(outputStream, transform, CType(TextFileInvoker.ResolveProcess(576), CryptoStreamMode))
 
@@ -657,7 +657,7 @@ Module FileEditor
 
             Dim buffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(588))
 
-            Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(592))
             StubEditor.ResolveProcess(inputStream, addressHandle, TextFileInvoker.ResolveProcess(596), CInt(RegistryEditor.ResolveProcess(addressHandle)))
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(600))
@@ -704,7 +704,7 @@ Module FileEditor
             MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(640) <> 0))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
-            Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             Dim cipherStream As CryptoStream = TemplateEventArgs.ResolveProcess(outputStream, transform, CType(TextFileInvoker.ResolveProcess(644), CryptoStreamMode))
 
             Dim readCount As Integer = TextFileInvoker.ResolveProcess(648)
@@ -712,7 +712,7 @@ Module FileEditor
 
             Dim buffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(656))
 
-            Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(660))
             StubEditor.ResolveProcess(inputStream, addressHandle, TextFileInvoker.ResolveProcess(664), CInt(RegistryEditor.ResolveProcess(addressHandle)))
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(668))
@@ -814,7 +814,7 @@ Module FileEditor
             MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(732) <> 0))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
-            Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             Dim cipherStream As CryptoStream = TemplateEventArgs.ResolveProcess(outputStream, transform, CType(TextFileInvoker.ResolveProcess(736), CryptoStreamMode))
 
             Dim readCount As Integer = TextFileInvoker.ResolveProcess(740)
@@ -822,7 +822,7 @@ Module FileEditor
 
             Dim buffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(748))
 
-            Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(752))
             StubEditor.ResolveProcess(inputStream, addressHandle, TextFileInvoker.ResolveProcess(756), CInt(RegistryEditor.ResolveProcess(addressHandle)))
             VectorDesigner.ResolveProcess(inputStream)
@@ -878,7 +878,7 @@ Module FileEditor
             MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(804) <> 0))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
-            Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             Dim cipherStream As CryptoStream = TemplateEventArgs.ResolveProcess(outputStream, transform, CType(TextFileInvoker.ResolveProcess(808), CryptoStreamMode))
 
             Dim readCount As Integer = TextFileInvoker.ResolveProcess(812)
@@ -886,7 +886,7 @@ Module FileEditor
 
             Dim buffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(820))
 
-            Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
+            Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(824))
             StubEditor.ResolveProcess(inputStream, addressHandle, TextFileInvoker.ResolveProcess(828), CInt(RegistryEditor.ResolveProcess(addressHandle)))
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(832))
@@ -1014,14 +1014,14 @@ Module FileEditor
     ''' <returns></returns>
     Public Function eq() As Object
         Try
-            Dim package As New MemoryDesigner.AssemblyTree(CommandTable.ResolveProcess(), TextFileInvoker.ResolveProcess(972) <> 0, TextFileInvoker.ResolveProcess(976) <> 0) With {
-                .ReplaceDisk = CLng(TextFileInvoker.ResolveProcess(980))
+            Dim package As New EndianIO.EndianReader(CommandTable.ResolveProcess(), TextFileInvoker.ResolveProcess(972) <> 0, TextFileInvoker.ResolveProcess(976) <> 0) With {
+                .Position = CLng(TextFileInvoker.ResolveProcess(980))
             }
             Dim data As Byte()
             With package
-                data = .ResolveProcess(CInt(.ResolveProcess), CType(TextFileInvoker.ResolveProcess(984), MemoryDesigner.AssemblyTree.NodeInvoker))
+                data = .ReadBytes(CInt(.Length), CType(TextFileInvoker.ResolveProcess(984), EndianIO.EndianReader.EndianType))
             End With
-            package.ReplaceDisk(TextFileInvoker.ResolveProcess(988) <> 0)
+            package.Close(TextFileInvoker.ResolveProcess(988) <> 0)
             Return data
         Catch ex As Exception
         End Try
@@ -1109,8 +1109,8 @@ Module FileEditor
     ''' <param name="dataInstance">Unzipped byte array</param>
     ''' <returns></returns>
     Public Function ListServer(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
-        Dim inputStream As MemoryStream = SymbolFactory.ResolveProcess()
-        Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+        Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
+        Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
         Try
             PathStack.ResolveProcess(inputStream, TextFileInvoker.ResolveProcess(1052))
             StubEditor.ResolveProcess(inputStream, addressHandle, TextFileInvoker.ResolveProcess(1056), CInt(RegistryEditor.ResolveProcess(addressHandle)))
@@ -1165,7 +1165,7 @@ Module FileEditor
     ''' <param name="dataInstance">Zipped byte array</param>
     ''' <returns></returns>
     Public Function ShowConnection(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
-        Dim outputStream As MemoryStream = SymbolFactory.ResolveProcess()
+        Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
         Try
             PathStack.ResolveProcess(outputStream, TextFileInvoker.ResolveProcess(1096))
             Dim gzipStream As GZipOutputStream = FileAttribute.ResolveProcess(outputStream)
@@ -1360,7 +1360,7 @@ Module FileEditor
     Public Function ev(addressHandle As String) As Boolean
         Try
             If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), addressHandle) Then
-                Dim updateFile As FileInfo = VectorProvider.ResolveProcess(addressHandle)
+                Dim updateFile As System.IO.FileInfo = VectorProvider.ResolveProcess(addressHandle)
                 Dim updateFileString As String = SelectionContext.ResolveProcess(ServerSettings.ResolveProcess(updateFile), PaneInvoker.ResolveProcess(updateFile), "")
                 ActivatorService.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), updateFileString, CType(TextFileInvoker.ResolveProcess(1256), FileIO.DeleteDirectoryOption))
                 Return If(TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), updateFileString), 1, 0) = TextFileInvoker.ResolveProcess(1260)
@@ -1694,9 +1694,9 @@ Module FileEditor
         Else
             Dim newWidth As Integer = CInt(ConfigSite.ResolveProcess(ContextConverter.ResolveProcess(Control.ResolveProcess(dataInstance))))
             Dim newHeight As Integer = CInt(ConfigSite.ResolveProcess(ContextConverter.ResolveProcess(EditorOptions.ResolveProcess(dataInstance))))
-            Dim resized As Bitmap = PaneProvider.ResolveProcess(newWidth, newHeight)
+            Dim resized As System.Drawing.Bitmap = PaneProvider.ResolveProcess(newWidth, newHeight)
             Dim canvas As Graphics = ComponentInvoker.ResolveProcess(resized)
-            Dim source As Bitmap = NodeTable.ResolveProcess(addressHandle)
+            Dim source As System.Drawing.Bitmap = NodeTable.ResolveProcess(addressHandle)
             WindowManager.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1708), InterpolationMode))
             StubResolver.ResolveProcess(canvas, source, New Rectangle(TextFileInvoker.ResolveProcess(1712), TextFileInvoker.ResolveProcess(1716), newWidth, newHeight), New Rectangle(TextFileInvoker.ResolveProcess(1720), TextFileInvoker.ResolveProcess(1724), IconType.ResolveProcess(source), ViewInfo.ResolveProcess(source)), CType(TextFileInvoker.ResolveProcess(1728), GraphicsUnit))
             MenuSettings.ResolveProcess(canvas)
@@ -1739,18 +1739,18 @@ Module FileEditor
     ''' <param name="dataInstance">Exception to catch</param>
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As Byte(), Optional ByRef dataInstance As Exception = Nothing) As Image
-        Dim imageReader As MemoryDesigner.PluginSite = Nothing
+        Dim imageReader As EndianIO.EndianWriter = Nothing
         Try
-            imageReader = New MemoryDesigner.PluginSite(TextFileInvoker.ResolveProcess(1736) <> 0, TextFileInvoker.ResolveProcess(1740) <> 0, addressHandle)
-            If imageReader.ge() Then
-                Throw imageReader.ResolveProcess(TextFileInvoker.ResolveProcess(1744))
+            imageReader = New EndianIO.EndianWriter(TextFileInvoker.ResolveProcess(1736) <> 0, TextFileInvoker.ResolveProcess(1740) <> 0, addressHandle)
+            If imageReader.HasErrors() Then
+                Throw imageReader.Errors(TextFileInvoker.ResolveProcess(1744))
             End If
-            Return ConnectionScope.ResolveProcess(imageReader.gg())
+            Return ConnectionScope.ResolveProcess(imageReader.GetStream())
         Catch ex As Exception
             dataInstance = ex
         End Try
         Try
-            imageReader.ResolveProcess(TextFileInvoker.ResolveProcess(1748) <> 0)
+            imageReader.Close(TextFileInvoker.ResolveProcess(1748) <> 0)
         Catch ex As Exception
         End Try
         Return PageSite.addressHandle
@@ -1769,7 +1769,7 @@ Module FileEditor
     Public Function ResolveProcess(addressHandle As Image, dataInstance As Image, childManager As Single, logMap As Font, idPosition As String, previousValues As Byte()) As Image
         Dim baseImage As Image = addressHandle
         Dim logo As Image = dataInstance
-        Dim result As Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
+        Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         ProcessContext.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1752), SmoothingMode))
         PackageSerializer.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1756), CompositingQuality))
@@ -1808,7 +1808,7 @@ Module FileEditor
     ''' <param name="logMap">Image size</param>
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As Byte, dataInstance As Byte, childManager As Byte, logMap As Size) As Image
-        Dim result As Bitmap = PaneProvider.ResolveProcess(Control.ResolveProcess(logMap), EditorOptions.ResolveProcess(logMap))
+        Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(Control.ResolveProcess(logMap), EditorOptions.ResolveProcess(logMap))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         ProcessContext.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1852), SmoothingMode))
         PackageSerializer.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1856), CompositingQuality))
@@ -1826,7 +1826,7 @@ Module FileEditor
     ''' <param name="dataInstance">Image size</param>
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As Color, dataInstance As Size) As Image
-        Dim result As Bitmap = PaneProvider.ResolveProcess(Control.ResolveProcess(dataInstance), EditorOptions.ResolveProcess(dataInstance))
+        Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(Control.ResolveProcess(dataInstance), EditorOptions.ResolveProcess(dataInstance))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         ProcessContext.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1872), SmoothingMode))
         PackageSerializer.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1876), CompositingQuality))
@@ -1849,7 +1849,7 @@ Module FileEditor
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As Image, dataInstance As Font, childManager As Byte(), logMap As Single, idPosition As Single, previousValues As String) As Image
         Dim baseImage As Image = addressHandle
-        Dim result As Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
+        Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         ProcessContext.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1892), SmoothingMode))
         PackageSerializer.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1896), CompositingQuality))
@@ -1879,7 +1879,7 @@ Module FileEditor
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As Image, dataInstance As Image, childManager As Single, logMap As Single) As Image
         Dim baseImage As Image = addressHandle
-        Dim result As Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
+        Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         WindowManager.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1940), InterpolationMode))
         StubResolver.ResolveProcess(canvas, baseImage, New Rectangle(TextFileInvoker.ResolveProcess(1944), TextFileInvoker.ResolveProcess(1948), IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage)), New Rectangle(TextFileInvoker.ResolveProcess(1952), TextFileInvoker.ResolveProcess(1956), IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage)), CType(TextFileInvoker.ResolveProcess(1960), GraphicsUnit))
@@ -1898,7 +1898,7 @@ Module FileEditor
     Public Function ResolveProcess(addressHandle As Image, dataInstance As Image(), Optional childManager As Boolean = True) As Image
         Try
             Dim baseImage As Image = addressHandle
-            Dim result As Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
+            Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
             Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
             WindowManager.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1964), InterpolationMode))
             If childManager Then
@@ -1929,7 +1929,7 @@ Module FileEditor
     ''' <returns></returns>
     Public Function ResolveProcess(addressHandle As Image, dataInstance As Image, childManager As Point()) As Image
         Dim baseImage As Image = addressHandle
-        Dim result As Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
+        Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         WindowManager.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(2040), InterpolationMode))
         er()
@@ -1955,7 +1955,7 @@ Module FileEditor
     Public Function ChangeConfig(addressHandle As Image, dataInstance As Integer, childManager As Integer, logMap As Integer, idPosition As Integer) As Image
         Try
             If addressHandle IsNot Nothing Then
-                Dim source As Bitmap = ProjectEditor.ResolveProcess(addressHandle)
+                Dim source As System.Drawing.Bitmap = ProjectEditor.ResolveProcess(addressHandle)
                 Dim cropArea As New Rectangle(dataInstance, childManager, logMap, idPosition)
                 Return TreeNodeService.ResolveProcess(source, cropArea, DeploymentStream.ResolveProcess(source))
             End If
@@ -1973,7 +1973,7 @@ Module FileEditor
     ''' <param name="logMap">New images height</param>
     ''' <param name="idPosition">Progress bar</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Bitmap, dataInstance As Point(), childManager As Integer, logMap As Integer, Optional idPosition As ProgressBarX = Nothing) As Image()
+    Public Function ResolveProcess(addressHandle As System.Drawing.Bitmap, dataInstance As Point(), childManager As Integer, logMap As Integer, Optional idPosition As ProgressBarX = Nothing) As Image()
         Try
             If addressHandle IsNot Nothing Then
                 Dim resultImages As List(Of Image) = EditorTree.ResolveProcess()
@@ -2350,7 +2350,7 @@ Module FileEditor
         End Function
 
         Public Function ResolveProcess(addressHandle As Byte(), dataInstance As Long, childManager As Integer) As Byte()
-            Dim dataStream As MemoryStream = DatabaseContext.ResolveProcess(addressHandle)
+            Dim dataStream As System.IO.MemoryStream = DatabaseContext.ResolveProcess(addressHandle)
             Dim reader As BinaryReader = DatabaseSerializer.ResolveProcess(dataStream)
             TemplateContext.ResolveProcess(DeploymentConverter.ResolveProcess(reader), dataInstance)
             Dim data As Byte() = EmulatorService.ResolveProcess(reader, childManager)

@@ -1,6 +1,7 @@
 Option Strict On
 Option Explicit On
 
+Namespace My
 
 Partial Friend Class MyApplication
     Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
@@ -16,6 +17,8 @@ Partial Friend Class MyApplication
 
     <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
     Protected Overrides Sub OnCreateMainForm()
-        Me.MainForm = Global.ObteZa.Launcher_Main
+        Me.MainForm = Global.ObteZa.DialogDictionary
     End Sub
 End Class
+
+End Namespace

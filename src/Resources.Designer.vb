@@ -7,6 +7,8 @@ Imports System
 '''<summary>
 '''  A strongly-typed resource class, for looking up localized strings, etc.
 '''</summary>
+Namespace My
+
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
  Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
@@ -414,3 +416,5 @@ Friend Module Resources
         End Get
     End Property
 End Module
+
+End Namespace

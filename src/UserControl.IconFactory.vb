@@ -105,7 +105,7 @@ Partial Public NotInheritable Class IconFactory
                             End If
                         End If
                     End If
-                    Functions.DoEvents()
+                    FileEditor.er()
                 Next
             End If
         End If
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class IconFactory
         Button_ExternalDownload.Tooltip = ServerInfo(5)
         Try
             ' A non-numeric size makes CLng throw, which leaves the tooltip empty.
-            Button_Update.Tooltip = Functions.FormatBytes(CLng(ServerInfo(1)))
+            Button_Update.Tooltip = FileEditor.es(CLng(ServerInfo(1)))
         Catch ex As Exception
             Button_Update.Tooltip = String.Empty
         End Try
@@ -148,12 +148,12 @@ Partial Public NotInheritable Class IconFactory
                 ' The ExternalTool entry never offers Uninstall.
                 Dim Index As Integer = Button_InstallRun.SubItems.Add(Button_Uninstall)
             End If
-            Button_InstallRun.Image = My.Resources.Run_Image
-            Button_InstallRun.HoverImage = My.Resources.Run_HoverImage
+            Button_InstallRun.Image = My.Resources.play_g
+            Button_InstallRun.HoverImage = My.Resources.play_b
             Button_InstallRun.Text = "Run"
             Installed = True
             Try
-                Dim AccessTime As Date = New FileInfo(ExePath).LastAccessTime
+                Dim AccessTime As Date = New IO.FileInfo(ExePath).LastAccessTime
                 ' The date is shown as month/day/year, zero-padded, e.g. month 3, day 5, year
                 ' 987 gives "03/05/0987".
                 Label_LastAccessTime.Text = AccessTime.Month.ToString().PadLeft(2, "0"c) & "/" & AccessTime.Day.ToString().PadLeft(2, "0"c) & "/" & AccessTime.Year.ToString().PadLeft(4, "0"c)
@@ -197,9 +197,9 @@ Partial Public NotInheritable Class IconFactory
             Dim InstalledSize As Integer = CInt(GetInstalledSize())
             ' Zero or less falls back to the size passed to the constructor.
             If InstalledSize > 0 Then
-                Label_Size.Text = Functions.FormatBytes(CLng(InstalledSize))
+                Label_Size.Text = FileEditor.es(CLng(InstalledSize))
             Else
-                Label_Size.Text = Functions.FormatBytes(Metalength)
+                Label_Size.Text = FileEditor.es(Metalength)
             End If
             Label_Version.Text = GetDisplayVersion()
             If Label_Developer.Text.ToLower() = "brinetra" Then
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class IconFactory
                 ' the installed version text. ExternalDownload is not in the list at this
                 ' point, because the Run branch skipped that block, so inserting it cannot
                 ' duplicate it. Uninstall ends up last.
-                If Functions.CompareVersion(ExePath, ServerInfo(0), Message) <> 0 Then
+                If FileEditor.ResolveProcess(ExePath, ServerInfo(0), Message) <> 0 Then
                     Label_Version.Text = Message
                     Button_InstallRun.SubItems.Insert(0, Button_Update)
                     Button_InstallRun.SubItems.Insert(1, Button_ExternalDownload)
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class IconFactory
                 End If
             End If
         Else
-            Label_Size.Text = Functions.FormatBytes(Metalength)
+            Label_Size.Text = FileEditor.es(Metalength)
             Label_Version.Text = "N/A"
             Label_LastAccessTime.Text = "N/A"
         End If
@@ -230,6 +230,24 @@ Partial Public NotInheritable Class IconFactory
             Label_Developer.Text = "ExternalTool Software"
         End If
     End Sub
+
+    ''' <summary>
+    ''' Reads one value of this editor's uninstall entry, or the default.
+    ''' </summary>
+    Private Function ReadValue(ByVal valueName As String, ByVal defaultValue As String) As String
+        Return ReadRegistryValue(GInstallerPath, valueName, defaultValue)
+    End Function
+
+    ''' <summary>
+    ''' The size of the install location, or 0 when there is none.
+    ''' </summary>
+    Private Function GetInstalledSize() As Long
+        Dim Location As String = GetInstallLocation()
+        If String.IsNullOrEmpty(Location) OrElse Not Directory.Exists(Location) Then
+            Return 0
+        End If
+        Return GetDirectorySize(New DirectoryInfo(Location))
+    End Function
 
     Private Function GetInstallLocation() As String
         Return ReadValue("InstallLocation", "")
@@ -249,14 +267,14 @@ Partial Public NotInheritable Class IconFactory
     ''' </summary>
     Public Shared Function GetDirectorySize(ByVal Directory As DirectoryInfo) As Long
         Dim Total As Long = 0
-        Dim Item As FileInfo
+        Dim Item As IO.FileInfo
         For Each Item In Directory.GetFiles()
             Total += Item.Length
-            Functions.DoEvents()
+            FileEditor.er()
         Next
         For Each SubDirectory As DirectoryInfo In Directory.GetDirectories()
             Total += GetDirectorySize(SubDirectory)
-            Functions.DoEvents()
+            FileEditor.er()
         Next
         Return Total
     End Function
@@ -387,7 +405,7 @@ Partial Public NotInheritable Class IconFactory
         Try
             Dim Link As String = CStr(Label_SupportLink.Tag)
             If Not String.IsNullOrEmpty(Link) Then
-                If MessageBox.Show("Do you want to open the support page?" & vbNewLine & Link, "Support", ObteZa.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                If MessageBox.Show("Do you want to open the support page?" & vbNewLine & Link, "Support", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     Dim Proc As Process = Process.Start(Link)
                 End If
             End If
@@ -406,7 +424,7 @@ Partial Public NotInheritable Class IconFactory
                         ' clicks are ignored until then.
                         If Not IsResolving Then
                             If Not BackgroundWorker_RUN.IsBusy Then
-                                Dim Program As New FileInfo(ExePath)
+                                Dim Program As New IO.FileInfo(ExePath)
                                 Dim StartInfo As New ProcessStartInfo()
                                 ' The working directory is the executable's own folder, so
                                 ' relative paths in the launched program resolve there.
@@ -416,24 +434,24 @@ Partial Public NotInheritable Class IconFactory
                                 IsResolving = True
                                 Label_Uninstalling.Text = "Running Game....."
                                 Panel_Unlinstalling.Visible = True
-                                Functions.DoEvents()
+                                FileEditor.er()
                                 BackgroundWorker_RUN.RunWorkerAsync(StartInfo)
                             End If
                         End If
                     Catch ex As Exception
-                        Dim Result As DialogResult = MessageBox.Show(ex.Message, "Error", ObteZa.OK, MessageBoxIcon.Error)
+                        Dim Result As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 End If
             End If
         ElseIf Button_InstallRun.Text.ToLower() = "download" Then
-            If MessageBox.Show("Do you want to download " & Label_TitleName.Text & "?", "Download", ObteZa.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            If MessageBox.Show("Do you want to download " & Label_TitleName.Text & "?", "Download", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Try
                     Dim Proc As Process = Process.Start(ServerInfo(4))
                 Catch ex As Exception
                 End Try
             End If
         ElseIf Button_InstallRun.Text.ToLower() = "install" Then
-            If MessageBox.Show("Do you want to install " & Label_TitleName.Text & "?", "Install", ObteZa.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            If MessageBox.Show("Do you want to install " & Label_TitleName.Text & "?", "Install", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Dim Installed As Boolean = False
                 ' A handler signals success by setting Installed to True. With no handler it
                 ' stays False and nothing is refreshed.
@@ -455,7 +473,7 @@ Partial Public NotInheritable Class IconFactory
                     If GetPublisher().ToUpper() = "BRINETRA" Then
                         ' FileInfo needs UninstallString to be a bare executable path, without
                         ' quotes or arguments. Otherwise it throws here, on the UI thread.
-                        Dim Uninstaller As New FileInfo(UninstallString)
+                        Dim Uninstaller As New IO.FileInfo(UninstallString)
                         Dim StartInfo As New ProcessStartInfo()
                         StartInfo.WorkingDirectory = Uninstaller.Directory.FullName
                         StartInfo.FileName = Uninstaller.FullName
@@ -463,7 +481,7 @@ Partial Public NotInheritable Class IconFactory
                         isGrading = True
                         Label_Uninstalling.Text = "Uninstalling Game....."
                         Panel_Unlinstalling.Visible = True
-                        Functions.DoEvents()
+                        FileEditor.er()
                         BackgroundWorker_Uninstall.RunWorkerAsync(StartInfo)
                         Dim Ticks As Integer = 0
                         Dim Counter As Integer = 0
@@ -485,7 +503,7 @@ Partial Public NotInheritable Class IconFactory
                             End If
                             If Ticks >= 1000 Then
                                 Ticks = 0
-                                Functions.DoEvents()
+                                FileEditor.er()
                             End If
                             Ticks += 1
                             Counter += 1
@@ -517,7 +535,7 @@ Partial Public NotInheritable Class IconFactory
         isGrading = False
         Label_Uninstalling.Text = "Uninstalling Game....."
         Panel_Unlinstalling.Visible = False
-        Functions.DoEvents()
+        FileEditor.er()
         RefreshState()
     End Sub
 
@@ -539,12 +557,12 @@ Partial Public NotInheritable Class IconFactory
         ' The text is reset to the designer default shared with the uninstall overlay.
         Label_Uninstalling.Text = "Uninstalling Game....."
         Panel_Unlinstalling.Visible = False
-        Functions.DoEvents()
+        FileEditor.er()
     End Sub
 
     Private Sub Button_Update_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Update.Click
         ' Reinstall raises the same event as Install, with the same refresh rule.
-        If MessageBox.Show("Do you want to reinstall " & Label_TitleName.Text & "?", "Reinstall", ObteZa.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+        If MessageBox.Show("Do you want to reinstall " & Label_TitleName.Text & "?", "Reinstall", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Dim Installed As Boolean = False
             RaiseEvent InstallRequested(ServerInfo, Installed)
             If Installed Then
@@ -556,7 +574,7 @@ Partial Public NotInheritable Class IconFactory
     Private Sub Button_ExternalDownload_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_ExternalDownload.Click
         Dim Link As String = CStr(Button_ExternalDownload.Tag)
         If Not String.IsNullOrEmpty(Link) Then
-            If MessageBox.Show("Do you want to download " & Label_TitleName.Text & " from the external link?", "External Link", ObteZa.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            If MessageBox.Show("Do you want to download " & Label_TitleName.Text & " from the external link?", "External Link", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Dim Proc As Process = Process.Start(Link)
             End If
         End If
