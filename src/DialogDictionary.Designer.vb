@@ -276,7 +276,10 @@ Partial Public NotInheritable Class DialogDictionary
         '
         'Bar_Footer
         '
+        Bar_Footer.AutoSize = False
         Bar_Footer.Dock = System.Windows.Forms.DockStyle.Right
+        Bar_Footer.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Bar_Footer.Size = New System.Drawing.Size(160, 30)
         Bar_Footer.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Bar_Footer.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Button_InstallExternalDownload, Me.ButtonItem_Donate})
         Me.Button_InstallExternalDownload.Image = My.Resources.update
