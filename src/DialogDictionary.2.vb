@@ -532,7 +532,7 @@ Partial Public NotInheritable Class DialogDictionary
     ''' <summary>
     ''' Writes the installed editor's uninstall entry, under the key that IconFactory reads it from.
     ''' </summary>
-    Private Sub ResolveProcess(ByVal exePath As String, ByVal name As String, ByVal size As Integer, ByVal version As String)
+    Friend Sub ResolveProcess(ByVal exePath As String, ByVal name As String, ByVal size As Integer, ByVal version As String)
         Using entry As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\" & name)
             entry.SetValue("DisplayName", name)
             entry.SetValue("DisplayIcon", exePath)
