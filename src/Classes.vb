@@ -543,7 +543,7 @@ End Class
 Friend NotInheritable Class ConditionOptions
     Friend Shared ReadOnly addressHandle As ConditionOptions
     Friend Shared Function ResolveProcess(info As System.Diagnostics.FileVersionInfo) As String
-        Return info.FileVersion
+        Return info.ProductVersion
     End Function
 End Class
 
@@ -1667,7 +1667,7 @@ End Class
 Friend NotInheritable Class ImageInfo
 
     Protected Friend Shared ReadOnly addressHandle As ImageInfo
-    ' A stable name read from My.Computer (working folder, temp name, default save name); the machine name chosen. FunctionQueue (group 2) has a String overload for it.
+    ' A stable name read from My.Computer (working folder, temp name, default save name); the machine name chosen. FunctionQueue has a String overload for it.
     Friend Shared Function ResolveProcess(computer As Microsoft.VisualBasic.Devices.ServerComputer) As String
         Return computer.Name
     End Function
@@ -1693,7 +1693,7 @@ End Class
 Friend NotInheritable Class ImageLoader
 
     Protected Friend Shared ReadOnly addressHandle As ImageLoader
-    ' EditorStream (group 2) hands over the pen's Brush: the text box background is filled.
+    ' EditorStream hands over the pen's Brush: the text box background is filled.
     Friend Shared Sub ResolveProcess(canvas As System.Drawing.Graphics, brush As System.Drawing.Brush, rect As System.Drawing.Rectangle)
         canvas.FillRectangle(brush, rect)
     End Sub
@@ -2556,7 +2556,7 @@ End Class
 Friend NotInheritable Class PaneInvoker
 
     Protected Friend Shared ReadOnly addressHandle As PaneInvoker
-    ' Removed from ServerSettings' FullName (group 4) to leave the folder: the file's Name.
+    ' Removed from ServerSettings' FullName to leave the folder: the file's Name.
     Friend Shared Function ResolveProcess(info As System.IO.FileInfo) As String
         Return info.Name
     End Function
@@ -2609,9 +2609,8 @@ End Class
 Friend NotInheritable Class PartitionContext
 
     Protected Friend Shared ReadOnly addressHandle As PartitionContext
-    ' The ReplaceDisk twin reads FileVersion through ConditionOptions (group 1), so this one is the product version.
     Friend Shared Function ResolveProcess(info As System.Diagnostics.FileVersionInfo) As String
-        Return info.ProductVersion
+        Return info.FileVersion
     End Function
 End Class
 Friend NotInheritable Class PartitionFactory
@@ -2659,7 +2658,7 @@ End Class
 Friend NotInheritable Class PartitionToken
 
     Friend Shared ReadOnly addressHandle As PartitionToken
-    ' EditorLoader (group 2) returns the current process: its id goes into the log header.
+    ' EditorLoader returns the current process: its id goes into the log header.
     Friend Shared Function ResolveProcess(process As System.Diagnostics.Process) As Integer
         Return process.Id
     End Function
@@ -2700,7 +2699,7 @@ End Class
 Friend NotInheritable Class PathResolver
 
     Protected Friend Shared ReadOnly addressHandle As PathResolver
-    ' ConfigResolver (group 1) does FlushFinalBlock just before; this is the plain Flush that follows it.
+    ' ConfigResolver does FlushFinalBlock just before; this is the plain Flush that follows it.
     Friend Shared Sub ResolveProcess(stream As System.Security.Cryptography.CryptoStream)
         stream.Flush()
     End Sub

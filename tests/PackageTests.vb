@@ -32,17 +32,17 @@ Public Class PackageTests
         Dim Exe As String = Path.Combine(Folder, "TestEditor.exe")
         System.IO.File.Copy(GetType(EndianIO).Assembly.Location, Exe)
         Dim Launcher As New DialogDictionary()
-        Launcher.ResolveProcess(Exe, "TestEditor", 4096, "1.0.0")
+        Launcher.ResolveProcess(Exe, "TestEditor", 4096, "1.0.0.0")
         Try
-            Dim Info() As String = {"1.0.0", "4096", "", "", "http://127.0.0.1/e.pkg", "http://127.0.0.1/", "", "", "", "20240115"}
+            Dim Info() As String = {"1.0.0.0", "4096", "", "", "http://127.0.0.1/e.pkg", "http://127.0.0.1/", "", "", "", "20240115"}
             Dim Tile As New IconFactory(New System.Drawing.Bitmap(1, 1), "Test Editor", "", "", 4096, Info)
             Assert.Equal("Run", Tile.Button_InstallRun.Text)
-            Assert.Equal("1.0.0", Tile.Label_Version.Text)
+            Assert.Equal("1.0.0.0", Tile.Label_Version.Text)
             Assert.Equal(FileEditor.es(New System.IO.FileInfo(Exe).Length), Tile.Label_Size.Text)
             Assert.Contains(Tile.Button_Uninstall, Tile.Button_InstallRun.SubItems.Cast(Of Object)())
             Assert.True(IconFactory.IsInstalled("Test Editor"))
             ' A newer server version offers the update.
-            Info(0) = "2.0.0"
+            Info(0) = "2.0.0.0"
             Dim Outdated As New IconFactory(New System.Drawing.Bitmap(1, 1), "Test Editor", "", "", 4096, Info)
             Assert.Equal(Color.Red, Outdated.Label_Version.ForeColor)
             Assert.Contains(Outdated.Button_Update, Outdated.Button_InstallRun.SubItems.Cast(Of Object)())
