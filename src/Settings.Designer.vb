@@ -18,15 +18,12 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("https://launcher.example/editors.txt")>
-        Public Property ListAddress() As String
+        Public ReadOnly Property ListAddress() As String
             Get
                 Return CType(Me("ListAddress"), String)
             End Get
-            Set(ByVal value As String)
-                Me("ListAddress") = value
-            End Set
         End Property
     End Class
 

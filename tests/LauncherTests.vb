@@ -27,7 +27,7 @@ Public Class LauncherTests
     Private Shared Function StartWithList(ByVal Server As LocalServer, ByVal Lines As String) As DialogDictionary
         Dim Name As String = "editors-" & Guid.NewGuid().ToString("N") & ".txt"
         If Lines IsNot Nothing Then System.IO.File.WriteAllText(Path.Combine(Server.Folder, Name), Lines)
-        ObteZa.My.MySettings.Default.ListAddress = Server.Url(Name)
+        ObteZa.My.MySettings.Default("ListAddress") = Server.Url(Name)
         Dim Launcher As New DialogDictionary()
         Launcher.Show()
         Return Launcher
