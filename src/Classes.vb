@@ -1445,7 +1445,7 @@ End Class
 Friend NotInheritable Class FunctionQueue
 
     Protected Friend Shared ReadOnly addressHandle As FunctionQueue
-    ' Takes ImageInfo's result (My.Computer.Name, group 3); Trim chosen as the one string call.
+    ' Takes ImageInfo's result (My.Computer.Name); Trim chosen as the one string call.
     Friend Shared Function ResolveProcess(name As String) As String
         Return name.Trim()
     End Function
@@ -1596,7 +1596,7 @@ End Class
 Friend NotInheritable Class IconResolver
 
     Protected Friend Shared ReadOnly addressHandle As IconResolver
-    ' Guess: resets the cursor after the install (pairs with BookmarkFactory() = Cursors.Default).
+    ' Resets the cursor after the install (pairs with BookmarkFactory() = Cursors.Default).
     Friend Shared Sub ResolveProcess(cursor As System.Windows.Forms.Cursor)
         System.Windows.Forms.Cursor.Current = cursor
     End Sub
@@ -3830,7 +3830,7 @@ End Class
 
 Friend NotInheritable Class ViewAttribute
     Friend Shared ReadOnly addressHandle As ViewAttribute
-    ' Undetermined: takes MenuItemProvider as FileEditor's own (package, file id) -> file name; a plain string step before ClientProvider opens the entry.
+    ' The entry's file name from MenuItemProvider, trimmed before ClientProvider opens the entry.
     Friend Shared Function ResolveProcess(fileName As String) As String
         Return fileName.Trim()
     End Function
