@@ -43,7 +43,7 @@ Public Class LauncherTests
                 Assert.Equal(2, Launcher.FlowLayoutPanel_Editors.Controls.Count)
                 Assert.Equal({"Vice Editor", "Forza Tool"}, Launcher.AdvTree_Editors.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
                 Assert.EndsWith("Loaded 2 editors", Launcher.Label_Status.Text)
-                Assert.Equal("Version 1.0.0", Launcher.Label_Version.Text)
+                Assert.Equal("Version " & Application.ProductVersion, Launcher.Label_Version.Text)
                 ' The search keeps only the matching editor.
                 Launcher.FilterEditors("forza")
                 Assert.Equal({"Forza Tool"}, Launcher.AdvTree_Editors.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
