@@ -530,7 +530,8 @@ Partial Public NotInheritable Class DialogDictionary
     End Function
 
     ''' <summary>
-    ''' Writes the installed editor's uninstall entry, under the key that IconFactory reads it from.
+    ''' Writes the installed editor's uninstall entry, under the key that IconFactory reads it from,
+    ''' with the launcher's uninstaller (the Uninstall resource) beside the executable.
     ''' </summary>
     Friend Sub ResolveProcess(ByVal exePath As String, ByVal name As String, ByVal size As Integer, ByVal version As String)
         Using entry As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\" & name)
@@ -541,6 +542,9 @@ Partial Public NotInheritable Class DialogDictionary
             entry.SetValue("InstallLocation", Path.GetDirectoryName(exePath))
             entry.SetValue("InstallDate", Date.Now.ToString("yyyyMMdd"))
             entry.SetValue("EstimatedSize", size \ 1024, Microsoft.Win32.RegistryValueKind.DWord)
+            Dim uninstaller As String = Path.Combine(Path.GetDirectoryName(exePath), "Uninstall.exe")
+            System.IO.File.WriteAllBytes(uninstaller, My.Resources.Uninstall)
+            entry.SetValue("UninstallString", uninstaller)
         End Using
     End Sub
 

@@ -488,7 +488,7 @@ Partial Public NotInheritable Class IconFactory
                         Dim Dots As Integer = 0
                         ' isGrading is cleared only by RunWorkerCompleted, which runs on the
                         ' UI thread. This loop blocks that thread, so the completion can only
-                        ' arrive through the periodic Functions.DoEvents call. Without it the
+                        ' arrive through the periodic FileEditor.er call. Without it the
                         ' loop never ends.
                         While isGrading
                             ' Every 100000 passes the dot count steps 1, 2, 3, 4, 5, then back

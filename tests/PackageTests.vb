@@ -41,6 +41,7 @@ Public Class PackageTests
             Assert.Equal(FileEditor.es(New System.IO.FileInfo(Exe).Length), Tile.Label_Size.Text)
             Assert.Contains(Tile.Button_Uninstall, Tile.Button_InstallRun.SubItems.Cast(Of Object)())
             Assert.True(IconFactory.IsInstalled("Test Editor"))
+            Assert.True(System.IO.File.Exists(Path.Combine(Folder, "Uninstall.exe")))
             ' A newer server version offers the update.
             Info(0) = "2.0.0.0"
             Dim Outdated As New IconFactory(New System.Drawing.Bitmap(1, 1), "Test Editor", "", "", 4096, Info)
