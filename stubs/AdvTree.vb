@@ -20,8 +20,6 @@ Namespace DevComponents.Editors
 
     Public Class ComboItem
         Inherits System.ComponentModel.Component
-        Public Property Text As String
-        Public Property Image As Image
     End Class
 
 End Namespace

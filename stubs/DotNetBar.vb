@@ -33,10 +33,6 @@ Namespace DevComponents.DotNetBar
         Gray
     End Enum
 
-    Public Enum eStyle
-        Metro
-    End Enum
-
     Public Class ColorSchemeColor
         Public Property Color As Color
         Public Property ColorSchemePart As eColorSchemePart
@@ -50,7 +46,6 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property ForeColor As New ColorSchemeColor
         Public Property Border As eBorderType
         Public Property GradientAngle As Integer
-        Public Property BackColor As Color
     End Class
 
     Public Class ElementStyle
@@ -60,7 +55,6 @@ Namespace DevComponents.DotNetBar
 
     Public Class StyleManager
         Inherits Component
-        Public Property ManagerStyle As eStyle
     End Class
 
     Public Class PanelEx
