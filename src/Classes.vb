@@ -788,8 +788,9 @@ End Class
 
 Friend NotInheritable Class DeploymentInvoker
     Friend Shared ReadOnly addressHandle As DeploymentInvoker
-    Friend Shared Sub ResolveProcess(window As System.Windows.Forms.Form, value As Boolean)
-        window.TopMost = value
+    ' Last line of StoreSite's designer, closing its SuspendLayout: ResumeLayout.
+    Friend Shared Sub ResolveProcess(window As System.Windows.Forms.Form, performLayout As Boolean)
+        window.ResumeLayout(performLayout)
     End Sub
 End Class
 
@@ -3449,9 +3450,9 @@ End Class
 
 Friend NotInheritable Class SolutionStream
     Friend Shared ReadOnly addressHandle As SolutionStream
-    ' Text encoding of logs, package strings and EndianIO strings (fixed-length fields: one byte per char); ASCII chosen.
+    ' Text encoding of logs, the text cache, package strings and EndianIO strings; UTF8, so text reads back as written.
     Friend Shared Function ResolveProcess() As System.Text.Encoding
-        Return System.Text.Encoding.ASCII
+        Return System.Text.Encoding.UTF8
     End Function
 End Class
 

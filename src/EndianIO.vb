@@ -661,12 +661,12 @@ Public NotInheritable Class EndianIO
                         ' separators matches the stripped hex from ReadHex.
                         pattern = SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(pattern, BitmapStack.ResolveProcess(2254), ""), BitmapStack.ResolveProcess(2257), "")
                         ' The lookup is keyed by pattern length. When a length is already taken,
-                        ' the pattern goes into every free key in the probed range above it, not
-                        ' only the first free one.
+                        ' the pattern goes into the first free key in the probed range above it.
                         If BookmarkDictionary.ResolveProcess(lookup, ReferenceType.ResolveProcess(pattern)) Then
                             For offset As Integer = TextFileInvoker.ResolveProcess(8368) To TextFileInvoker.ResolveProcess(8376) Step TextFileInvoker.ResolveProcess(8372)
                                 If Not BookmarkDictionary.ResolveProcess(lookup, ReferenceType.ResolveProcess(pattern) + offset) Then
                                     ComponentContext.ResolveProcess(lookup, ReferenceType.ResolveProcess(pattern) + offset, pattern)
+                                    Exit For
                                 End If
                                 FileEditor.er()
                             Next
@@ -1554,14 +1554,13 @@ Public NotInheritable Class EndianIO
             Return TextFileInvoker.ResolveProcess(8980) <> 0
         End Function
         ''' <summary>
-        ''' The endian choice picks the encoder and is also passed on to WriteBytes, so BigEndian
-        ''' bytes take the SelectionTree step there as well.
+        ''' The endian choice picks the encoder, whose bytes are written as they are.
         ''' </summary>
         Public Function WriteUnicodeString(text As String, Optional endian As EndianType = EndianType.BigEndian) As Boolean
             Try
                 If Not closed Then
                     If endian = EndianType.BigEndian Then
-                        Return WriteBytes(ToolbarContext.ResolveProcess(PartitionSettings.ResolveProcess(), text), endian)
+                        Return WriteBytes(ToolbarContext.ResolveProcess(PartitionSettings.ResolveProcess(), text))
                     Else
                         Return WriteBytes(ToolbarContext.ResolveProcess(PluginQueue.ResolveProcess(), text), endian)
                     End If

@@ -1687,9 +1687,7 @@ Module FileEditor
     Public Function ResolveProcess(addressHandle As Image, dataInstance As Size, Optional childManager As Boolean = False) As Image
         If addressHandle Is Nothing Then
             Return PageSite.addressHandle
-        ElseIf IconType.ResolveProcess(addressHandle) <= Control.ResolveProcess(dataInstance) Then
-            Return addressHandle
-        ElseIf ViewInfo.ResolveProcess(addressHandle) <= EditorOptions.ResolveProcess(dataInstance) Then
+        ElseIf IconType.ResolveProcess(addressHandle) <= Control.ResolveProcess(dataInstance) AndAlso ViewInfo.ResolveProcess(addressHandle) <= EditorOptions.ResolveProcess(dataInstance) Then
             Return addressHandle
         Else
             Dim newWidth As Integer = CInt(ConfigSite.ResolveProcess(ContextConverter.ResolveProcess(Control.ResolveProcess(dataInstance))))
@@ -2219,9 +2217,9 @@ Module FileEditor
                 For index As Integer = TextFileInvoker.ResolveProcess(2296) To LineTree.ResolveProcess(MethodFactory.ResolveProcess(addressHandle)) - TextFileInvoker.ResolveProcess(2292) Step TextFileInvoker.ResolveProcess(2300)
                     Try
                         BuilderInvoker.ResolveProcess(PluginStream.ResolveProcess(MethodFactory.ResolveProcess(addressHandle), index))
+                        IconDictionary.ResolveProcess(MethodFactory.ResolveProcess(addressHandle), index, PageSite.addressHandle)
                     Catch ex As Exception
                     End Try
-                    IconDictionary.ResolveProcess(MethodFactory.ResolveProcess(addressHandle), index, PageSite.addressHandle)
                 Next
                 BookmarkService.ResolveProcess(MethodFactory.ResolveProcess(addressHandle))
                 addressHandle = MemoryResolver.addressHandle

@@ -22,7 +22,8 @@ Public Class EndianIOTests
         &H4F, &H62, &H74, &H65,
         &H61, &H5A,
         &H5A, &H61, 0, 0,
-        &H4F, &H62, &H74}
+        &H4F, &H62, &H74,
+        0, &H41, 0, &H62}
 
     Private Shared Sub WriteValues(writer As EndianIO.EndianWriter)
         Assert.True(writer.WriteInt32(&H12345678, Big))
@@ -36,6 +37,7 @@ Public Class EndianIOTests
         ' A fixed-length string is padded with zero bytes, or cut to the length.
         Assert.True(writer.WriteFixedString("Za", 4, Little))
         Assert.True(writer.WriteFixedString("ObteZa", 3, Little))
+        Assert.True(writer.WriteUnicodeString("Ab", Big))
     End Sub
 
     Private Shared Sub ReadValues(reader As EndianIO.EndianReader)
@@ -51,6 +53,7 @@ Public Class EndianIOTests
         Assert.Equal("Za", reader.ReadString(2, RBig))
         Assert.Equal("Za" & ChrW(0) & ChrW(0), reader.ReadString(4, RLittle))
         Assert.Equal("Obt", reader.ReadString(3, RLittle))
+        Assert.Equal("Ab", reader.ReadUnicodeString(4, RBig))
         Assert.Equal(CLng(Expected.Length), reader.Position)
         Assert.Empty(reader.Errors)
     End Sub
@@ -140,6 +143,11 @@ Public Class EndianIOTests
         Assert.False(results.ContainsKey("FF"))
         Assert.Equal(New String() {"42-43"}, found.ToArray())
         Assert.Equal(1L, reader.Position)
+
+        ' Patterns of one length are each recorded once.
+        Dim sameLength As Dictionary(Of String, List(Of Long)) = New EndianIO.EndianReader(New Byte() {&H41, &H42, &H43}, False).FindAll(New String() {"41", "42"})
+        Assert.Equal(New Long() {1L}, sameLength("41").ToArray())
+        Assert.Equal(New Long() {2L}, sameLength("42").ToArray())
 
         ' A match followed by a zero byte is not recorded.
         Dim zeroAfter As New EndianIO.EndianReader(New Byte() {&H41, &H42, &H0, &H43}, False)

@@ -185,11 +185,37 @@ Public Class FileEditorTests
             Assert.Equal(Color.Blue.ToArgb(), CType(Resized, System.Drawing.Bitmap).GetPixel(10, 10).ToArgb())
             ' No side larger than the limit: the same image comes back.
             Assert.Same(Source, FileEditor.ResolveProcess(Source, New Size(400, 400)))
+            ' One side larger than the limit is enough to resize.
+            Assert.Equal(New Size(400, 50), FileEditor.ResolveProcess(Source, New Size(400, 50)).Size)
 
             Dim Cropped As Image = FileEditor.ChangeConfig(Source, 150, 60, 20, 10)
             Assert.Equal(New Size(20, 10), Cropped.Size)
             Assert.Equal(Color.Red.ToArgb(), CType(Cropped, System.Drawing.Bitmap).GetPixel(0, 0).ToArgb())
             Assert.Equal(Color.Blue.ToArgb(), CType(Cropped, System.Drawing.Bitmap).GetPixel(1, 1).ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImageFromBytesAndFreeingAnImageList()
+        Dim Png As Byte()
+        Using Source As New System.Drawing.Bitmap(3, 2)
+            Source.SetPixel(2, 1, Color.Red)
+            Using Buffer As New System.IO.MemoryStream()
+                Source.Save(Buffer, System.Drawing.Imaging.ImageFormat.Png)
+                Png = Buffer.ToArray()
+            End Using
+        End Using
+        Dim Failure As Exception = Nothing
+        Dim Loaded As Image = FileEditor.ResolveProcess(Png, Failure)
+        Assert.Null(Failure)
+        Assert.Equal(New Size(3, 2), Loaded.Size)
+        Assert.Equal(Color.Red.ToArgb(), CType(Loaded, System.Drawing.Bitmap).GetPixel(2, 1).ToArgb())
+
+        Using Images As New System.Windows.Forms.ImageList()
+            Images.Images.Add(Loaded)
+            Images.Images.Add(New System.Drawing.Bitmap(4, 4))
+            FileEditor.ResolveProcess(Images)
+            Assert.Empty(Images.Images)
         End Using
     End Sub
 
@@ -210,12 +236,12 @@ Public Class FileEditorTests
             Dim Address As String = Server.Url(Name)
             Dim CacheFile As String = DialogDictionary.ResolveProcess(Address, False)
             Try
-                System.IO.File.WriteAllText(Served, "alpha" & vbLf & "beta")
-                Assert.Equal("alpha" & vbLf & "beta", New FileEditor.DriveStack(Address).ResolveProcess())
+                System.IO.File.WriteAllText(Served, "Café € Zoë" & vbLf & "beta")
+                Assert.Equal("Café € Zoë" & vbLf & "beta", New FileEditor.DriveStack(Address).ResolveProcess())
                 Assert.True(System.IO.File.Exists(CacheFile))
                 ' The server now has other content: a fresh cache answers with what was downloaded.
                 System.IO.File.WriteAllText(Served, "changed")
-                Assert.Equal("alpha" & vbLf & "beta", New FileEditor.DriveStack(Address).ResolveProcess())
+                Assert.Equal("Café € Zoë" & vbLf & "beta", New FileEditor.DriveStack(Address).ResolveProcess())
             Finally
                 System.IO.File.Delete(CacheFile)
             End Try

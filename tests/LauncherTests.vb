@@ -10,6 +10,12 @@ Public Class LauncherTests
             System.IO.File.WriteAllBytes(Path.Combine(Server.Folder, "pkg.bin"), Data)
             Dim Target As String = Path.GetTempFileName()
             Dim Dialog As New StoreSite("Package", Target, Server.Url("pkg.bin"), Data.Length, False)
+            ' The designer ends with its layout resumed, and the dialog does not stay above other programs.
+            Dim LaidOut As Boolean = False
+            AddHandler Dialog.Layout, Sub() LaidOut = True
+            Dialog.PerformLayout()
+            Assert.True(LaidOut)
+            Assert.False(Dialog.TopMost)
             Dialog.ShowDialog()
             Assert.Equal(Data, System.IO.File.ReadAllBytes(Target))
             Assert.Equal(Dialog.ProgressBar.Maximum, Dialog.ProgressBar.Value)
