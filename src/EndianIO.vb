@@ -47,6 +47,7 @@ Public NotInheritable Class EndianIO
         ' The stream starts at a placeholder, so the release steps below can run even when opening
         ' throws.
         Dim stream As System.IO.FileStream = BuilderQueue.addressHandle
+        Dim createdPath As String = tempPath
         Try
             stream = XmlFileProvider.ResolveProcess(tempPath, CType(TextFileInvoker.ResolveProcess(2356), FileMode), CType(TextFileInvoker.ResolveProcess(2360), FileAccess), CType(TextFileInvoker.ResolveProcess(2364), FileShare))
             ActionHelper.ResolveProcess(stream, TextFileInvoker.ResolveProcess(2368))
@@ -75,6 +76,11 @@ Public NotInheritable Class EndianIO
             WindowSite.ResolveProcess(stream)
         Catch ex As Exception
         End Try
+
+        ' A file that was created but failed or came out short is removed once released.
+        If stream IsNot Nothing AndAlso tempPath <> createdPath Then
+            deleted = FileEditor.ep(createdPath)
+        End If
 
         stream = BuilderQueue.addressHandle
 
@@ -348,7 +354,7 @@ Public NotInheritable Class EndianIO
         End Property
         ''' <summary>
         ''' Position is restored on both the success path and the failure path. An inner failure is
-        ''' swallowed and not added to Errors.
+        ''' added to Errors.
         ''' </summary>
         Public Function ReadAllBytes() As Byte()
             Try
@@ -363,6 +369,7 @@ Public NotInheritable Class EndianIO
                         Position = savedPosition
                         Return data
                     Catch ex As Exception
+                        DomainCollection.ResolveProcess(errorList, ex)
                     End Try
                     Position = savedPosition
                 End If
@@ -398,7 +405,8 @@ Public NotInheritable Class EndianIO
         End Function
         ''' <summary>
         ''' With byteByByte, each round first skips a fixed amount and then reads a fixed count into
-        ''' the list. The loop ends only when the list length equals count exactly.
+        ''' the list. The loop ends when the list length equals count, or when a read at the end of
+        ''' the stream gives nothing.
         ''' </summary>
         Public Function ReadBytes(count As Integer, byteByByte As Boolean) As Byte()
             Try
@@ -409,7 +417,9 @@ Public NotInheritable Class EndianIO
                         Dim buffer As List(Of Byte) = WindowLoader.ResolveProcess()
                         While FileLayout.ResolveProcess(buffer) <> count
                             Skip(TextFileInvoker.ResolveProcess(8200))
-                            EmulatorEventArgs.ResolveProcess(buffer, EmulatorService.ResolveProcess(reader, TextFileInvoker.ResolveProcess(8204)))
+                            Dim chunk As Byte() = EmulatorService.ResolveProcess(reader, TextFileInvoker.ResolveProcess(8204))
+                            If RegistryEditor.ResolveProcess(chunk) = 0 Then Exit While
+                            EmulatorEventArgs.ResolveProcess(buffer, chunk)
                             FileEditor.er()
                         End While
                         Return StreamSet.ResolveProcess(buffer)
@@ -789,8 +799,9 @@ Public NotInheritable Class EndianIO
         End Function
         ''' <summary>
         ''' The stream from the current Position is read in fixed-size chunks, and each chunk's
-        ''' offset is its index times the size plus the start. The last chunk takes whatever
-        ''' remains.
+        ''' offset is its index times the size plus the start. Each chunk but the last reads on by
+        ''' the pattern's length, so a match across a chunk boundary is seen. The last chunk takes
+        ''' whatever remains.
         ''' </summary>
         Public Function SearchHexChunked(pattern As String) As Long
             Try
@@ -817,7 +828,7 @@ Public NotInheritable Class EndianIO
                                     Return foundPosition
                                 End If
                             Else
-                                Dim chunk As String = ReadHex(chunkSize, CType(TextFileInvoker.ResolveProcess(8480), EndianType))
+                                Dim chunk As String = ReadHex(chunkSize + ReferenceType.ResolveProcess(pattern) \ 2, CType(TextFileInvoker.ResolveProcess(8480), EndianType))
                                 If PcitureResolver.ResolveProcess(chunk, pattern) Then
                                     Position = startPosition
                                     Dim foundPosition As Long = BuilderOptions.ResolveProcess(chunk, pattern) \ TextFileInvoker.ResolveProcess(8484) + chunkSize * i + startPosition
@@ -1339,9 +1350,10 @@ Public NotInheritable Class EndianIO
                         End Try
 
                         Dim data() As Byte = ServerConverter.addressHandle
-                        ' On success the writer moves to a new path with deleteOnClose set, so
-                        ' later writes go to a different file from the one just read back.
+                        ' On success the file just read back is deleted, and the writer moves to
+                        ' a new path with deleteOnClose set, so later writes go to a new file.
                         If FileEditor.ResolveProcess(filePath, data, CLng(TextFileInvoker.ResolveProcess(8756))) Then
+                            Dim deleted As Boolean = FileEditor.ep(filePath)
                             mode = CType(TextFileInvoker.ResolveProcess(8760), StreamMode)
                             filePath = DomainAttribute.ResolveProcess()
                             deleteOnClose = TextFileInvoker.ResolveProcess(8764) <> 0
@@ -1371,10 +1383,11 @@ Public NotInheritable Class EndianIO
             Return ServerConverter.addressHandle
         End Function
         ''' <summary>
-        ''' Memory-mode constructors never assign baseStream, so in that mode this returns its
-        ''' initial value and not the buffer that holds the data.
+        ''' Memory-mode constructors never assign baseStream, so in that mode this returns the
+        ''' buffer that holds the data.
         ''' </summary>
         Public Function GetStream() As Stream
+            If mode = StreamMode.Memory Then Return bufferStream
             Return baseStream
         End Function
         ''' <summary>

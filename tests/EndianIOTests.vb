@@ -96,6 +96,11 @@ Public Class EndianIOTests
         Assert.Equal(0, reader.ReadInt32(RBig))
         Assert.Single(reader.Errors)
         reader.ClearErrors()
+        ' Byte by byte past the end: the read stops there with what it has (every second byte).
+        reader.Position = 0
+        Dim byteByByte As System.Threading.Tasks.Task(Of Byte()) = System.Threading.Tasks.Task.Run(Function() reader.ReadBytes(10, True))
+        Assert.True(byteByByte.Wait(5000))
+        Assert.Equal(New Byte() {2, 4, 6}, byteByByte.Result)
 
         reader.Close()
         Assert.True(reader.IsClosed)
@@ -153,6 +158,18 @@ Public Class EndianIOTests
         Dim zeroAfter As New EndianIO.EndianReader(New Byte() {&H41, &H42, &H0, &H43}, False)
         Assert.Empty(zeroAfter.FindAll(New String() {"41-42"}))
         Assert.Empty(zeroAfter.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub SearchHexChunkedSeesAMatchAcrossAChunkBoundary()
+        ' The chunks are 4096 bytes long; the match starts in the first and ends in the second.
+        Dim data(4999) As Byte
+        data(4095) = &H42
+        data(4096) = &H43
+        Dim reader As New EndianIO.EndianReader(data, False)
+        Assert.NotEqual(-1L, reader.SearchHexChunked("42-43"))
+        Assert.Equal(-1L, reader.SearchHexChunked("43-42"))
+        Assert.Equal(0L, reader.Position)
     End Sub
 
     <Fact>
