@@ -75,113 +75,118 @@ Public NotInheritable Class StoreSite
         ' method can reach them.
         Dim fs As System.IO.FileStream = Nothing
 
-        If AddinProvider.ResolveProcess(downloadTitle) = False Then
-            If AddinProvider.ResolveProcess(remoteUrl) = False Then
-                If AddinProvider.ResolveProcess(localPath) = False Then
-                    ' The download runs only when title, address and path pass their checks and
-                    ' the size is above this threshold. Otherwise the method goes straight to the
-                    ' closing steps with both streams still Nothing.
-                    If totalSize > TextFileInvoker.ResolveProcess(2616) Then
+        ' The closing steps below run when the download throws, too, so neither stream is
+        ' left open.
+        Try
+            If AddinProvider.ResolveProcess(downloadTitle) = False Then
+                If AddinProvider.ResolveProcess(remoteUrl) = False Then
+                    If AddinProvider.ResolveProcess(localPath) = False Then
+                        ' The download runs only when title, address and path pass their checks and
+                        ' the size is above this threshold. Otherwise the method goes straight to the
+                        ' closing steps with both streams still Nothing.
+                        If totalSize > TextFileInvoker.ResolveProcess(2616) Then
 
-                        Try
-                            ' Wrapped so a failure here does not stop the download.
-                            GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localPath)
-                        Catch ex As System.Exception
-                        End Try
-
-                        Using wClient As WebClient = BookmarkInfo.ResolveProcess()
-                            '##START DOWNLOADING FILE
-                            AspectQueue.ResolveProcess(BitmapEditor.ResolveProcess(Me), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(3610), downloadTitle))
-                            Dim buffer() As Byte = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(2620))
-                            ' length starts at a value that lets the loop body run before the
-                            ' first read.
-                            Dim length As Integer = TextFileInvoker.ResolveProcess(2624)
-                            Dim fullLength As Integer = TextFileInvoker.ResolveProcess(2628)
-                            newplace = AssemblyToken.ResolveProcess(wClient, remoteUrl)
-                            fs = MethodSite.ResolveProcess(localPath, TextFileInvoker.ResolveProcess(2632), TextFileInvoker.ResolveProcess(2636))
-                            ActionHelper.ResolveProcess(fs, TextFileInvoker.ResolveProcess(2640))
-                            UpdateProgress(TextFileInvoker.ResolveProcess(2644), totalSize)
-
-                            ' The loop ends on the first read count not above the threshold.
-                            ' fullLength adds every count, including that last one.
-                            Do While length > TextFileInvoker.ResolveProcess(2664)
-                                length = ConfigFactory.ResolveProcess(newplace, buffer, TextFileInvoker.ResolveProcess(2648), RegistryEditor.ResolveProcess(buffer))
-
-                                ' Only counts above the threshold are written to the file.
-                                If length > TextFileInvoker.ResolveProcess(2652) Then
-                                    PcitureTree.ResolveProcess(fs, buffer, TextFileInvoker.ResolveProcess(2656), length)
-                                End If
-
-                                fullLength += length
-                                UpdateProgress(fullLength, TextFileInvoker.ResolveProcess(2660))
-                            Loop
-                            ' Sets the position to the expected size after the loop, so the final
-                            ' display shows totalSize even when the bytes received differ from it.
-                            UpdateProgress(totalSize, TextFileInvoker.ResolveProcess(2668))
-
-                            'close the download stream
                             Try
-                                TreeNodeInvoker.ResolveProcess(newplace)
+                                ' Wrapped so a failure here does not stop the download.
+                                GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localPath)
                             Catch ex As System.Exception
                             End Try
 
-                            Try
-                                WindowSite.ResolveProcess(newplace)
-                            Catch ex As System.Exception
-                            End Try
+                            Using wClient As WebClient = BookmarkInfo.ResolveProcess()
+                                '##START DOWNLOADING FILE
+                                AspectQueue.ResolveProcess(BitmapEditor.ResolveProcess(Me), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(3610), downloadTitle))
+                                Dim buffer() As Byte = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(2620))
+                                ' length starts at a value that lets the loop body run before the
+                                ' first read.
+                                Dim length As Integer = TextFileInvoker.ResolveProcess(2624)
+                                Dim fullLength As Integer = TextFileInvoker.ResolveProcess(2628)
+                                newplace = AssemblyToken.ResolveProcess(wClient, remoteUrl)
+                                fs = MethodSite.ResolveProcess(localPath, TextFileInvoker.ResolveProcess(2632), TextFileInvoker.ResolveProcess(2636))
+                                ActionHelper.ResolveProcess(fs, TextFileInvoker.ResolveProcess(2640))
+                                UpdateProgress(TextFileInvoker.ResolveProcess(2644), totalSize)
 
-                            'close the file stream
-                            Try
-                                TreeNodeInvoker.ResolveProcess(fs)
-                            Catch ex As System.Exception
-                            End Try
+                                ' The loop ends on the first read count not above the threshold.
+                                ' fullLength adds every count, including that last one.
+                                Do While length > TextFileInvoker.ResolveProcess(2664)
+                                    length = ConfigFactory.ResolveProcess(newplace, buffer, TextFileInvoker.ResolveProcess(2648), RegistryEditor.ResolveProcess(buffer))
 
-                            Try
-                                WindowSite.ResolveProcess(fs)
-                            Catch ex As System.Exception
-                            End Try
-
-                            ' Attributes are applied only after the file stream has been closed.
-                            If applyAttributes = True Then
-                                Try
-                                    If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localPath) = True Then
-                                        ClientInvoker.ResolveProcess(VectorProvider.ResolveProcess(localPath), TextFileInvoker.ResolveProcess(2672))
+                                    ' Only counts above the threshold are written to the file.
+                                    If length > TextFileInvoker.ResolveProcess(2652) Then
+                                        PcitureTree.ResolveProcess(fs, buffer, TextFileInvoker.ResolveProcess(2656), length)
                                     End If
+
+                                    fullLength += length
+                                    UpdateProgress(fullLength, TextFileInvoker.ResolveProcess(2660))
+                                Loop
+                                ' Sets the position to the expected size after the loop, so the final
+                                ' display shows totalSize even when the bytes received differ from it.
+                                UpdateProgress(totalSize, TextFileInvoker.ResolveProcess(2668))
+
+                                'close the download stream
+                                Try
+                                    TreeNodeInvoker.ResolveProcess(newplace)
                                 Catch ex As System.Exception
                                 End Try
-                            End If
 
-                            ConfigService.ResolveProcess(Me, TextFileInvoker.ResolveProcess(2676))
-                        End Using
+                                Try
+                                    WindowSite.ResolveProcess(newplace)
+                                Catch ex As System.Exception
+                                End Try
 
-                        ' Returns here because both streams were already closed above. Without it
-                        ' the closing steps below would run a second time.
-                        Exit Sub
+                                'close the file stream
+                                Try
+                                    TreeNodeInvoker.ResolveProcess(fs)
+                                Catch ex As System.Exception
+                                End Try
+
+                                Try
+                                    WindowSite.ResolveProcess(fs)
+                                Catch ex As System.Exception
+                                End Try
+
+                                ' Attributes are applied only after the file stream has been closed.
+                                If applyAttributes = True Then
+                                    Try
+                                        If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localPath) = True Then
+                                            ClientInvoker.ResolveProcess(VectorProvider.ResolveProcess(localPath), TextFileInvoker.ResolveProcess(2672))
+                                        End If
+                                    Catch ex As System.Exception
+                                    End Try
+                                End If
+
+                                ConfigService.ResolveProcess(Me, TextFileInvoker.ResolveProcess(2676))
+                            End Using
+
+                            ' Returns here because both streams were already closed above. The
+                            ' Finally only closes them again; the attribute step and result below
+                            ' do not run a second time.
+                            Exit Sub
+                        End If
                     End If
                 End If
             End If
-        End If
+        Finally
+            'close the download stream
+            Try
+                TreeNodeInvoker.ResolveProcess(newplace)
+            Catch ex As System.Exception
+            End Try
 
-        'close the download stream
-        Try
-            TreeNodeInvoker.ResolveProcess(newplace)
-        Catch ex As System.Exception
-        End Try
+            Try
+                WindowSite.ResolveProcess(newplace)
+            Catch ex As System.Exception
+            End Try
 
-        Try
-            WindowSite.ResolveProcess(newplace)
-        Catch ex As System.Exception
-        End Try
+            'close the file stream
+            Try
+                TreeNodeInvoker.ResolveProcess(fs)
+            Catch ex As System.Exception
+            End Try
 
-        'close the file stream
-        Try
-            TreeNodeInvoker.ResolveProcess(fs)
-        Catch ex As System.Exception
-        End Try
-
-        Try
-            WindowSite.ResolveProcess(fs)
-        Catch ex As System.Exception
+            Try
+                WindowSite.ResolveProcess(fs)
+            Catch ex As System.Exception
+            End Try
         End Try
 
         If applyAttributes = True Then

@@ -30,6 +30,19 @@ Public Class LauncherTests
         Assert.ThrowsAny(Of Exception)(Sub() Dialog.ShowDialog())
     End Sub
 
+    <Fact>
+    Public Sub DownloadDialogLetsGoOfTheFileWhenTheDownloadFails()
+        Using Server As New LocalServer()
+            System.IO.File.WriteAllBytes(Path.Combine(Server.Folder, "big.bin"), New Byte(299999) {})
+            Dim Target As String = Path.GetTempFileName()
+            ' A package larger than the size given overruns the bar, which stops the download.
+            Assert.ThrowsAny(Of Exception)(Sub() Call New StoreSite("Package", Target, Server.Url("big.bin"), 100, False).ShowDialog())
+            Using Reopened As New System.IO.FileStream(Target, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            End Using
+            System.IO.File.Delete(Target)
+        End Using
+    End Sub
+
     Private Shared Function StartWithList(ByVal Server As LocalServer, ByVal Lines As String) As DialogDictionary
         Dim Name As String = "editors-" & Guid.NewGuid().ToString("N") & ".txt"
         If Lines IsNot Nothing Then System.IO.File.WriteAllText(Path.Combine(Server.Folder, Name), Lines)
