@@ -466,7 +466,7 @@ Partial Public NotInheritable Class DialogDictionary
                                                     localDir = ConditionEditor.ResolveProcess(localDir, BitmapStack.ResolveProcess(1300))
                                                     FileEditor.er()
                                                 Next
-                                                pbd.Value.ResolveProcess(localDir, Progress, CBool(TextFileInvoker.ResolveProcess(7512)))
+                                                pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(localDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7512)))
                                             Else
                                                 localDir = ConditionEditor.ResolveProcess(localDir, pbd.Value.dataInstance)
                                                 Try

@@ -158,6 +158,7 @@ Partial Public NotInheritable Class DialogDictionary
                         Destination = TextFileAttribute.addressHandle
                     End If
                 Catch ex As Exception
+                    ShowError(ex)
                 End Try
                 ' This runs after a declined confirmation, a cancelled save dialog, a failed step
                 ' or an exception. It does not run after success.

@@ -107,6 +107,7 @@ Partial Public NotInheritable Class IconFactory
                     End If
                     FileEditor.er()
                 Next
+                UninstallKey.Close()
             End If
         End If
 
@@ -137,7 +138,7 @@ Partial Public NotInheritable Class IconFactory
         ExePath = GetExecutablePath()
         If String.IsNullOrEmpty(ExePath) Then
             ' There are three outcomes: no path means Install, an existing file means Run, and
-            ' a path whose file is missing reverts the text to Install.
+            ' a path whose file is missing reverts the text and images to Install.
             If Button_InstallRun.Text = "Run" Then
                 Button_InstallRun.Text = "Install"
                 Button_InstallRun.Image = ImageBox(0)
@@ -162,6 +163,8 @@ Partial Public NotInheritable Class IconFactory
             End Try
         ElseIf Button_InstallRun.Text = "Run" Then
             Button_InstallRun.Text = "Install"
+            Button_InstallRun.Image = ImageBox(0)
+            Button_InstallRun.HoverImage = ImageBox(1)
         End If
 
         If Button_InstallRun.Text <> "Run" Then
@@ -548,6 +551,8 @@ Partial Public NotInheritable Class IconFactory
                 Dim Started As Boolean = Proc.Start()
                 Proc.WaitForExit()
             Catch ex As Exception
+                ' The failure is handed on, and RunWorkerCompleted shows it on the UI thread.
+                e.Result = ex
             End Try
         End If
     End Sub
@@ -558,6 +563,9 @@ Partial Public NotInheritable Class IconFactory
         Label_Uninstalling.Text = "Uninstalling Game....."
         Panel_Unlinstalling.Visible = False
         FileEditor.er()
+        If TypeOf e.Result Is Exception Then
+            Dim Result As DialogResult = MessageBox.Show(CType(e.Result, Exception).Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
     End Sub
 
     Private Sub Button_Update_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Update.Click
