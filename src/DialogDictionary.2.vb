@@ -89,7 +89,7 @@ Partial Public NotInheritable Class DialogDictionary
                     ' If this conversion or the progress setup throws, only the progress display
                     ' is skipped and decryption continues.
                     proc.ReplaceDisk = CInt(IconLoader.ResolveProcess(fullPackageStream))
-                    FileEditor.er()
+                    FileEditor.DoEvents()
                 Catch oft As Exception
                 End Try
 
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class DialogDictionary
                     Catch oft As Exception
                     End Try
 
-                    FileEditor.er()
+                    FileEditor.DoEvents()
 
                 Loop While bufferSize <> 0
 
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class DialogDictionary
         Dim net As Exception = ImageCollection.addressHandle
         Dim tDir As String = DomainAttribute.ResolveProcess()
 
-        Dim added As Boolean = FileEditor.ep(tDir)
+        Dim added As Boolean = FileEditor.DeleteFile(tDir)
 
         Dim myPkg As EndianIO.EndianReader
         Dim declaration_table As Integer
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class DialogDictionary
                                 PackageCollection.ResolveProcess(ed, myDataHolder.addressHandle, myDataHolder)
                             End If
                             Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7312)
-                            FileEditor.er()
+                            FileEditor.DoEvents()
                         Next
 
                         Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7320)
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class DialogDictionary
                                 ' returns True.
                                 DIA = OutlineFactory.ResolveProcess(tDir)
                             End If
-                            added = FileEditor.ep(tDir)
+                            added = FileEditor.DeleteFile(tDir)
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13002))
                         End If
 
@@ -319,7 +319,7 @@ Partial Public NotInheritable Class DialogDictionary
 
                         Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7352)
 
-                        added = FileEditor.ep(tDir)
+                        added = FileEditor.DeleteFile(tDir)
 
                         pfix = ConditionEditor.ResolveProcess(MethodConverter.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7356), Environment.SpecialFolder)), SelectionContext.ReplaceDisk(BitmapStack.ResolveProcess(2805), BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300)))
 
@@ -343,7 +343,7 @@ Partial Public NotInheritable Class DialogDictionary
                         ' were removed, and becomes the progress maximum for the install phase.
                         For Each tvp As KeyValuePair(Of String, RegistryType) In ed
                             ecount = CInt(ecount + tvp.Value.cv)
-                            FileEditor.er()
+                            FileEditor.DoEvents()
                         Next
 
                         OK = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
@@ -423,7 +423,7 @@ Partial Public NotInheritable Class DialogDictionary
                                                     Catch dirEx As Exception
                                                     End Try
                                                     targetDir = ConditionEditor.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300))
-                                                    FileEditor.er()
+                                                    FileEditor.DoEvents()
                                                 Next
                                                 pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(targetDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7472)))
                                             Else
@@ -437,7 +437,7 @@ Partial Public NotInheritable Class DialogDictionary
                                             End If
                                         End If
                                     End If
-                                    FileEditor.er()
+                                    FileEditor.DoEvents()
                                 Next
 
                                 ' Only entries that matched at least one target, and are not the
@@ -464,7 +464,7 @@ Partial Public NotInheritable Class DialogDictionary
                                                     Catch dirEx As Exception
                                                     End Try
                                                     localDir = ConditionEditor.ResolveProcess(localDir, BitmapStack.ResolveProcess(1300))
-                                                    FileEditor.er()
+                                                    FileEditor.DoEvents()
                                                 Next
                                                 pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(localDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7512)))
                                             Else
@@ -481,7 +481,7 @@ Partial Public NotInheritable Class DialogDictionary
                                     End If
                                 End If
                             End If
-                            FileEditor.er()
+                            FileEditor.DoEvents()
                         Next
 
                         ' The PN-with-suffix entry, which the local copy above skips, is written
@@ -511,7 +511,7 @@ Partial Public NotInheritable Class DialogDictionary
 
         bSuc = CBool(TextFileInvoker.ResolveProcess(7528))
 
-        added = FileEditor.ep(tDir)
+        added = FileEditor.DeleteFile(tDir)
 
         If net IsNot Nothing Then
             Throw net
@@ -524,7 +524,7 @@ Partial Public NotInheritable Class DialogDictionary
     ''' working folder. With keepExtension the name ends with the address's own extension.
     ''' </summary>
     Public Shared Function ResolveProcess(ByVal address As String, ByVal keepExtension As Boolean) As String
-        Dim cacheName As String = FileEditor.en(New FileEditor.ActivityStack().ResolveProcess(Encoding.UTF8.GetBytes(address)))
+        Dim cacheName As String = FileEditor.BytesToHex(New FileEditor.ActivityStack().ResolveProcess(Encoding.UTF8.GetBytes(address)))
         If keepExtension Then cacheName &= Path.GetExtension(address)
         Return FileEditor.ResolveProcess() & cacheName
     End Function

@@ -72,7 +72,7 @@ Partial Public NotInheritable Class DialogDictionary
                                     End If
                                 End If
                             End If
-                            FileEditor.er()
+                            FileEditor.DoEvents()
                             LineIndex += TextFileInvoker.ResolveProcess(6444)
                         Loop
                         ' cm is replaced only after every line has been read. An exception partway
@@ -117,8 +117,8 @@ Partial Public NotInheritable Class DialogDictionary
                 SaveFile = SelectionContext.ResolveProcess(SaveFile, BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300))
                 Try
                     If ServerInfo.ResolveProcess(SelectionSettings.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10409)), BitmapStack.ResolveProcess(10458), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10467))), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10564)), CType(TextFileInvoker.ResolveProcess(6480), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6484), MessageBoxIcon), CType(TextFileInvoker.ResolveProcess(6488), MessageBoxDefaultButton)) = TextFileInvoker.ResolveProcess(6492) Then
-                        Dim SetupBool As Boolean = FileEditor.ep(SaveFile)
-                        FileEditor.er()
+                        Dim SetupBool As Boolean = FileEditor.DeleteFile(SaveFile)
+                        FileEditor.DoEvents()
                         Dim Destination As String = TextFileAttribute.addressHandle
                         Dim SaveMe As SaveFileDialog = DeviceFactory.ResolveProcess()
                         ProcessResolver.ResolveProcess(SaveMe, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10581)))
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class DialogDictionary
                             If FileEditor.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
                                 Dim SaveBury As Byte() = ServerConverter.addressHandle
                                 If FileEditor.ResolveProcess(SaveFile, SaveBury, CLng(TextFileInvoker.ResolveProcess(6512))) Then
-                                    Dim Delete As Boolean = FileEditor.ep(SaveFile)
+                                    Dim Delete As Boolean = FileEditor.DeleteFile(SaveFile)
                                     ' Progress is handed to the writer here, so the bar must
                                     ' already exist before this call.
                                     If FileEditor.ResolveProcess(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class DialogDictionary
                 End Try
                 ' This runs after a declined confirmation, a cancelled save dialog, a failed step
                 ' or an exception. It does not run after success.
-                Dim RemoveBoo As Boolean = FileEditor.ep(SaveFile)
+                Dim RemoveBoo As Boolean = FileEditor.DeleteFile(SaveFile)
             Else
                 Dim InvalidBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10852))
             End If
@@ -180,7 +180,7 @@ Partial Public NotInheritable Class DialogDictionary
         ' And &HFFFFFFFFL reads the search result as an unsigned 32-bit value before comparing, so
         ' a result of -1 becomes 4294967295 and counts as greater than any non-negative threshold.
         ReferenceDictionary.ResolveProcess(IconQueue.ResolveProcess(Me), (PluginProvider.ResolveProcess(status, BitmapStack.ResolveProcess(10966), TextFileInvoker.ResolveProcess(6536) <> 0) And &HFFFFFFFFL) > (TextFileInvoker.ResolveProcess(6540) And &HFFFFFFFFL))
-        FileEditor.er()
+        FileEditor.DoEvents()
     End Sub
 
     Public Shared Function GetPercent(ByVal value As Long, ByVal total As Long) As String
@@ -197,28 +197,28 @@ Partial Public NotInheritable Class DialogDictionary
         If Not AddinProvider.ResolveProcess(status) Then
             Dim LogBoo As Boolean = ck.WriteLog(status)
         End If
-        FileEditor.er()
+        FileEditor.DoEvents()
     End Sub
 
     Private Sub SetProgress(ByVal value As Long)
         Progress.ResolveProcess = CInt(value)
         ' The logged figure is the maximum minus the current value. For example, a maximum of 1000
         ' at 250 logs 750.
-        Dim ParseBoo As Boolean = ck.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.es(CLng(Progress.ReplaceDisk - Progress.ResolveProcess)), BitmapStack.ResolveProcess(3635)))
-        FileEditor.er()
+        Dim ParseBoo As Boolean = ck.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.FormatBytes(CLng(Progress.ReplaceDisk - Progress.ResolveProcess)), BitmapStack.ResolveProcess(3635)))
+        FileEditor.DoEvents()
     End Sub
 
     Private Sub EditTextFile() Handles Label_CydeZo.Click
     End Sub
 
     Private Sub ShowError(ByVal ex As Exception)
-        FileEditor.er()
+        FileEditor.DoEvents()
         Dim SegmentBoo As Boolean = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
         Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(SymbolInfo.ResolveProcess(ex), BitmapStack.ResolveProcess(11069), CType(TextFileInvoker.ResolveProcess(6552), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6556), MessageBoxIcon))
     End Sub
 
     Private Sub ShowInstallError(ByVal ex As Exception)
-        FileEditor.er()
+        FileEditor.DoEvents()
         Dim SegmentBoo As Boolean = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
         Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11155), SymbolInfo.ResolveProcess(ex)), BitmapStack.ResolveProcess(11242), CType(TextFileInvoker.ResolveProcess(6560), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6564), MessageBoxIcon))
     End Sub
@@ -296,7 +296,7 @@ Partial Public NotInheritable Class DialogDictionary
             Installed = False
             ShowInstallError(ex)
         Finally
-            FileEditor.ep(Package)
+            FileEditor.DeleteFile(Package)
         End Try
     End Sub
 

@@ -47,7 +47,7 @@ Public NotInheritable Class DomainOptions
 
     Public Sub DeleteLog()
         If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), logPath) = True Then
-            Dim deleted As Boolean = FileEditor.ep(logPath)
+            Dim deleted As Boolean = FileEditor.DeleteFile(logPath)
         End If
     End Sub
 

@@ -23,9 +23,9 @@ Public NotInheritable Class EndianIO
         End If
 
         Dim tempPath As String = DomainAttribute.ResolveProcess()
-        Dim deleted As Boolean = FileEditor.ep(tempPath)
+        Dim deleted As Boolean = FileEditor.DeleteFile(tempPath)
         Dim generator As New FileEditor.ActivityStack()
-        Dim randomName As String = FileEditor.en(generator.ResolveProcess(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(2348))))
+        Dim randomName As String = FileEditor.BytesToHex(generator.ResolveProcess(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(2348))))
         tempPath = SelectionContext.ResolveProcess(tempPath, BitmapStack.ResolveProcess(2909), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(2920), randomName))
 
         Try
@@ -79,7 +79,7 @@ Public NotInheritable Class EndianIO
 
         ' A file that was created but failed or came out short is removed once released.
         If stream IsNot Nothing AndAlso tempPath <> createdPath Then
-            deleted = FileEditor.ep(createdPath)
+            deleted = FileEditor.DeleteFile(createdPath)
         End If
 
         stream = BuilderQueue.addressHandle
@@ -420,7 +420,7 @@ Public NotInheritable Class EndianIO
                             Dim chunk As Byte() = EmulatorService.ResolveProcess(reader, TextFileInvoker.ResolveProcess(8204))
                             If RegistryEditor.ResolveProcess(chunk) = 0 Then Exit While
                             EmulatorEventArgs.ResolveProcess(buffer, chunk)
-                            FileEditor.er()
+                            FileEditor.DoEvents()
                         End While
                         Return StreamSet.ResolveProcess(buffer)
                     End If
@@ -579,7 +579,7 @@ Public NotInheritable Class EndianIO
                             endPosition = Position
                             Exit For
                         End If
-                        FileEditor.er()
+                        FileEditor.DoEvents()
                     Next
                     ' The scan only measured the length. Position is rewound so the text is read
                     ' from its start.
@@ -639,7 +639,7 @@ Public NotInheritable Class EndianIO
                             ' units counted so far are still read back.
                             Exit While
                         End Try
-                        FileEditor.er()
+                        FileEditor.DoEvents()
                     End While
 
                     Position = startPosition
@@ -678,12 +678,12 @@ Public NotInheritable Class EndianIO
                                     ComponentContext.ResolveProcess(lookup, ReferenceType.ResolveProcess(pattern) + offset, pattern)
                                     Exit For
                                 End If
-                                FileEditor.er()
+                                FileEditor.DoEvents()
                             Next
                         Else
                             ComponentContext.ResolveProcess(lookup, ReferenceType.ResolveProcess(pattern), pattern)
                         End If
-                        FileEditor.er()
+                        FileEditor.DoEvents()
                     Next
 
                     While True
@@ -720,7 +720,7 @@ Public NotInheritable Class EndianIO
                                     End If
                                     Position = savedPosition
                                 End If
-                                FileEditor.er()
+                                FileEditor.DoEvents()
                             Next
                             ' After a chunk, the scan steps back by the length of the pattern at a
                             ' fixed place in key order, so a match that straddles the chunk end is
@@ -740,7 +740,7 @@ Public NotInheritable Class EndianIO
                         ' separators are stripped, can therefore never trigger it, and the scan
                         ' runs to the end.
                         If FileTable.ResolveProcess(results) = patterns.Count() Then Exit While
-                        FileEditor.er()
+                        FileEditor.DoEvents()
                     End While
 
                     ' Position is restored only on a normal exit. An exception is recorded and
@@ -784,7 +784,7 @@ Public NotInheritable Class EndianIO
                         chunk = TextFileAttribute.addressHandle
                         If Position < TextFileInvoker.ResolveProcess(8452) Then Exit While
                         If Position >= Length Then Exit While
-                        FileEditor.er()
+                        FileEditor.DoEvents()
                     End While
 
                     Position = startPosition
@@ -836,7 +836,7 @@ Public NotInheritable Class EndianIO
                                     Return foundPosition
                                 End If
                             End If
-                            FileEditor.er()
+                            FileEditor.DoEvents()
                         Next
                     Else
                         Dim chunk As String = ReadHex(CInt(Length - startPosition), CType(TextFileInvoker.ResolveProcess(8492), EndianType))
@@ -875,7 +875,7 @@ Public NotInheritable Class EndianIO
                                 Position = scanPosition
                                 If PluginProvider.ResolveProcess(ReadHex(CInt(Fix(ConfigSite.ResolveProcess(ReferenceType.ResolveProcess(pattern) / TextFileInvoker.fb(8508)))), CType(TextFileInvoker.ResolveProcess(8516), EndianType)), pattern, TextFileInvoker.ResolveProcess(8520) <> 0) = 0 Then Exit While
                                 scanPosition = scanPosition - TextFileInvoker.ResolveProcess(8524)
-                                FileEditor.er()
+                                FileEditor.DoEvents()
                             End While
                             Position = savedPosition
                             foundPosition = scanPosition
@@ -939,7 +939,7 @@ Public NotInheritable Class EndianIO
                                 Catch ex As Exception
                                     Exit While
                                 End Try
-                                FileEditor.er()
+                                FileEditor.DoEvents()
                             End While
 
                             ' Success needs at least the fixed minimum number of hits. Otherwise
@@ -1089,10 +1089,10 @@ Public NotInheritable Class EndianIO
                 deleteOnClose = TextFileInvoker.ResolveProcess(9184) <> 0
 
                 filePath = DomainAttribute.ResolveProcess()
-                Dim deleted As Boolean = FileEditor.ep(filePath)
+                Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
                 Try
                     Dim generator As New FileEditor.ActivityStack()
-                    Dim randomName As String = FileEditor.en(generator.ResolveProcess(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(9188))))
+                    Dim randomName As String = FileEditor.BytesToHex(generator.ResolveProcess(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(9188))))
 
                     filePath = SelectionContext.ResolveProcess(filePath, BitmapStack.ResolveProcess(2909), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(2920), randomName))
 
@@ -1273,7 +1273,7 @@ Public NotInheritable Class EndianIO
                     GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), filePath)
                 Catch ex As Exception
                 End Try
-                Dim deleted As Boolean = FileEditor.ep(filePath)
+                Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
             End If
             closed = TextFileInvoker.ResolveProcess(8740) <> 0
             If resetErrors Then ClearErrors()
@@ -1353,7 +1353,7 @@ Public NotInheritable Class EndianIO
                         ' On success the file just read back is deleted, and the writer moves to
                         ' a new path with deleteOnClose set, so later writes go to a new file.
                         If FileEditor.ResolveProcess(filePath, data, CLng(TextFileInvoker.ResolveProcess(8756))) Then
-                            Dim deleted As Boolean = FileEditor.ep(filePath)
+                            Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
                             mode = CType(TextFileInvoker.ResolveProcess(8760), StreamMode)
                             filePath = DomainAttribute.ResolveProcess()
                             deleteOnClose = TextFileInvoker.ResolveProcess(8764) <> 0
@@ -1403,7 +1403,7 @@ Public NotInheritable Class EndianIO
                             ' The prefix array is built per block and is not taken from data.
                             PathType.ResolveProcess(writer, XmlFileEditor.ResolveProcess(CInt(blockSize - TextFileInvoker.ResolveProcess(8808)) + TextFileInvoker.ResolveProcess(8812)), TextFileInvoker.ResolveProcess(8816), CInt(blockSize))
                             PathType.ResolveProcess(writer, data, CInt(i * blockSize), CInt(blockSize))
-                            FileEditor.er()
+                            FileEditor.DoEvents()
                         Next
                         Return TextFileInvoker.ResolveProcess(8824) <> 0
                     End If

@@ -96,7 +96,7 @@ Module FileEditor
     '''     Sets the attributes of an existing file
     ''' </summary>
     ''' <param name="addressHandle">File path</param>
-    Public Sub ej(addressHandle As String)
+    Public Sub SetFileAttributes(addressHandle As String)
         Try
             If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), addressHandle) Then
                 ClientInvoker.ResolveProcess(VectorProvider.ResolveProcess(addressHandle), CType(TextFileInvoker.ResolveProcess(116), FileAttributes))
@@ -271,7 +271,7 @@ Module FileEditor
     Public Function ResolveProcess(addressHandle As String, dataInstance As String, ByRef childManager As String, logMap As Long, idPosition As Long, ByRef previousValues As Exception) As Boolean
         Dim client As WebClient = VectorDictionary.addressHandle
         Try
-            If ew(BitmapStack.ResolveProcess(666)) Then
+            If IsNetworkAvailable(BitmapStack.ResolveProcess(666)) Then
                 client = BookmarkInfo.ResolveProcess()
                 Dim requestId, requestText, response As String
                 Dim randomNumber As Integer = TemplateTable.ResolveProcess(WindowFactory.ResolveProcess(), TextFileInvoker.ResolveProcess(180), TextFileInvoker.ResolveProcess(184))
@@ -300,7 +300,7 @@ Module FileEditor
                         Dim separators2 As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(256))
                         separators2(TextFileInvoker.ResolveProcess(260)) = CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(853)))
                         Dim serverHash As String = IconSite.ResolveProcess(response, separators2)(TextFileInvoker.ResolveProcess(264))
-                        If PluginProvider.ResolveProcess(en(New ActivityStack().ResolveProcess(eu(ConditionEditor.ResolveProcess(salt, RebuildProcess(BitmapStack.ResolveProcess(862)))), CByte(TextFileInvoker.ResolveProcess(268)))), serverHash, TextFileInvoker.ResolveProcess(272) <> 0) = 0 Then
+                        If PluginProvider.ResolveProcess(BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(ConditionEditor.ResolveProcess(salt, RebuildProcess(BitmapStack.ResolveProcess(862)))), CByte(TextFileInvoker.ResolveProcess(268)))), serverHash, TextFileInvoker.ResolveProcess(272) <> 0) = 0 Then
                             requestText = SelectionContext.ResolveProcess(requestText, BitmapStack.ResolveProcess(731), salt)
                             requestId = TextFileAttribute.addressHandle
                             response = TextFileAttribute.addressHandle
@@ -308,7 +308,7 @@ Module FileEditor
                             serverHash = TextFileAttribute.addressHandle
                             ActivatorManager.ResolveProcess(client)
                             client = VectorDictionary.addressHandle
-                            childManager = MemorySite.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(927)), en(CreateAccessKey(eu(requestText))), RebuildProcess(BitmapStack.ResolveProcess(853)), en(New ActivityStack().ResolveProcess(eu(requestText), CByte(TextFileInvoker.ResolveProcess(276)))))
+                            childManager = MemorySite.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(927)), BytesToHex(CreateAccessKey(StringToBytes(requestText))), RebuildProcess(BitmapStack.ResolveProcess(853)), BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(requestText), CByte(TextFileInvoker.ResolveProcess(276)))))
                             requestText = TextFileAttribute.addressHandle
                             Return TextFileInvoker.ResolveProcess(280) <> 0
                         End If
@@ -403,7 +403,7 @@ Module FileEditor
                         If Not AddinProvider.ResolveProcess(fileName) Then
                             Exit Do
                         End If
-                        er()
+                        DoEvents()
                         index += TextFileInvoker.ResolveProcess(332)
                     Loop While index <= TextFileInvoker.ResolveProcess(336)
                 End If
@@ -508,7 +508,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Byte array</param>
     ''' <returns></returns>
-    Public Function em(addressHandle As Byte()) As String()
+    Public Function ReadTextLines(addressHandle As Byte()) As String()
         Dim lines As List(Of String) = ServerEventArgs.ResolveProcess()
         Try
             Dim reader As StringReader = DomainEditor.ResolveProcess(AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), addressHandle))
@@ -561,7 +561,7 @@ Module FileEditor
                 readCount = DriveEventArgs.ResolveProcess(reader, buffer, TextFileInvoker.ResolveProcess(472), TextFileInvoker.ResolveProcess(476))
                 ToolbarResolver.ResolveProcess(cipherStream, buffer, TextFileInvoker.ResolveProcess(480), readCount)
                 totalCount += readCount
-                er()
+                DoEvents()
             Loop While readCount <> 0
 
             Try
@@ -617,7 +617,7 @@ Module FileEditor
                 readCount = DriveEventArgs.ResolveProcess(reader, buffer, TextFileInvoker.ResolveProcess(536), TextFileInvoker.ResolveProcess(540))
                 ToolbarResolver.ResolveProcess(cipherStream, buffer, TextFileInvoker.ResolveProcess(544), readCount)
                 totalCount += readCount
-                er()
+                DoEvents()
             Loop While readCount <> 0
 
             Try
@@ -630,7 +630,7 @@ Module FileEditor
             End Try
             WindowSite.ResolveProcess(inputStream)
             dataInstance = StoreFactory.ResolveProcess(outputStream)
-            dataInstance = eu(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(ControlSite.ResolveProcess(dataInstance), BitmapStack.ResolveProcess(1490), BitmapStack.ResolveProcess(1487)), BitmapStack.ResolveProcess(1496), BitmapStack.ResolveProcess(1493)))
+            dataInstance = StringToBytes(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(ControlSite.ResolveProcess(dataInstance), BitmapStack.ResolveProcess(1490), BitmapStack.ResolveProcess(1487)), BitmapStack.ResolveProcess(1496), BitmapStack.ResolveProcess(1493)))
             Return TextFileInvoker.ResolveProcess(548) <> 0
         Catch ex As Exception
         End Try
@@ -667,7 +667,7 @@ Module FileEditor
                 readCount = DriveEventArgs.ResolveProcess(reader, buffer, TextFileInvoker.ResolveProcess(604), TextFileInvoker.ResolveProcess(608))
                 ToolbarResolver.ResolveProcess(cipherStream, buffer, TextFileInvoker.ResolveProcess(612), readCount)
                 totalCount += readCount
-                er()
+                DoEvents()
             Loop While readCount <> 0
 
             Try
@@ -732,7 +732,7 @@ Module FileEditor
                     PcitureEventArgs.ResolveProcess(childManager, totalCount)
                 Catch ex As Exception
                 End Try
-                er()
+                DoEvents()
             Loop While readCount <> 0
 
             Try
@@ -765,7 +765,7 @@ Module FileEditor
         Try
             If Not AddinProvider.ResolveProcess(addressHandle) Then
                 Dim key As Byte() = ServerConverter.addressHandle
-                If EncryptData(eu(addressHandle), key) Then
+                If EncryptData(StringToBytes(addressHandle), key) Then
                     dataInstance = ReplaceDisk(key)
                     Return TextFileInvoker.ResolveProcess(700) <> 0
                 End If
@@ -786,7 +786,7 @@ Module FileEditor
         Try
             If Not AddinProvider.ResolveProcess(addressHandle) Then
                 Dim key As Byte() = ServerConverter.addressHandle
-                If ReplaceDisk(eu(addressHandle), key) Then
+                If ReplaceDisk(StringToBytes(addressHandle), key) Then
                     dataInstance = ReplaceDisk(key)
                     Return TextFileInvoker.ResolveProcess(708) <> 0
                 End If
@@ -834,7 +834,7 @@ Module FileEditor
                 readCount = DriveEventArgs.ResolveProcess(reader, buffer, TextFileInvoker.ResolveProcess(764), TextFileInvoker.ResolveProcess(768))
                 ToolbarResolver.ResolveProcess(cipherStream, buffer, TextFileInvoker.ResolveProcess(772), readCount)
                 totalCount += readCount
-                er()
+                DoEvents()
                 If readCount < TextFileInvoker.ResolveProcess(776) Then
                     Exit Do
                 End If
@@ -896,7 +896,7 @@ Module FileEditor
                 readCount = DriveEventArgs.ResolveProcess(reader, buffer, TextFileInvoker.ResolveProcess(836), TextFileInvoker.ResolveProcess(840))
                 ToolbarResolver.ResolveProcess(cipherStream, buffer, TextFileInvoker.ResolveProcess(844), readCount)
                 totalCount += readCount
-                er()
+                DoEvents()
             Loop While readCount <> 0
 
             Try
@@ -933,9 +933,9 @@ Module FileEditor
                                 If addressHandle(index) <> dataInstance(index) Then
                                     Return CType(TextFileInvoker.ResolveProcess(868), SymbolLoader)
                                 End If
-                                er()
+                                DoEvents()
                             Next
-                            er()
+                            DoEvents()
                             Return CType(TextFileInvoker.ResolveProcess(876), SymbolLoader)
                         End If
                         Return CType(TextFileInvoker.ResolveProcess(880), SymbolLoader)
@@ -963,7 +963,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Hex string</param>
     ''' <returns></returns>
-    Public Function ek(addressHandle As String) As Boolean
+    Public Function IsHexString(addressHandle As String) As Boolean
         If AddinProvider.ResolveProcess(addressHandle) Then
             Return TextFileInvoker.ResolveProcess(904) <> 0
         Else
@@ -973,13 +973,13 @@ Module FileEditor
                 If Not validCharacters.Contains(c) Then
                     Return TextFileInvoker.ResolveProcess(912) <> 0
                 End If
-                er()
+                DoEvents()
             Next
             Return TextFileInvoker.ResolveProcess(920) <> 0
         End If
     End Function
 
-    Public Function en(addressHandle As Byte()) As String
+    Public Function BytesToHex(addressHandle As Byte()) As String
         Return SelectionContext.ResolveProcess(NodeTree.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(924), CInt(RegistryEditor.ResolveProcess(addressHandle))), BitmapStack.ResolveProcess(2254), "")
     End Function
 
@@ -1012,7 +1012,7 @@ Module FileEditor
     '''     Reads the server version
     ''' </summary>
     ''' <returns></returns>
-    Public Function eq() As Object
+    Public Function ReadServerVersion() As Object
         Try
             Dim package As New EndianIO.EndianReader(CommandTable.ResolveProcess(), TextFileInvoker.ResolveProcess(972) <> 0, TextFileInvoker.ResolveProcess(976) <> 0) With {
                 .Position = CLng(TextFileInvoker.ResolveProcess(980))
@@ -1033,7 +1033,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">String</param>
     ''' <returns></returns>
-    Public Function eu(addressHandle As String) As Byte()
+    Public Function StringToBytes(addressHandle As String) As Byte()
         Return ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), addressHandle)
     End Function
 
@@ -1082,7 +1082,7 @@ Module FileEditor
                         DeviceDictionary.ResolveProcess(bytes, CInt(previousCount + readCount), CInt(CInt(RegistryEditor.ResolveProcess(buffer)) - readCount))
                     End If
                 End If
-                er()
+                DoEvents()
             Loop While readCount <> 0L
             dataInstance = StreamSet.ResolveProcess(bytes)
             bytes = LineList.addressHandle
@@ -1125,7 +1125,7 @@ Module FileEditor
                     Exit Do
                 End If
                 StubEditor.ResolveProcess(outputStream, buffer, TextFileInvoker.ResolveProcess(1080), readCount)
-                er()
+                DoEvents()
             Loop
             VectorDesigner.ResolveProcess(outputStream)
             ControlContext.ResolveProcess(gzipStream)
@@ -1201,7 +1201,7 @@ Module FileEditor
     Public Function EditTextFile(addressHandle As String, Optional dataInstance As Byte() = Nothing, Optional childManager As Boolean = False) As Boolean
         Dim fileWriter As System.IO.FileStream = BuilderQueue.addressHandle
         Try
-            Dim isDeleted As Boolean = ep(addressHandle)
+            Dim isDeleted As Boolean = DeleteFile(addressHandle)
             fileWriter = XmlFileProvider.ResolveProcess(addressHandle, CType(TextFileInvoker.ResolveProcess(1116), FileMode), CType(TextFileInvoker.ResolveProcess(1120), FileAccess), CType(TextFileInvoker.ResolveProcess(1124), FileShare))
             If dataInstance IsNot Nothing Then
                 If CInt(RegistryEditor.ResolveProcess(dataInstance)) < TextFileInvoker.ResolveProcess(1128) Then
@@ -1212,7 +1212,7 @@ Module FileEditor
                             PcitureTree.ResolveProcess(fileWriter, dataInstance, index * TextFileInvoker.ResolveProcess(1148), TextFileInvoker.ResolveProcess(1152))
                         Catch ex As Exception
                         End Try
-                        er()
+                        DoEvents()
                     Next
                     If IconLoader.ResolveProcess(fileWriter) <> CInt(RegistryEditor.ResolveProcess(dataInstance)) Then
                         PcitureTree.ResolveProcess(fileWriter, dataInstance, CInt(IconLoader.ResolveProcess(fileWriter)), CInt(CInt(RegistryEditor.ResolveProcess(dataInstance)) - IconLoader.ResolveProcess(fileWriter)))
@@ -1248,7 +1248,7 @@ Module FileEditor
     Public Function ResolveProcess(addressHandle As String, dataInstance As Byte(), childManager As ProgressBarX, logMap As Boolean) As Boolean
         Dim fileWriter As System.IO.FileStream = BuilderQueue.addressHandle
         Try
-            Dim isDeleted As Boolean = ep(addressHandle)
+            Dim isDeleted As Boolean = DeleteFile(addressHandle)
             fileWriter = XmlFileProvider.ResolveProcess(addressHandle, CType(TextFileInvoker.ResolveProcess(1172), FileMode), CType(TextFileInvoker.ResolveProcess(1176), FileAccess), CType(TextFileInvoker.ResolveProcess(1180), FileShare))
 
             If dataInstance IsNot Nothing Then
@@ -1273,7 +1273,7 @@ Module FileEditor
                             PcitureEventArgs.ResolveProcess(childManager, CInt(IconLoader.ResolveProcess(fileWriter)))
                         Catch ex As Exception
                         End Try
-                        er()
+                        DoEvents()
                     Next
                     If IconLoader.ResolveProcess(fileWriter) <> CInt(RegistryEditor.ResolveProcess(dataInstance)) Then
                         PcitureTree.ResolveProcess(fileWriter, dataInstance, CInt(IconLoader.ResolveProcess(fileWriter)), CInt(CInt(RegistryEditor.ResolveProcess(dataInstance)) - IconLoader.ResolveProcess(fileWriter)))
@@ -1340,7 +1340,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">File path</param>
     ''' <returns></returns>
-    Public Function ep(addressHandle As String) As Boolean
+    Public Function DeleteFile(addressHandle As String) As Boolean
         Try
             If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), addressHandle) Then
                 GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), addressHandle)
@@ -1357,7 +1357,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">File or directory path</param>
     ''' <returns></returns>
-    Public Function ev(addressHandle As String) As Boolean
+    Public Function DeleteDirectory(addressHandle As String) As Boolean
         Try
             If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), addressHandle) Then
                 Dim updateFile As System.IO.FileInfo = VectorProvider.ResolveProcess(addressHandle)
@@ -1429,7 +1429,7 @@ Module FileEditor
                 If PcitureResolver.ResolveProcess(AspectCollection.ResolveProcess(addressHandle), AspectCollection.ResolveProcess(parts(index))) Then
                     addressHandle = CloneIcon(addressHandle, parts(index), BitmapStack.ResolveProcess(2655))
                 End If
-                er()
+                DoEvents()
             Next
         End If
         Return addressHandle
@@ -1445,7 +1445,7 @@ Module FileEditor
                             Dim position As Integer
                             For index As Integer = TextFileInvoker.ResolveProcess(1352) To ReferenceType.ResolveProcess(dataInstance) - TextFileInvoker.ResolveProcess(1348) Step TextFileInvoker.ResolveProcess(1356)
                                 replacement = ConditionEditor.ResolveProcess(replacement, childManager)
-                                er()
+                                DoEvents()
                             Next
                             position = TextFileInvoker.ResolveProcess(1360)
                             Do While position <> TextFileInvoker.ResolveProcess(1372)
@@ -1471,7 +1471,7 @@ Module FileEditor
         Return addressHandle
     End Function
 
-    Public Sub er()
+    Public Sub DoEvents()
         Try
             FileStream.ResolveProcess()
         Catch ex As Exception
@@ -1496,7 +1496,7 @@ Module FileEditor
         End Try
     End Sub
 
-    Public Sub et(addressHandle As Integer)
+    Public Sub SetTaskbarProgress(addressHandle As Integer)
         Try
             If DriveType.ResolveProcess() Then
                 ViewTable.ResolveProcess(BuilderTable.ResolveProcess(), addressHandle, dataInstance)
@@ -1563,7 +1563,7 @@ Module FileEditor
         Return EditTextFile(addressHandle)
     End Function
 
-    Public Function ew(Optional addressHandle As String = "https://launcher.example/") As Boolean
+    Public Function IsNetworkAvailable(Optional addressHandle As String = "https://launcher.example/") As Boolean
         If VectorScope.ResolveProcess(DeploymentDictionary.ResolveProcess(Project.ResolveProcess)) Then
             Return TextFileInvoker.ResolveProcess(1444) <> 0
         Else
@@ -1596,7 +1596,7 @@ Module FileEditor
             Dim counter As Integer = TextFileInvoker.ResolveProcess(1508)
             Do While NetworkInvoker.ResolveProcess(downloadThread)
                 If counter = 0 Then
-                    er()
+                    DoEvents()
                 End If
                 counter += TextFileInvoker.ResolveProcess(1512)
                 If counter >= TextFileInvoker.ResolveProcess(1516) Then
@@ -1632,7 +1632,7 @@ Module FileEditor
             Dim counter As Integer = TextFileInvoker.ResolveProcess(1580)
             Do While NetworkInvoker.ResolveProcess(downloadThread)
                 If counter = 0 Then
-                    er()
+                    DoEvents()
                 End If
                 counter += TextFileInvoker.ResolveProcess(1584)
                 If counter >= TextFileInvoker.ResolveProcess(1588) Then
@@ -1906,7 +1906,7 @@ Module FileEditor
                 If dataInstance(index) IsNot Nothing Then
                     StubResolver.ResolveProcess(canvas, dataInstance(index), New Rectangle(TextFileInvoker.ResolveProcess(1996), TextFileInvoker.ResolveProcess(2000), IconType.ResolveProcess(dataInstance(index)), ViewInfo.ResolveProcess(dataInstance(index))), New Rectangle(TextFileInvoker.ResolveProcess(2004), TextFileInvoker.ResolveProcess(2008), IconType.ResolveProcess(dataInstance(index)), ViewInfo.ResolveProcess(dataInstance(index))), CType(TextFileInvoker.ResolveProcess(2012), GraphicsUnit))
                 End If
-                er()
+                DoEvents()
             Next
             If Not childManager Then
                 StubResolver.ResolveProcess(canvas, baseImage, New Rectangle(TextFileInvoker.ResolveProcess(2020), TextFileInvoker.ResolveProcess(2024), IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage)), New Rectangle(TextFileInvoker.ResolveProcess(2028), TextFileInvoker.ResolveProcess(2032), IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage)), CType(TextFileInvoker.ResolveProcess(2036), GraphicsUnit))
@@ -1930,12 +1930,12 @@ Module FileEditor
         Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         WindowManager.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(2040), InterpolationMode))
-        er()
+        DoEvents()
         StubResolver.ResolveProcess(canvas, baseImage, New Rectangle(TextFileInvoker.ResolveProcess(2044), TextFileInvoker.ResolveProcess(2048), IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage)), New Rectangle(TextFileInvoker.ResolveProcess(2052), TextFileInvoker.ResolveProcess(2056), IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage)), CType(TextFileInvoker.ResolveProcess(2060), GraphicsUnit))
-        er()
+        DoEvents()
         For Each location As Point In childManager
             PartitionType.ResolveProcess(canvas, dataInstance, OutlineContext.ResolveProcess(location), DriveManager.ResolveProcess(location), IconType.ResolveProcess(dataInstance), ViewInfo.ResolveProcess(dataInstance))
-            er()
+            DoEvents()
         Next
         MenuSettings.ResolveProcess(canvas)
         Return result
@@ -1981,7 +1981,7 @@ Module FileEditor
                         PcitureEventArgs.ResolveProcess(idPosition, StreamOptions.ResolveProcess(idPosition) + TextFileInvoker.ResolveProcess(2076))
                     Catch ex As Exception
                     End Try
-                    er()
+                    DoEvents()
                 Next
                 Return BitmapEventArgs.ResolveProcess(resultImages)
             End If
@@ -1995,7 +1995,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Bytes to convert</param>
     ''' <returns></returns>
-    Public Function es(addressHandle As Long) As String
+    Public Function FormatBytes(addressHandle As Long) As String
         Try
             Dim units As Integer = TextFileInvoker.ResolveProcess(2084)
             Dim units2 As Integer = units * units
@@ -2033,7 +2033,7 @@ Module FileEditor
                 If PcitureResolver.ResolveProcess(validCharacters, BitmapOptions.ResolveProcess(c)) Then
                     output = ConditionEditor.ResolveProcess(output, BitmapOptions.ResolveProcess(c))
                 End If
-                er()
+                DoEvents()
             Next
             If PluginProvider.ResolveProcess(ImageContext.ResolveProcess(addressHandle), output, TextFileInvoker.ResolveProcess(2120) <> 0) <> 0 Then
                 StoreHelper.ResolveProcess(addressHandle, output)
@@ -2054,7 +2054,7 @@ Module FileEditor
                 If PcitureResolver.ResolveProcess(validCharacters, BitmapOptions.ResolveProcess(c)) Then
                     output = ConditionEditor.ResolveProcess(output, BitmapOptions.ResolveProcess(c))
                 End If
-                er()
+                DoEvents()
             Next
             If PluginProvider.ResolveProcess(ImageContext.ResolveProcess(addressHandle), output, TextFileInvoker.ResolveProcess(2132) <> 0) <> 0 Then
                 StoreHelper.ResolveProcess(addressHandle, output)
@@ -2294,7 +2294,7 @@ Module FileEditor
                     itemList = BookmarkDesigner.ResolveProcess()
                     For Each item As Object In ComponentInfo.ResolveProcess(addressHandle)
                         PartitionInvoker.ResolveProcess(itemList, item)
-                        er()
+                        DoEvents()
                     Next
                     OutlineScope.ResolveProcess(ComponentInfo.ResolveProcess(addressHandle))
                     For Each listItem As Object In itemList
@@ -2304,7 +2304,7 @@ Module FileEditor
                             Catch ex As Exception
                             End Try
                         End If
-                        er()
+                        DoEvents()
                     Next
                 End If
             End If
@@ -2324,7 +2324,7 @@ Module FileEditor
                         ActivatorManager.ResolveProcess(addressHandle(index))
                     Catch ex As Exception
                     End Try
-                    er()
+                    DoEvents()
                 Next
             End If
         Catch ex As Exception
@@ -2424,7 +2424,7 @@ Module FileEditor
             Else
                 For index As Byte = CByte(TextFileInvoker.ResolveProcess(8028)) To dataInstance Step CByte(TextFileInvoker.ResolveProcess(8032))
                     addressHandle = EditorQueue.ResolveProcess(hashAlgorithm, addressHandle)
-                    er()
+                    DoEvents()
                 Next
                 Return addressHandle
             End If
@@ -2497,7 +2497,7 @@ Module FileEditor
             Do While isBusy
                 If counter >= TextFileInvoker.ResolveProcess(8088) Then
                     counter = TextFileInvoker.ResolveProcess(8092)
-                    er()
+                    DoEvents()
                 End If
                 counter += TextFileInvoker.ResolveProcess(8096)
             Loop

@@ -105,7 +105,7 @@ Partial Public NotInheritable Class IconFactory
                             End If
                         End If
                     End If
-                    FileEditor.er()
+                    FileEditor.DoEvents()
                 Next
                 UninstallKey.Close()
             End If
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class IconFactory
         Button_ExternalDownload.Tooltip = ServerInfo(5)
         Try
             ' A non-numeric size makes CLng throw, which leaves the tooltip empty.
-            Button_Update.Tooltip = FileEditor.es(CLng(ServerInfo(1)))
+            Button_Update.Tooltip = FileEditor.FormatBytes(CLng(ServerInfo(1)))
         Catch ex As Exception
             Button_Update.Tooltip = String.Empty
         End Try
@@ -200,9 +200,9 @@ Partial Public NotInheritable Class IconFactory
             Dim InstalledSize As Integer = CInt(GetInstalledSize())
             ' Zero or less falls back to the size passed to the constructor.
             If InstalledSize > 0 Then
-                Label_Size.Text = FileEditor.es(CLng(InstalledSize))
+                Label_Size.Text = FileEditor.FormatBytes(CLng(InstalledSize))
             Else
-                Label_Size.Text = FileEditor.es(Metalength)
+                Label_Size.Text = FileEditor.FormatBytes(Metalength)
             End If
             Label_Version.Text = GetDisplayVersion()
             If Label_Developer.Text.ToLower() = "brinetra" Then
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class IconFactory
                 End If
             End If
         Else
-            Label_Size.Text = FileEditor.es(Metalength)
+            Label_Size.Text = FileEditor.FormatBytes(Metalength)
             Label_Version.Text = "N/A"
             Label_LastAccessTime.Text = "N/A"
         End If
@@ -273,11 +273,11 @@ Partial Public NotInheritable Class IconFactory
         Dim Item As IO.FileInfo
         For Each Item In Directory.GetFiles()
             Total += Item.Length
-            FileEditor.er()
+            FileEditor.DoEvents()
         Next
         For Each SubDirectory As DirectoryInfo In Directory.GetDirectories()
             Total += GetDirectorySize(SubDirectory)
-            FileEditor.er()
+            FileEditor.DoEvents()
         Next
         Return Total
     End Function
@@ -437,7 +437,7 @@ Partial Public NotInheritable Class IconFactory
                                 IsResolving = True
                                 Label_Uninstalling.Text = "Running Game....."
                                 Panel_Unlinstalling.Visible = True
-                                FileEditor.er()
+                                FileEditor.DoEvents()
                                 BackgroundWorker_RUN.RunWorkerAsync(StartInfo)
                             End If
                         End If
@@ -484,14 +484,14 @@ Partial Public NotInheritable Class IconFactory
                         isGrading = True
                         Label_Uninstalling.Text = "Uninstalling Game....."
                         Panel_Unlinstalling.Visible = True
-                        FileEditor.er()
+                        FileEditor.DoEvents()
                         BackgroundWorker_Uninstall.RunWorkerAsync(StartInfo)
                         Dim Ticks As Integer = 0
                         Dim Counter As Integer = 0
                         Dim Dots As Integer = 0
                         ' isGrading is cleared only by RunWorkerCompleted, which runs on the
                         ' UI thread. This loop blocks that thread, so the completion can only
-                        ' arrive through the periodic FileEditor.er call. Without it the
+                        ' arrive through the periodic FileEditor.DoEvents call. Without it the
                         ' loop never ends.
                         While isGrading
                             ' Every 100000 passes the dot count steps 1, 2, 3, 4, 5, then back
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class IconFactory
                             End If
                             If Ticks >= 1000 Then
                                 Ticks = 0
-                                FileEditor.er()
+                                FileEditor.DoEvents()
                             End If
                             Ticks += 1
                             Counter += 1
@@ -538,7 +538,7 @@ Partial Public NotInheritable Class IconFactory
         isGrading = False
         Label_Uninstalling.Text = "Uninstalling Game....."
         Panel_Unlinstalling.Visible = False
-        FileEditor.er()
+        FileEditor.DoEvents()
         RefreshState()
     End Sub
 
@@ -562,7 +562,7 @@ Partial Public NotInheritable Class IconFactory
         ' The text is reset to the designer default shared with the uninstall overlay.
         Label_Uninstalling.Text = "Uninstalling Game....."
         Panel_Unlinstalling.Visible = False
-        FileEditor.er()
+        FileEditor.DoEvents()
         If TypeOf e.Result Is Exception Then
             Dim Result As DialogResult = MessageBox.Show(CType(e.Result, Exception).Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If

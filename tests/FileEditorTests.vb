@@ -52,8 +52,8 @@ Public Class FileEditorTests
     Public Sub HexAndBytesConvertBothWays()
         Assert.Equal(New Byte() {&HA, &H1B, &HFF}, FileEditor.ResolveProcess("0A1bFF", False))
         Assert.Equal(New Byte() {&HFF, &H1B, &HA}, FileEditor.ResolveProcess("0A1BFF", True))
-        ' The separator that en drops is a hidden text; BitConverter puts "-" between the bytes.
-        Assert.Equal("0A1BFF", FileEditor.en(New Byte() {&HA, &H1B, &HFF}).Replace("-", ""))
+        ' The separator that BytesToHex drops is a hidden text; BitConverter puts "-" between the bytes.
+        Assert.Equal("0A1BFF", FileEditor.BytesToHex(New Byte() {&HA, &H1B, &HFF}).Replace("-", ""))
     End Sub
 
     <Fact>
@@ -118,7 +118,7 @@ Public Class FileEditorTests
     <Fact>
     Public Sub FormatBytesFallsBackToThePlainCount()
         ' Its unit texts are hidden strings, so formatting reaches the code's own handler: the plain number.
-        Assert.Equal("1536", FileEditor.es(1536))
+        Assert.Equal("1536", FileEditor.FormatBytes(1536))
     End Sub
 
     <Fact>

@@ -38,7 +38,7 @@ Public Class PackageTests
             Dim Tile As New IconFactory(New System.Drawing.Bitmap(1, 1), "Test Editor", "", "", 4096, Info)
             Assert.Equal("Run", Tile.Button_InstallRun.Text)
             Assert.Equal("1.0.0.0", Tile.Label_Version.Text)
-            Assert.Equal(FileEditor.es(New System.IO.FileInfo(Exe).Length), Tile.Label_Size.Text)
+            Assert.Equal(FileEditor.FormatBytes(New System.IO.FileInfo(Exe).Length), Tile.Label_Size.Text)
             Assert.Contains(Tile.Button_Uninstall, Tile.Button_InstallRun.SubItems.Cast(Of Object)())
             Assert.True(IconFactory.IsInstalled("Test Editor"))
             Assert.True(System.IO.File.Exists(Path.Combine(Folder, "Uninstall.exe")))
