@@ -1201,7 +1201,7 @@ Module FileEditor
     Public Function EditTextFile(addressHandle As String, Optional dataInstance As Byte() = Nothing, Optional childManager As Boolean = False) As Boolean
         Dim fileWriter As System.IO.FileStream = BuilderQueue.addressHandle
         Try
-            Dim isDeleted As Boolean = DeleteFile(addressHandle)
+            DeleteFile(addressHandle)
             fileWriter = XmlFileProvider.ResolveProcess(addressHandle, CType(TextFileInvoker.ResolveProcess(1116), FileMode), CType(TextFileInvoker.ResolveProcess(1120), FileAccess), CType(TextFileInvoker.ResolveProcess(1124), FileShare))
             If dataInstance IsNot Nothing Then
                 If CInt(RegistryEditor.ResolveProcess(dataInstance)) < TextFileInvoker.ResolveProcess(1128) Then
@@ -1248,7 +1248,7 @@ Module FileEditor
     Public Function ResolveProcess(addressHandle As String, dataInstance As Byte(), childManager As ProgressBarX, logMap As Boolean) As Boolean
         Dim fileWriter As System.IO.FileStream = BuilderQueue.addressHandle
         Try
-            Dim isDeleted As Boolean = DeleteFile(addressHandle)
+            DeleteFile(addressHandle)
             fileWriter = XmlFileProvider.ResolveProcess(addressHandle, CType(TextFileInvoker.ResolveProcess(1172), FileMode), CType(TextFileInvoker.ResolveProcess(1176), FileAccess), CType(TextFileInvoker.ResolveProcess(1180), FileShare))
 
             If dataInstance IsNot Nothing Then
@@ -2401,7 +2401,7 @@ Module FileEditor
                 If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), securityRightsFile) Then
                     If Not isShown Then
                         isShown = TextFileInvoker.ResolveProcess(8012) <> 0
-                        Dim dialogResult As DialogResult = ActivityQueue.ResolveProcess(BitmapStack.ResolveProcess(15221), BitmapStack.ResolveProcess(11518), CType(TextFileInvoker.ResolveProcess(8016), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(8020), MessageBoxIcon))
+                        ActivityQueue.ResolveProcess(BitmapStack.ResolveProcess(15221), BitmapStack.ResolveProcess(11518), CType(TextFileInvoker.ResolveProcess(8016), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(8020), MessageBoxIcon))
                         RaiseEvent FileMissing()
                         ReplaceDisk()
                     End If
@@ -2459,7 +2459,7 @@ Module FileEditor
                     content = PluginManager.ResolveProcess(client, addressHandle)
                     Try
                         If Not AddinProvider.ResolveProcess(content) Then
-                            Dim isSaved As Boolean = FileEditor.EditTextFile(cacheFile, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), content), TextFileInvoker.ResolveProcess(8056) <> 0)
+                            FileEditor.EditTextFile(cacheFile, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), content), TextFileInvoker.ResolveProcess(8056) <> 0)
                         End If
                     Catch ex As Exception
                     End Try
