@@ -266,7 +266,7 @@ Partial Public NotInheritable Class DialogDictionary
                         ' InvalidOperationException when it changes during enumeration.
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)) Then
 
-                            If FileEditor.ResolveProcess(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).ResolveProcess(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
+                            If FileEditor.WriteFileBytes(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).ResolveProcess(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
                                 ' DIA keeps the default from ActivitySerializer unless this call
                                 ' returns True.
                                 DIA = OutlineFactory.ResolveProcess(tDir)
@@ -526,7 +526,7 @@ Partial Public NotInheritable Class DialogDictionary
     Public Shared Function ResolveProcess(ByVal address As String, ByVal keepExtension As Boolean) As String
         Dim cacheName As String = FileEditor.BytesToHex(New FileEditor.ActivityStack().ResolveProcess(Encoding.UTF8.GetBytes(address)))
         If keepExtension Then cacheName &= Path.GetExtension(address)
-        Return FileEditor.ResolveProcess() & cacheName
+        Return FileEditor.GetWorkingFolder() & cacheName
     End Function
 
     ''' <summary>

@@ -136,13 +136,13 @@ Partial Public NotInheritable Class DialogDictionary
                             Destination = SelectionSettings.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10646)), ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10679))), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10712)))
                             ' The download goes to SaveFile first. Its bytes are read back into
                             ' SaveBury and only then written to the path the user chose.
-                            If FileEditor.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
+                            If FileEditor.DownloadFile(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
                                 Dim SaveBury As Byte() = ServerConverter.addressHandle
-                                If FileEditor.ResolveProcess(SaveFile, SaveBury, CLng(TextFileInvoker.ResolveProcess(6512))) Then
+                                If FileEditor.ReadFileBytes(SaveFile, SaveBury, CLng(TextFileInvoker.ResolveProcess(6512))) Then
                                     Dim Delete As Boolean = FileEditor.DeleteFile(SaveFile)
                                     ' Progress is handed to the writer here, so the bar must
                                     ' already exist before this call.
-                                    If FileEditor.ResolveProcess(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
+                                    If FileEditor.WriteFileBytes(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
                                         Progress.ResolveProcess = TextFileInvoker.ResolveProcess(6520)
                                         Dim ResolveBoo As DialogResult = ActivityQueue.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10803)), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
                                         IconResolver.ResolveProcess(BookmarkFactory.ResolveProcess())

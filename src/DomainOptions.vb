@@ -65,7 +65,7 @@ Public NotInheritable Class DomainOptions
 
             Dim header As String = SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(3045), PcitureSet.ResolveProcess(), BitmapStack.ResolveProcess(3138))
             header = MemorySite.ResolveProcess(header, BitmapStack.ResolveProcess(3185), DockingPaneConverter.ResolveProcess(PartitionToken.ResolveProcess(EditorLoader.ResolveProcess())), BitmapStack.ResolveProcess(3246))
-            Dim written As Boolean = FileEditor.EditTextFile(logPath, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), header), TextFileInvoker.ResolveProcess(2384))
+            Dim written As Boolean = FileEditor.WriteFileBytes(logPath, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), header), TextFileInvoker.ResolveProcess(2384))
         End If
 
     End Sub
@@ -115,7 +115,7 @@ Public NotInheritable Class DomainOptions
             If AddinProvider.ResolveProcess(path) = False Then
                 If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), path) = True Then
                     Dim content() As Byte = Nothing
-                    If FileEditor.ResolveProcess(path, content, TextFileInvoker.ResolveProcess(2388)) = True Then
+                    If FileEditor.ReadFileBytes(path, content, TextFileInvoker.ResolveProcess(2388)) = True Then
                         If content IsNot Nothing Then
                             If RegistryEditor.ResolveProcess(content) > TextFileInvoker.ResolveProcess(2392) Then
                                 Return AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), content)

@@ -1352,7 +1352,7 @@ Public NotInheritable Class EndianIO
                         Dim data() As Byte = ServerConverter.addressHandle
                         ' On success the file just read back is deleted, and the writer moves to
                         ' a new path with deleteOnClose set, so later writes go to a new file.
-                        If FileEditor.ResolveProcess(filePath, data, CLng(TextFileInvoker.ResolveProcess(8756))) Then
+                        If FileEditor.ReadFileBytes(filePath, data, CLng(TextFileInvoker.ResolveProcess(8756))) Then
                             Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
                             mode = CType(TextFileInvoker.ResolveProcess(8760), StreamMode)
                             filePath = DomainAttribute.ResolveProcess()
@@ -1374,7 +1374,7 @@ Public NotInheritable Class EndianIO
                         Return StoreFactory.ResolveProcess(bufferStream)
                     ElseIf CInt(mode) = TextFileInvoker.ResolveProcess(8792) Then
                         Dim data() As Byte = ServerConverter.addressHandle
-                        If FileEditor.ResolveProcess(baseStream, data) Then Return data
+                        If FileEditor.ReadStreamBytes(baseStream, data) Then Return data
                     End If
                 End If
             Catch ex As Exception

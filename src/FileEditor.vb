@@ -22,7 +22,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">File path</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String) As FileVersionInfo
+    Public Function GetVersionInfo(addressHandle As String) As FileVersionInfo
         Return XmlFileToken.ResolveProcess(addressHandle)
     End Function
 
@@ -33,10 +33,10 @@ Module FileEditor
     ''' <param name="dataInstance">Server version</param>
     ''' <param name="childManager">Version found in the file</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, dataInstance As String, Optional ByRef childManager As String = Nothing) As DomainToken
+    Public Function CompareVersion(addressHandle As String, dataInstance As String, Optional ByRef childManager As String = Nothing) As DomainToken
         Dim dataFile As DomainToken = CType(TextFileInvoker.ResolveProcess(28), DomainToken)
         Try
-            Dim versionInfo As FileVersionInfo = ResolveProcess(addressHandle)
+            Dim versionInfo As FileVersionInfo = GetVersionInfo(addressHandle)
             If versionInfo IsNot Nothing Then
                 childManager = PartitionContext.ResolveProcess(versionInfo)
                 If PluginProvider.ResolveProcess(SelectionContext.ResolveProcess(childManager, BitmapStack.ResolveProcess(485), ""), SelectionContext.ResolveProcess(dataInstance, BitmapStack.ResolveProcess(485), ""), TextFileInvoker.ResolveProcess(32) <> 0) = 0 Then
@@ -59,10 +59,10 @@ Module FileEditor
     ''' <param name="dataInstance">Server version</param>
     ''' <param name="childManager">Version found in the file</param>
     ''' <returns></returns>
-    Public Function ReplaceDisk(addressHandle As String, dataInstance As String, Optional ByRef childManager As String = Nothing) As DomainToken
+    Public Function CompareProductVersion(addressHandle As String, dataInstance As String, Optional ByRef childManager As String = Nothing) As DomainToken
         Dim dataFile As DomainToken = CType(TextFileInvoker.ResolveProcess(64), DomainToken)
         Try
-            Dim versionInfo As FileVersionInfo = ResolveProcess(addressHandle)
+            Dim versionInfo As FileVersionInfo = GetVersionInfo(addressHandle)
             If versionInfo IsNot Nothing Then
                 childManager = ConditionOptions.ResolveProcess(versionInfo)
                 If PluginProvider.ResolveProcess(SelectionContext.ResolveProcess(ConditionOptions.ResolveProcess(versionInfo), BitmapStack.ResolveProcess(485), ""), SelectionContext.ResolveProcess(dataInstance, BitmapStack.ResolveProcess(485), ""), TextFileInvoker.ResolveProcess(68) <> 0) = 0 Then
@@ -109,7 +109,7 @@ Module FileEditor
     '''     Sets the attributes of an existing directory
     ''' </summary>
     ''' <param name="addressHandle">Directory path</param>
-    Public Sub ReplaceDisk(addressHandle As String)
+    Public Sub SetDirectoryAttributes(addressHandle As String)
         Try
             If TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), addressHandle) Then
                 ClientInvoker.ResolveProcess(Client.ResolveProcess(addressHandle), CType(TextFileInvoker.ResolveProcess(120), FileAttributes))
@@ -268,7 +268,7 @@ Module FileEditor
     ''' <param name="idPosition">Secure timer value</param>
     ''' <param name="previousValues">Exception</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, dataInstance As String, ByRef childManager As String, logMap As Long, idPosition As Long, ByRef previousValues As Exception) As Boolean
+    Public Function CheckLogin(addressHandle As String, dataInstance As String, ByRef childManager As String, logMap As Long, idPosition As Long, ByRef previousValues As Exception) As Boolean
         Dim client As WebClient = VectorDictionary.addressHandle
         Try
             If IsNetworkAvailable(BitmapStack.ResolveProcess(666)) Then
@@ -346,7 +346,7 @@ Module FileEditor
     '''     Gets the working folder of the launcher
     ''' </summary>
     ''' <returns></returns>
-    Public Function ResolveProcess() As String
+    Public Function GetWorkingFolder() As String
         Dim folderPath As String = addressHandle
         If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), folderPath) Then
             ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), folderPath)
@@ -420,7 +420,7 @@ Module FileEditor
     ''' <param name="addressHandle">Package path</param>
     ''' <param name="dataInstance">Time stamp to compare with</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, dataInstance As Long) As QueueAttribute
+    Public Function CheckPackageTimeStamp(addressHandle As String, dataInstance As Long) As QueueAttribute
         Dim package As EndianIO.EndianReader = Nothing
         Try
             package = New EndianIO.EndianReader(addressHandle, TextFileInvoker.ResolveProcess(340) <> 0, TextFileInvoker.ResolveProcess(344) <> 0)
@@ -459,13 +459,13 @@ Module FileEditor
     ''' <returns></returns>
     Public ReadOnly Property SecureDeploymentPath As String
         Get
-            Return ConditionEditor.ResolveProcess(ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1408)))
+            Return ConditionEditor.ResolveProcess(GetWorkingFolder(), RebuildProcess(BitmapStack.ResolveProcess(1408)))
         End Get
     End Property
 
     Public ReadOnly Property AlternateDeploymentPath As String
         Get
-            Return ConditionEditor.ResolveProcess(ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1441)))
+            Return ConditionEditor.ResolveProcess(GetWorkingFolder(), RebuildProcess(BitmapStack.ResolveProcess(1441)))
         End Get
     End Property
 
@@ -491,7 +491,7 @@ Module FileEditor
         Return ResolveProcess(DirectoryAttribute.ResolveProcess(ProjectSerializer.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(404), CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(408) <> 0)
     End Function
 
-    Public Function DisposeXmlFile(addressHandle As String) As String
+    Public Function GetFileNameFromPath(addressHandle As String) As String
         If Not AddinProvider.ResolveProcess(addressHandle) Then
             If PcitureResolver.ResolveProcess(addressHandle, BitmapStack.ResolveProcess(1300)) Then
                 Dim separators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(412))
@@ -1043,7 +1043,7 @@ Module FileEditor
     ''' <param name="addressHandle">Stream</param>
     ''' <param name="dataInstance">Byte array to write the result to</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Stream, ByRef dataInstance As Byte()) As Boolean
+    Public Function ReadStreamBytes(addressHandle As Stream, ByRef dataInstance As Byte()) As Boolean
         Try
             Dim position As Long = ActivatorList.ResolveProcess(addressHandle)
             TemplateContext.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(992))
@@ -1065,7 +1065,7 @@ Module FileEditor
     ''' <param name="dataInstance">Byte array to write the result to</param>
     ''' <param name="childManager">File position to start reading at</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, ByRef dataInstance As Byte(), Optional childManager As Long = 0) As Boolean
+    Public Function ReadFileBytes(addressHandle As String, ByRef dataInstance As Byte(), Optional childManager As Long = 0) As Boolean
         Dim fileReader As System.IO.FileStream = BuilderQueue.addressHandle
         Dim bytes As List(Of Byte) = WindowLoader.ResolveProcess()
         Try
@@ -1108,7 +1108,7 @@ Module FileEditor
     ''' <param name="addressHandle">Zipped byte array</param>
     ''' <param name="dataInstance">Unzipped byte array</param>
     ''' <returns></returns>
-    Public Function ListServer(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
+    Public Function GZipDecompress(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
         Dim inputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
         Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
         Try
@@ -1164,7 +1164,7 @@ Module FileEditor
     ''' <param name="addressHandle">Not zipped byte array</param>
     ''' <param name="dataInstance">Zipped byte array</param>
     ''' <returns></returns>
-    Public Function ShowConnection(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
+    Public Function GZipCompress(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
         Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
         Try
             PathStack.ResolveProcess(outputStream, TextFileInvoker.ResolveProcess(1096))
@@ -1198,7 +1198,7 @@ Module FileEditor
     ''' <param name="dataInstance">Bytes to write</param>
     ''' <param name="childManager">Sets the file attributes after writing</param>
     ''' <returns></returns>
-    Public Function EditTextFile(addressHandle As String, Optional dataInstance As Byte() = Nothing, Optional childManager As Boolean = False) As Boolean
+    Public Function WriteFileBytes(addressHandle As String, Optional dataInstance As Byte() = Nothing, Optional childManager As Boolean = False) As Boolean
         Dim fileWriter As System.IO.FileStream = BuilderQueue.addressHandle
         Try
             DeleteFile(addressHandle)
@@ -1245,7 +1245,7 @@ Module FileEditor
     ''' <param name="childManager">Progress bar indicator</param>
     ''' <param name="logMap">Sets the file attributes after writing</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, dataInstance As Byte(), childManager As ProgressBarX, logMap As Boolean) As Boolean
+    Public Function WriteFileBytes(addressHandle As String, dataInstance As Byte(), childManager As ProgressBarX, logMap As Boolean) As Boolean
         Dim fileWriter As System.IO.FileStream = BuilderQueue.addressHandle
         Try
             DeleteFile(addressHandle)
@@ -1309,7 +1309,7 @@ Module FileEditor
     ''' <param name="dataInstance">File id</param>
     ''' <param name="childManager">Bytes to write</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As STFSContentPackage, dataInstance As Integer, childManager As Byte()) As Boolean
+    Public Function WritePackageFile(addressHandle As STFSContentPackage, dataInstance As Integer, childManager As Byte()) As Boolean
         If addressHandle IsNot Nothing Then
             Try
                 If ServerFactory.ResolveProcess(addressHandle) Then
@@ -1408,7 +1408,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Current image size</param>
     ''' <returns></returns>
-    Public Function ListServer(addressHandle As Size) As Size
+    Public Function GetWindowSize(addressHandle As Size) As Size
         Dim windowSize As Size = Nothing
         Try
             windowSize = New Size(Control.ResolveProcess(addressHandle) + TextFileInvoker.ResolveProcess(1308), EditorOptions.ResolveProcess(addressHandle) + TextFileInvoker.ResolveProcess(1312))
@@ -1419,7 +1419,7 @@ Module FileEditor
         Return windowSize
     End Function
 
-    Public Function ShowConnection(addressHandle As String) As String
+    Public Function MaskWords(addressHandle As String) As String
         If Not AddinProvider.ResolveProcess(addressHandle) Then
             Dim wordList As String = RebuildProcess(BitmapStack.ResolveProcess(2277))
             Dim separators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(1324))
@@ -1427,7 +1427,7 @@ Module FileEditor
             Dim parts As String() = IconSite.ResolveProcess(wordList, separators)
             For index As Integer = TextFileInvoker.ResolveProcess(1340) To parts.Count() - TextFileInvoker.ResolveProcess(1336) Step TextFileInvoker.ResolveProcess(1344)
                 If PcitureResolver.ResolveProcess(AspectCollection.ResolveProcess(addressHandle), AspectCollection.ResolveProcess(parts(index))) Then
-                    addressHandle = CloneIcon(addressHandle, parts(index), BitmapStack.ResolveProcess(2655))
+                    addressHandle = MaskWord(addressHandle, parts(index), BitmapStack.ResolveProcess(2655))
                 End If
                 DoEvents()
             Next
@@ -1435,7 +1435,7 @@ Module FileEditor
         Return addressHandle
     End Function
 
-    Public Function CloneIcon(addressHandle As String, dataInstance As String, childManager As String) As String
+    Public Function MaskWord(addressHandle As String, dataInstance As String, childManager As String) As String
         Try
             If Not AddinProvider.ResolveProcess(addressHandle) Then
                 If Not AddinProvider.ResolveProcess(dataInstance) Then
@@ -1571,7 +1571,7 @@ Module FileEditor
         End If
     End Function
 
-    Public Function CloseControl(addressHandle As String, dataInstance As String, childManager As String, logMap As String, idPosition As Boolean) As Boolean
+    Public Function DownloadFile(addressHandle As String, dataInstance As String, childManager As String, logMap As String, idPosition As Boolean) As Boolean
         Dim cacheFile As String = DialogDictionary.ResolveProcess(childManager, TextFileInvoker.ResolveProcess(1452) <> 0)
         If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile) Then
             MenuItemEditor.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile, dataInstance)
@@ -1607,7 +1607,7 @@ Module FileEditor
         End If
     End Function
 
-    Public Function ResolveProcess(addressHandle As String, dataInstance As String, childManager As String, logMap As Integer, idPosition As Boolean) As Boolean
+    Public Function DownloadFile(addressHandle As String, dataInstance As String, childManager As String, logMap As Integer, idPosition As Boolean) As Boolean
         Dim cacheFile As String = DialogDictionary.ResolveProcess(childManager, TextFileInvoker.ResolveProcess(1524) <> 0)
         If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile) Then
             MenuItemEditor.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile, dataInstance)
@@ -1713,7 +1713,7 @@ Module FileEditor
             If addressHandle IsNot Nothing Then
                 IconAttribute.ResolveProcess(addressHandle, tempFile)
                 Dim fileData As Byte() = ServerConverter.addressHandle
-                If ResolveProcess(tempFile, fileData, CLng(TextFileInvoker.ResolveProcess(1732))) Then
+                If ReadFileBytes(tempFile, fileData, CLng(TextFileInvoker.ResolveProcess(1732))) Then
                     Try
                         GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), tempFile)
                     Catch ex As Exception
@@ -2448,7 +2448,7 @@ Module FileEditor
                 Dim lastWrite As Date = ToolboxSerializer.ResolveProcess(VectorProvider.ResolveProcess(cacheFile))
                 If BuilderInfo.ResolveProcess(EmulatorSet.ResolveProcess(lastWrite, TextFileInvoker.fb(8040)), PathHelper.ResolveProcess()) > TextFileInvoker.ResolveProcess(8048) Then
                     Dim data As Byte() = ServerConverter.addressHandle
-                    If FileEditor.ResolveProcess(cacheFile, data, CLng(TextFileInvoker.ResolveProcess(8052))) Then
+                    If FileEditor.ReadFileBytes(cacheFile, data, CLng(TextFileInvoker.ResolveProcess(8052))) Then
                         Return AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), data)
                     End If
                 End If
@@ -2459,7 +2459,7 @@ Module FileEditor
                     content = PluginManager.ResolveProcess(client, addressHandle)
                     Try
                         If Not AddinProvider.ResolveProcess(content) Then
-                            FileEditor.EditTextFile(cacheFile, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), content), TextFileInvoker.ResolveProcess(8056) <> 0)
+                            FileEditor.WriteFileBytes(cacheFile, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), content), TextFileInvoker.ResolveProcess(8056) <> 0)
                         End If
                     Catch ex As Exception
                     End Try
@@ -2483,7 +2483,7 @@ Module FileEditor
                 Dim lastWrite As Date = ToolboxSerializer.ResolveProcess(VectorProvider.ResolveProcess(cacheFile))
                 If BuilderInfo.ResolveProcess(EmulatorSet.ResolveProcess(lastWrite, TextFileInvoker.fb(8064)), PathHelper.ResolveProcess()) > TextFileInvoker.ResolveProcess(8072) Then
                     Dim data As Byte() = ServerConverter.addressHandle
-                    If FileEditor.ResolveProcess(cacheFile, data, CLng(TextFileInvoker.ResolveProcess(8076))) Then
+                    If FileEditor.ReadFileBytes(cacheFile, data, CLng(TextFileInvoker.ResolveProcess(8076))) Then
                         Return AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), data)
                     End If
                 End If

@@ -21,6 +21,6 @@ Public NotInheritable Class RegistryType
     ''' Writes the entry's bytes to path, showing the write on progress.
     ''' </summary>
     Public Function ResolveProcess(ByVal path As String, ByVal progress As PaneQueue, ByVal flag As Boolean) As Boolean
-        Return FileEditor.ResolveProcess(path, ResolveProcess(), progress, flag)
+        Return FileEditor.WriteFileBytes(path, ResolveProcess(), progress, flag)
     End Function
 End Class

@@ -211,7 +211,7 @@ Partial Public NotInheritable Class IconFactory
                 ' the installed version text. ExternalDownload is not in the list at this
                 ' point, because the Run branch skipped that block, so inserting it cannot
                 ' duplicate it. Uninstall ends up last.
-                If FileEditor.ResolveProcess(ExePath, ServerInfo(0), Message) <> 0 Then
+                If FileEditor.CompareVersion(ExePath, ServerInfo(0), Message) <> 0 Then
                     Label_Version.Text = Message
                     Button_InstallRun.SubItems.Insert(0, Button_Update)
                     Button_InstallRun.SubItems.Insert(1, Button_ExternalDownload)

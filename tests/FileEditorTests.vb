@@ -33,16 +33,16 @@ Public Class FileEditorTests
     <Fact>
     Public Sub VersionCompareAgainstTheFilesVersion()
         Dim Found As String = Nothing
-        Assert.Equal(FileEditor.DomainToken.addressHandle, FileEditor.ResolveProcess(ProgramPath, "1.0.0.0", Found))
+        Assert.Equal(FileEditor.DomainToken.addressHandle, FileEditor.CompareVersion(ProgramPath, "1.0.0.0", Found))
         Assert.Equal("1.0.0.0", Found)
-        Assert.Equal(FileEditor.DomainToken.childManager, FileEditor.ResolveProcess(ProgramPath, "2.0.0.0", Found))
-        Assert.Equal(FileEditor.DomainToken.dataInstance, FileEditor.ResolveProcess(ProgramPath, "0.9.0.0", Found))
+        Assert.Equal(FileEditor.DomainToken.childManager, FileEditor.CompareVersion(ProgramPath, "2.0.0.0", Found))
+        Assert.Equal(FileEditor.DomainToken.dataInstance, FileEditor.CompareVersion(ProgramPath, "0.9.0.0", Found))
     End Sub
 
     <Fact>
     Public Sub VersionCompareOfAMissingFileIsUnknown()
         Dim Found As String = "untouched"
-        Assert.Equal(FileEditor.DomainToken.logMap, FileEditor.ResolveProcess(TempPath("missing.exe"), "1.0.0.0", Found))
+        Assert.Equal(FileEditor.DomainToken.logMap, FileEditor.CompareVersion(TempPath("missing.exe"), "1.0.0.0", Found))
         Assert.Equal("untouched", Found)
     End Sub
 
@@ -100,16 +100,16 @@ Public Class FileEditorTests
         Dim Original As Byte() = Pattern(20000)
         Dim Zipped As Byte() = Nothing
         Dim Unzipped As Byte() = Nothing
-        Assert.True(FileEditor.ShowConnection(Original, Zipped))
+        Assert.True(FileEditor.GZipCompress(Original, Zipped))
         Assert.Equal(New Byte() {&H1F, &H8B}, Zipped.Take(2).ToArray())
-        Assert.True(FileEditor.ListServer(Zipped, Unzipped))
+        Assert.True(FileEditor.GZipDecompress(Zipped, Unzipped))
         Assert.Equal(Original, Unzipped)
     End Sub
 
     <Fact>
     Public Sub GZipOfDataThatIsNotZippedFails()
         Dim Unzipped As Byte() = New Byte() {1}
-        Assert.False(FileEditor.ListServer(Encoding.ASCII.GetBytes("not a gzip stream"), Unzipped))
+        Assert.False(FileEditor.GZipDecompress(Encoding.ASCII.GetBytes("not a gzip stream"), Unzipped))
         Assert.Null(Unzipped)
     End Sub
 
@@ -137,19 +137,19 @@ Public Class FileEditorTests
         Dim Data As Byte() = Pattern(10000)
         Using Bar As New ProgressBarX()
             Try
-                Assert.True(FileEditor.ResolveProcess(FilePath, Data, Bar, False))
+                Assert.True(FileEditor.WriteFileBytes(FilePath, Data, Bar, False))
                 Assert.Equal(Data.Length, Bar.Maximum)
                 Assert.Equal(Data.Length, Bar.Value)
                 Assert.Equal(Data, System.IO.File.ReadAllBytes(FilePath))
 
                 Dim ReadBack As Byte() = Nothing
-                Assert.True(FileEditor.ResolveProcess(FilePath, ReadBack))
+                Assert.True(FileEditor.ReadFileBytes(FilePath, ReadBack))
                 Assert.Equal(Data, ReadBack)
-                Assert.True(FileEditor.ResolveProcess(FilePath, ReadBack, 4100L))
+                Assert.True(FileEditor.ReadFileBytes(FilePath, ReadBack, 4100L))
                 Assert.Equal(Data.Skip(4100).ToArray(), ReadBack)
 
                 ' A short write replaces the longer file rather than overwriting its start.
-                Assert.True(FileEditor.ResolveProcess(FilePath, New Byte() {1, 2, 3}, Bar, False))
+                Assert.True(FileEditor.WriteFileBytes(FilePath, New Byte() {1, 2, 3}, Bar, False))
                 Assert.Equal(3, Bar.Value)
                 Assert.Equal(New Byte() {1, 2, 3}, System.IO.File.ReadAllBytes(FilePath))
             Finally
@@ -161,11 +161,11 @@ Public Class FileEditorTests
     <Fact>
     Public Sub MissingFilesAndFoldersFail()
         Dim ReadBack As Byte() = New Byte() {1}
-        Assert.False(FileEditor.ResolveProcess(TempPath("missing.bin"), ReadBack))
+        Assert.False(FileEditor.ReadFileBytes(TempPath("missing.bin"), ReadBack))
         Assert.Null(ReadBack)
         Dim InMissingFolder As String = Path.Combine(TempPath("no-folder"), "data.bin")
         Using Bar As New ProgressBarX()
-            Assert.False(FileEditor.ResolveProcess(InMissingFolder, New Byte() {1, 2, 3}, Bar, False))
+            Assert.False(FileEditor.WriteFileBytes(InMissingFolder, New Byte() {1, 2, 3}, Bar, False))
         End Using
         Assert.False(System.IO.File.Exists(InMissingFolder))
     End Sub

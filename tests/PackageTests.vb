@@ -19,7 +19,7 @@ Public Class PackageTests
     Public Sub CachePathOfAnAddress()
         Dim Address As String = "http://127.0.0.1/list/editors.txt"
         Dim Cache As String = DialogDictionary.ResolveProcess(Address, False)
-        Assert.StartsWith(FileEditor.ResolveProcess(), Cache)
+        Assert.StartsWith(FileEditor.GetWorkingFolder(), Cache)
         Assert.Equal(Cache, DialogDictionary.ResolveProcess(Address, False))
         Assert.NotEqual(Cache, DialogDictionary.ResolveProcess(Address & "2", False))
         Assert.EndsWith(".txt", DialogDictionary.ResolveProcess(Address, True))
