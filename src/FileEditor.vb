@@ -83,7 +83,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Array of color values</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Byte()) As Color
+    Public Function ColorFromBytes(addressHandle As Byte()) As Color
         If addressHandle IsNot Nothing Then
             If addressHandle.Count() > TextFileInvoker.ResolveProcess(100) Then
                 Return ConnectionInvoker.ResolveProcess(addressHandle(TextFileInvoker.ResolveProcess(104)), addressHandle(TextFileInvoker.ResolveProcess(108)), addressHandle(TextFileInvoker.ResolveProcess(112)))
@@ -478,8 +478,8 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Number</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Long) As Byte()
-        Return ResolveProcess(DirectoryAttribute.ResolveProcess(PartitionHelper.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(396), CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(400) <> 0)
+    Public Function NumberToBytes(addressHandle As Long) As Byte()
+        Return HexToBytes(DirectoryAttribute.ResolveProcess(PartitionHelper.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(396), CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(400) <> 0)
     End Function
 
     ''' <summary>
@@ -487,8 +487,8 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Number</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Integer) As Byte()
-        Return ResolveProcess(DirectoryAttribute.ResolveProcess(ProjectSerializer.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(404), CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(408) <> 0)
+    Public Function NumberToBytes(addressHandle As Integer) As Byte()
+        Return HexToBytes(DirectoryAttribute.ResolveProcess(ProjectSerializer.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(404), CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(408) <> 0)
     End Function
 
     Public Function GetFileNameFromPath(addressHandle As String) As String
@@ -531,9 +531,9 @@ Module FileEditor
     ''' <param name="addressHandle">Byte array to transform</param>
     ''' <param name="dataInstance">Transformed byte array</param>
     ''' <returns></returns>
-    Private Function EncryptData(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
+    Private Function DecryptText(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
         Try
-            addressHandle = SymbolQueue.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(ReplaceDisk(addressHandle), BitmapStack.ResolveProcess(1487), BitmapStack.ResolveProcess(1490)), BitmapStack.ResolveProcess(1493), BitmapStack.ResolveProcess(1496)), BitmapStack.ResolveProcess(1466), ""))
+            addressHandle = SymbolQueue.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(BytesToString(addressHandle), BitmapStack.ResolveProcess(1487), BitmapStack.ResolveProcess(1490)), BitmapStack.ResolveProcess(1493), BitmapStack.ResolveProcess(1496)), BitmapStack.ResolveProcess(1466), ""))
             Dim rijndael As RijndaelManaged = OptionsSet.ResolveProcess()
             PcitureDesigner.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(428), PaddingMode))
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(432))
@@ -587,7 +587,7 @@ Module FileEditor
     ''' <param name="addressHandle">Byte array to transform</param>
     ''' <param name="dataInstance">Transformed byte array</param>
     ''' <returns></returns>
-    Private Function ReplaceDisk(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
+    Private Function EncryptText(addressHandle As Byte(), ByRef dataInstance As Byte()) As Boolean
         Try
             Dim rijndael As RijndaelManaged = OptionsSet.ResolveProcess()
             PcitureDesigner.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(492), PaddingMode))
@@ -644,8 +644,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(556))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(560))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(564), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(568) <> 0))
-            MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(572) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(568) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(572) <> 0))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -700,8 +700,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(624))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(628))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(632), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(636) <> 0))
-            MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(640) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(636) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(640) <> 0))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -761,12 +761,12 @@ Module FileEditor
     ''' <param name="addressHandle">Text to transform</param>
     ''' <param name="dataInstance">Transformed text</param>
     ''' <returns></returns>
-    Public Function ReplaceDisk(addressHandle As String, ByRef dataInstance As String) As Boolean
+    Public Function DecryptText(addressHandle As String, ByRef dataInstance As String) As Boolean
         Try
             If Not AddinProvider.ResolveProcess(addressHandle) Then
                 Dim key As Byte() = ServerConverter.addressHandle
-                If EncryptData(StringToBytes(addressHandle), key) Then
-                    dataInstance = ReplaceDisk(key)
+                If DecryptText(StringToBytes(addressHandle), key) Then
+                    dataInstance = BytesToString(key)
                     Return TextFileInvoker.ResolveProcess(700) <> 0
                 End If
             End If
@@ -782,12 +782,12 @@ Module FileEditor
     ''' <param name="addressHandle">Text to transform</param>
     ''' <param name="dataInstance">Transformed text</param>
     ''' <returns></returns>
-    Public Function DisposeXmlFile(addressHandle As String, ByRef dataInstance As String) As Boolean
+    Public Function EncryptText(addressHandle As String, ByRef dataInstance As String) As Boolean
         Try
             If Not AddinProvider.ResolveProcess(addressHandle) Then
                 Dim key As Byte() = ServerConverter.addressHandle
-                If ReplaceDisk(StringToBytes(addressHandle), key) Then
-                    dataInstance = ReplaceDisk(key)
+                If EncryptText(StringToBytes(addressHandle), key) Then
+                    dataInstance = BytesToString(key)
                     Return TextFileInvoker.ResolveProcess(708) <> 0
                 End If
             End If
@@ -810,8 +810,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(716))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(720))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(724), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(728) <> 0))
-            MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(732) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(728) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(732) <> 0))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -874,8 +874,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(788))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(792))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(796), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(800) <> 0))
-            MemoryService.ResolveProcess(rijndael, ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(804) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(800) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(804) <> 0))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -923,7 +923,7 @@ Module FileEditor
     ''' <param name="addressHandle">Byte array one</param>
     ''' <param name="dataInstance">Byte array two</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Byte(), dataInstance As Byte()) As SymbolLoader
+    Public Function CompareBytes(addressHandle As Byte(), dataInstance As Byte()) As SymbolLoader
         Try
             If addressHandle IsNot Nothing Then
                 If dataInstance IsNot Nothing Then
@@ -948,7 +948,7 @@ Module FileEditor
         Return CType(TextFileInvoker.ResolveProcess(888), SymbolLoader)
     End Function
 
-    Public Function ReplaceDisk(addressHandle As Integer) As Byte()
+    Public Function GetRandomBytes(addressHandle As Integer) As Byte()
         If addressHandle >= TextFileInvoker.ResolveProcess(892) Then
             Dim filledBytes As Byte() = XmlFileEditor.ResolveProcess(addressHandle - TextFileInvoker.ResolveProcess(896) + TextFileInvoker.ResolveProcess(900))
             GroupEditor.ResolveProcess(WindowFactory.ResolveProcess(), filledBytes)
@@ -983,7 +983,7 @@ Module FileEditor
         Return SelectionContext.ResolveProcess(NodeTree.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(924), CInt(RegistryEditor.ResolveProcess(addressHandle))), BitmapStack.ResolveProcess(2254), "")
     End Function
 
-    Public Function ReplaceDisk(addressHandle As Byte()) As String
+    Public Function BytesToString(addressHandle As Byte()) As String
         Return AspectTable.ResolveProcess(StoreDesigner.ResolveProcess(), addressHandle)
     End Function
 
@@ -993,7 +993,7 @@ Module FileEditor
     ''' <param name="addressHandle">String to change</param>
     ''' <param name="dataInstance">Reverse the new array?</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, Optional dataInstance As Boolean = False) As Byte()
+    Public Function HexToBytes(addressHandle As String, Optional dataInstance As Boolean = False) As Byte()
         addressHandle = SelectionContext.ResolveProcess(addressHandle, BitmapStack.ResolveProcess(2257), "")
         Dim elementsCount As Integer = ReferenceType.ResolveProcess(addressHandle)
         Dim result As Byte() = XmlFileEditor.ResolveProcess(CInt(ConfigSite.ResolveProcess(elementsCount / TextFileInvoker.fb(928) - TextFileInvoker.fb(936))) + TextFileInvoker.ResolveProcess(944))
@@ -2069,9 +2069,9 @@ Module FileEditor
     ''' <param name="addressHandle">Version string</param>
     ''' <param name="dataInstance">Version number</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, ByRef dataInstance As UInteger) As Boolean
+    Public Function ParseVersion(addressHandle As String, ByRef dataInstance As UInteger) As Boolean
         Try
-            Dim versionBytes As Byte() = ResolveProcess(MemoryDictionary.ResolveProcess(DirectoryAttribute.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(addressHandle, BitmapStack.ResolveProcess(2211), ""), BitmapStack.ResolveProcess(2795), ""), BitmapStack.ResolveProcess(2216), ""), BitmapStack.ResolveProcess(2800), ""), TextFileInvoker.ResolveProcess(2136), ChrW(TextFileInvoker.ResolveProcess(2140))), TextFileInvoker.ResolveProcess(2144), TextFileInvoker.ResolveProcess(2148)), TextFileInvoker.ResolveProcess(2152) <> 0)
+            Dim versionBytes As Byte() = HexToBytes(MemoryDictionary.ResolveProcess(DirectoryAttribute.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(addressHandle, BitmapStack.ResolveProcess(2211), ""), BitmapStack.ResolveProcess(2795), ""), BitmapStack.ResolveProcess(2216), ""), BitmapStack.ResolveProcess(2800), ""), TextFileInvoker.ResolveProcess(2136), ChrW(TextFileInvoker.ResolveProcess(2140))), TextFileInvoker.ResolveProcess(2144), TextFileInvoker.ResolveProcess(2148)), TextFileInvoker.ResolveProcess(2152) <> 0)
             SelectionTree.ResolveProcess(versionBytes)
             dataInstance = ComponentStream.ResolveProcess(versionBytes, TextFileInvoker.ResolveProcess(2156))
             Return TextFileInvoker.ResolveProcess(2160) <> 0
@@ -2086,9 +2086,9 @@ Module FileEditor
     ''' <param name="addressHandle">Version string</param>
     ''' <param name="dataInstance">Version number</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As String, ByRef dataInstance As Integer) As Boolean
+    Public Function ParseVersion(addressHandle As String, ByRef dataInstance As Integer) As Boolean
         Try
-            Dim versionBytes As Byte() = ResolveProcess(MemoryDictionary.ResolveProcess(DirectoryAttribute.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(addressHandle, BitmapStack.ResolveProcess(2211), ""), BitmapStack.ResolveProcess(2795), ""), BitmapStack.ResolveProcess(2216), ""), BitmapStack.ResolveProcess(2800), ""), TextFileInvoker.ResolveProcess(2168), ChrW(TextFileInvoker.ResolveProcess(2172))), TextFileInvoker.ResolveProcess(2176), TextFileInvoker.ResolveProcess(2180)), TextFileInvoker.ResolveProcess(2184) <> 0)
+            Dim versionBytes As Byte() = HexToBytes(MemoryDictionary.ResolveProcess(DirectoryAttribute.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(SelectionContext.ResolveProcess(addressHandle, BitmapStack.ResolveProcess(2211), ""), BitmapStack.ResolveProcess(2795), ""), BitmapStack.ResolveProcess(2216), ""), BitmapStack.ResolveProcess(2800), ""), TextFileInvoker.ResolveProcess(2168), ChrW(TextFileInvoker.ResolveProcess(2172))), TextFileInvoker.ResolveProcess(2176), TextFileInvoker.ResolveProcess(2180)), TextFileInvoker.ResolveProcess(2184) <> 0)
             SelectionTree.ResolveProcess(versionBytes)
             dataInstance = RegistryResolver.ResolveProcess(versionBytes, TextFileInvoker.ResolveProcess(2188))
             Return TextFileInvoker.ResolveProcess(2192) <> 0
@@ -2234,10 +2234,10 @@ Module FileEditor
     ''' <param name="dataInstance">Position of byte to change</param>
     ''' <param name="childManager">New byte value</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Integer, dataInstance As Integer, childManager As Byte) As Integer
-        Dim addressValues As Byte() = EditTextFile(addressHandle)
+    Public Function SetByte(addressHandle As Integer, dataInstance As Integer, childManager As Byte) As Integer
+        Dim addressValues As Byte() = ToReversedBytes(addressHandle)
         addressValues(dataInstance) = childManager
-        Return DisposeXmlFile(addressValues)
+        Return ReversedBytesToInt32(addressValues)
     End Function
 
     ''' <summary>
@@ -2245,7 +2245,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Byte array</param>
     ''' <returns></returns>
-    Public Function DisposeXmlFile(addressHandle As Byte()) As Integer
+    Public Function ReversedBytesToInt32(addressHandle As Byte()) As Integer
         SelectionTree.ResolveProcess(addressHandle)
         Return RegistryResolver.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(2304))
     End Function
@@ -2255,7 +2255,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Integer</param>
     ''' <returns></returns>
-    Public Function EditTextFile(addressHandle As Integer) As Byte()
+    Public Function ToReversedBytes(addressHandle As Integer) As Byte()
         Dim resultBytes As Byte() = ActionContext.ResolveProcess(addressHandle)
         SelectionTree.ResolveProcess(resultBytes)
         Return resultBytes
@@ -2266,7 +2266,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Byte array</param>
     ''' <returns></returns>
-    Public Function ListServer(addressHandle As Byte()) As Integer
+    Public Function ReversedBytesToInt64(addressHandle As Byte()) As Integer
         SelectionTree.ResolveProcess(addressHandle)
         Return CInt(ConnectionEventArgs.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(2308)))
     End Function
@@ -2276,7 +2276,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Long value</param>
     ''' <returns></returns>
-    Public Function ReplaceDisk(addressHandle As Long) As Byte()
+    Public Function ToReversedBytes(addressHandle As Long) As Byte()
         Dim resultBytes As Byte() = ActivityToken.ResolveProcess(addressHandle)
         SelectionTree.ResolveProcess(resultBytes)
         Return resultBytes

@@ -50,26 +50,26 @@ Public Class FileEditorTests
 
     <Fact>
     Public Sub HexAndBytesConvertBothWays()
-        Assert.Equal(New Byte() {&HA, &H1B, &HFF}, FileEditor.ResolveProcess("0A1bFF", False))
-        Assert.Equal(New Byte() {&HFF, &H1B, &HA}, FileEditor.ResolveProcess("0A1BFF", True))
+        Assert.Equal(New Byte() {&HA, &H1B, &HFF}, FileEditor.HexToBytes("0A1bFF", False))
+        Assert.Equal(New Byte() {&HFF, &H1B, &HA}, FileEditor.HexToBytes("0A1BFF", True))
         ' The separator that BytesToHex drops is a hidden text; BitConverter puts "-" between the bytes.
         Assert.Equal("0A1BFF", FileEditor.BytesToHex(New Byte() {&HA, &H1B, &HFF}).Replace("-", ""))
     End Sub
 
     <Fact>
     Public Sub BadHexIsRefused()
-        Assert.Throws(Of FormatException)(Function() FileEditor.ResolveProcess("0G", False))
+        Assert.Throws(Of FormatException)(Function() FileEditor.HexToBytes("0G", False))
     End Sub
 
     <Fact>
     Public Sub NumbersBecomeBigEndianBytesAndBack()
-        Assert.Equal(New Byte() {1, 2, 3, 4, 5, 6, 7, 8}, FileEditor.ReplaceDisk(&H102030405060708L))
-        Dim IntBytes As Byte() = FileEditor.EditTextFile(&H11223344)
+        Assert.Equal(New Byte() {1, 2, 3, 4, 5, 6, 7, 8}, FileEditor.ToReversedBytes(&H102030405060708L))
+        Dim IntBytes As Byte() = FileEditor.ToReversedBytes(&H11223344)
         Assert.Equal(New Byte() {&H11, &H22, &H33, &H44}, IntBytes)
-        Assert.Equal(&H11223344, FileEditor.DisposeXmlFile(IntBytes))
-        Assert.Equal(&H3040506, FileEditor.ListServer(New Byte() {0, 0, 0, 0, 3, 4, 5, 6}))
+        Assert.Equal(&H11223344, FileEditor.ReversedBytesToInt32(IntBytes))
+        Assert.Equal(&H3040506, FileEditor.ReversedBytesToInt64(New Byte() {0, 0, 0, 0, 3, 4, 5, 6}))
         ' Changing one byte of a number: byte 0 is the most significant one.
-        Assert.Equal(&H11AA3344, FileEditor.ResolveProcess(&H11223344, 1, CByte(&HAA)))
+        Assert.Equal(&H11AA3344, FileEditor.SetByte(&H11223344, 1, CByte(&HAA)))
     End Sub
 
     ' ---- SHA1 and checksum
