@@ -35,7 +35,7 @@ Partial Public NotInheritable Class DialogDictionary
         Try
             Dim TempBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9310))
             Dim ActiveConfigs As Dictionary(Of String, String) = Form.ResolveProcess()
-            Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(9395)))).ReplaceDisk()
+            Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(9395)))).ReplaceDisk()
             If Not AddinProvider.ResolveProcess(ActiveLetter) Then
                 Dim PreviousHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9565))
                 Dim TotalHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9648))
@@ -116,12 +116,12 @@ Partial Public NotInheritable Class DialogDictionary
                 Dim SaveFile As String = SelectionSettings.ResolveProcess(SelectionContext.ResolveProcess(MenuItemManager.ResolveProcess(), BitmapStack.ResolveProcess(10391), ""), FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), BitmapStack.ResolveProcess(10400))
                 SaveFile = SelectionContext.ResolveProcess(SaveFile, BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300))
                 Try
-                    If ServerInfo.ResolveProcess(SelectionSettings.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10409)), BitmapStack.ResolveProcess(10458), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10467))), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10564)), CType(TextFileInvoker.ResolveProcess(6480), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6484), MessageBoxIcon), CType(TextFileInvoker.ResolveProcess(6488), MessageBoxDefaultButton)) = TextFileInvoker.ResolveProcess(6492) Then
+                    If ServerInfo.ResolveProcess(SelectionSettings.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10409)), BitmapStack.ResolveProcess(10458), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10467))), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10564)), CType(TextFileInvoker.ResolveProcess(6480), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6484), MessageBoxIcon), CType(TextFileInvoker.ResolveProcess(6488), MessageBoxDefaultButton)) = TextFileInvoker.ResolveProcess(6492) Then
                         Dim SetupBool As Boolean = FileEditor.DeleteFile(SaveFile)
                         FileEditor.DoEvents()
                         Dim Destination As String = TextFileAttribute.addressHandle
                         Dim SaveMe As SaveFileDialog = DeviceFactory.ResolveProcess()
-                        ProcessResolver.ResolveProcess(SaveMe, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10581)))
+                        ProcessResolver.ResolveProcess(SaveMe, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10581)))
                         AssemblyFactory.ResolveProcess(SaveMe, FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)))
                         ' A cancelled dialog falls through without downloading anything.
                         If PackageDesigner.ResolveProcess(SaveMe) = TextFileInvoker.ResolveProcess(6496) Then
@@ -133,10 +133,10 @@ Partial Public NotInheritable Class DialogDictionary
                             End If
                             RegistryLayout.ResolveProcess(Me, TextFileInvoker.ResolveProcess(6500) <> 0)
                             DeviceEventArgs.ResolveProcess(Me, TextFileInvoker.ResolveProcess(6504) <> 0)
-                            Destination = SelectionSettings.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10646)), ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10679))), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10712)))
+                            Destination = SelectionSettings.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10646)), ServerProvider.ResolveProcess(cm, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10679))), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10712)))
                             ' The download goes to SaveFile first. Its bytes are read back into
                             ' SaveBury and only then written to the path the user chose.
-                            If FileEditor.DownloadFile(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(cm, FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
+                            If FileEditor.DownloadFile(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(cm, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
                                 Dim SaveBury As Byte() = ServerConverter.addressHandle
                                 If FileEditor.ReadFileBytes(SaveFile, SaveBury, CLng(TextFileInvoker.ResolveProcess(6512))) Then
                                     Dim Delete As Boolean = FileEditor.DeleteFile(SaveFile)
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class DialogDictionary
                                     ' already exist before this call.
                                     If FileEditor.WriteFileBytes(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
                                         Progress.ResolveProcess = TextFileInvoker.ResolveProcess(6520)
-                                        Dim ResolveBoo As DialogResult = ActivityQueue.ResolveProcess(FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10803)), FileEditor.RebuildProcess(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
+                                        Dim ResolveBoo As DialogResult = ActivityQueue.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10803)), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
                                         IconResolver.ResolveProcess(BookmarkFactory.ResolveProcess())
                                         ' Exit Sub is taken only after the package has been
                                         ' fetched, read and written in full. It skips the cleanup

@@ -139,8 +139,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(132))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(136))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(140), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(488))))
-            MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(577))))
+            ConfigCollection.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), DecodeBase64Text(BitmapStack.ResolveProcess(488))))
+            MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), DecodeBase64Text(BitmapStack.ResolveProcess(577))))
 
             encryptor = OptionsInvoker.ResolveProcess(rijndael)
             cipherStream = TemplateEventArgs.ResolveProcess(outputStream, encryptor, CType(TextFileInvoker.ResolveProcess(144), CryptoStreamMode))
@@ -277,30 +277,30 @@ Module FileEditor
                 Dim randomNumber As Integer = TemplateTable.ResolveProcess(WindowFactory.ResolveProcess(), TextFileInvoker.ResolveProcess(180), TextFileInvoker.ResolveProcess(184))
                 requestId = DockingPaneConverter.ResolveProcess(randomNumber)
                 Dim requestParts As String() = ActionToken.ResolveProcess(TextFileInvoker.ResolveProcess(188))
-                requestParts(TextFileInvoker.ResolveProcess(192)) = RebuildProcess(BitmapStack.ResolveProcess(713))
+                requestParts(TextFileInvoker.ResolveProcess(192)) = DecodeBase64Text(BitmapStack.ResolveProcess(713))
                 requestParts(TextFileInvoker.ResolveProcess(196)) = addressHandle
-                requestParts(TextFileInvoker.ResolveProcess(200)) = RebuildProcess(BitmapStack.ResolveProcess(722))
+                requestParts(TextFileInvoker.ResolveProcess(200)) = DecodeBase64Text(BitmapStack.ResolveProcess(722))
                 requestParts(TextFileInvoker.ResolveProcess(204)) = dataInstance
-                requestParts(TextFileInvoker.ResolveProcess(208)) = RebuildProcess(BitmapStack.ResolveProcess(722))
+                requestParts(TextFileInvoker.ResolveProcess(208)) = DecodeBase64Text(BitmapStack.ResolveProcess(722))
                 requestParts(TextFileInvoker.ResolveProcess(212)) = requestId
-                requestParts(TextFileInvoker.ResolveProcess(216)) = RebuildProcess(BitmapStack.ResolveProcess(722))
+                requestParts(TextFileInvoker.ResolveProcess(216)) = DecodeBase64Text(BitmapStack.ResolveProcess(722))
                 requestParts(TextFileInvoker.ResolveProcess(220)) = BitmapStack.ResolveProcess(731)
-                requestParts(TextFileInvoker.ResolveProcess(224)) = RebuildProcess(BitmapStack.ResolveProcess(722))
+                requestParts(TextFileInvoker.ResolveProcess(224)) = DecodeBase64Text(BitmapStack.ResolveProcess(722))
                 requestParts(TextFileInvoker.ResolveProcess(228)) = ResourceInvoker.ResolveProcess(logMap)
-                requestParts(TextFileInvoker.ResolveProcess(232)) = RebuildProcess(BitmapStack.ResolveProcess(722))
+                requestParts(TextFileInvoker.ResolveProcess(232)) = DecodeBase64Text(BitmapStack.ResolveProcess(722))
                 requestParts(TextFileInvoker.ResolveProcess(236)) = ResourceInvoker.ResolveProcess(idPosition)
-                requestParts(TextFileInvoker.ResolveProcess(240)) = RebuildProcess(BitmapStack.ResolveProcess(722))
+                requestParts(TextFileInvoker.ResolveProcess(240)) = DecodeBase64Text(BitmapStack.ResolveProcess(722))
                 requestText = SolutionStack.ResolveProcess(requestParts)
-                response = PluginManager.ResolveProcess(client, RebuildProcess(BitmapStack.ResolveProcess(740)))
+                response = PluginManager.ResolveProcess(client, DecodeBase64Text(BitmapStack.ResolveProcess(740)))
                 If Not AddinProvider.ResolveProcess(response) Then
-                    If PcitureResolver.ResolveProcess(response, RebuildProcess(BitmapStack.ResolveProcess(853))) Then
+                    If PcitureResolver.ResolveProcess(response, DecodeBase64Text(BitmapStack.ResolveProcess(853))) Then
                         Dim separators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(244))
-                        separators(TextFileInvoker.ResolveProcess(248)) = CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(853)))
+                        separators(TextFileInvoker.ResolveProcess(248)) = CommandStream.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(853)))
                         Dim salt As String = IconSite.ResolveProcess(response, separators)(TextFileInvoker.ResolveProcess(252))
                         Dim separators2 As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(256))
-                        separators2(TextFileInvoker.ResolveProcess(260)) = CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(853)))
+                        separators2(TextFileInvoker.ResolveProcess(260)) = CommandStream.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(853)))
                         Dim serverHash As String = IconSite.ResolveProcess(response, separators2)(TextFileInvoker.ResolveProcess(264))
-                        If PluginProvider.ResolveProcess(BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(ConditionEditor.ResolveProcess(salt, RebuildProcess(BitmapStack.ResolveProcess(862)))), CByte(TextFileInvoker.ResolveProcess(268)))), serverHash, TextFileInvoker.ResolveProcess(272) <> 0) = 0 Then
+                        If PluginProvider.ResolveProcess(BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(ConditionEditor.ResolveProcess(salt, DecodeBase64Text(BitmapStack.ResolveProcess(862)))), CByte(TextFileInvoker.ResolveProcess(268)))), serverHash, TextFileInvoker.ResolveProcess(272) <> 0) = 0 Then
                             requestText = SelectionContext.ResolveProcess(requestText, BitmapStack.ResolveProcess(731), salt)
                             requestId = TextFileAttribute.addressHandle
                             response = TextFileAttribute.addressHandle
@@ -308,7 +308,7 @@ Module FileEditor
                             serverHash = TextFileAttribute.addressHandle
                             ActivatorManager.ResolveProcess(client)
                             client = VectorDictionary.addressHandle
-                            childManager = MemorySite.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(927)), BytesToHex(CreateAccessKey(StringToBytes(requestText))), RebuildProcess(BitmapStack.ResolveProcess(853)), BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(requestText), CByte(TextFileInvoker.ResolveProcess(276)))))
+                            childManager = MemorySite.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(927)), BytesToHex(CreateAccessKey(StringToBytes(requestText))), DecodeBase64Text(BitmapStack.ResolveProcess(853)), BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(requestText), CByte(TextFileInvoker.ResolveProcess(276)))))
                             requestText = TextFileAttribute.addressHandle
                             Return TextFileInvoker.ResolveProcess(280) <> 0
                         End If
@@ -317,19 +317,19 @@ Module FileEditor
                         salt = TextFileAttribute.addressHandle
                         serverHash = TextFileAttribute.addressHandle
                         requestText = TextFileAttribute.addressHandle
-                        Throw StoreScope.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1040)))
+                        Throw StoreScope.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(1040)))
                     End If
                     requestId = TextFileAttribute.addressHandle
                     response = TextFileAttribute.addressHandle
                     requestText = TextFileAttribute.addressHandle
-                    Throw StoreScope.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1105)))
+                    Throw StoreScope.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(1105)))
                 End If
                 requestId = TextFileAttribute.addressHandle
                 response = TextFileAttribute.addressHandle
                 requestText = TextFileAttribute.addressHandle
-                Throw StoreScope.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1170)))
+                Throw StoreScope.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(1170)))
             End If
-            Throw StoreScope.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1235)))
+            Throw StoreScope.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(1235)))
         Catch ex As Exception
             previousValues = ex
         End Try
@@ -459,13 +459,13 @@ Module FileEditor
     ''' <returns></returns>
     Public ReadOnly Property SecureDeploymentPath As String
         Get
-            Return ConditionEditor.ResolveProcess(GetWorkingFolder(), RebuildProcess(BitmapStack.ResolveProcess(1408)))
+            Return ConditionEditor.ResolveProcess(GetWorkingFolder(), DecodeBase64Text(BitmapStack.ResolveProcess(1408)))
         End Get
     End Property
 
     Public ReadOnly Property AlternateDeploymentPath As String
         Get
-            Return ConditionEditor.ResolveProcess(GetWorkingFolder(), RebuildProcess(BitmapStack.ResolveProcess(1441)))
+            Return ConditionEditor.ResolveProcess(GetWorkingFolder(), DecodeBase64Text(BitmapStack.ResolveProcess(1441)))
         End Get
     End Property
 
@@ -479,7 +479,7 @@ Module FileEditor
     ''' <param name="addressHandle">Number</param>
     ''' <returns></returns>
     Public Function NumberToBytes(addressHandle As Long) As Byte()
-        Return HexToBytes(DirectoryAttribute.ResolveProcess(PartitionHelper.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(396), CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(400) <> 0)
+        Return HexToBytes(DirectoryAttribute.ResolveProcess(PartitionHelper.ResolveProcess(addressHandle, DecodeBase64Text(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(396), CommandStream.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(400) <> 0)
     End Function
 
     ''' <summary>
@@ -488,7 +488,7 @@ Module FileEditor
     ''' <param name="addressHandle">Number</param>
     ''' <returns></returns>
     Public Function NumberToBytes(addressHandle As Integer) As Byte()
-        Return HexToBytes(DirectoryAttribute.ResolveProcess(ProjectSerializer.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(404), CommandStream.ResolveProcess(RebuildProcess(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(408) <> 0)
+        Return HexToBytes(DirectoryAttribute.ResolveProcess(ProjectSerializer.ResolveProcess(addressHandle, DecodeBase64Text(BitmapStack.ResolveProcess(1469))), TextFileInvoker.ResolveProcess(404), CommandStream.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(1478)))), TextFileInvoker.ResolveProcess(408) <> 0)
     End Function
 
     Public Function GetFileNameFromPath(addressHandle As String) As String
@@ -539,8 +539,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(432))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(436))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(440), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1499))))
-            MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1588))))
+            ConfigCollection.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), DecodeBase64Text(BitmapStack.ResolveProcess(1499))))
+            MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), DecodeBase64Text(BitmapStack.ResolveProcess(1588))))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -594,8 +594,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(496))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(500))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(504), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1499))))
-            MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), RebuildProcess(BitmapStack.ResolveProcess(1588))))
+            ConfigCollection.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), DecodeBase64Text(BitmapStack.ResolveProcess(1499))))
+            MemoryService.ResolveProcess(rijndael, ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), DecodeBase64Text(BitmapStack.ResolveProcess(1588))))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -644,8 +644,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(556))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(560))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(564), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(568) <> 0))
-            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(572) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(568) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(572) <> 0))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -700,8 +700,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(624))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(628))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(632), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(636) <> 0))
-            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(640) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(1677)), TextFileInvoker.ResolveProcess(636) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(1855)), TextFileInvoker.ResolveProcess(640) <> 0))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -810,8 +810,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(716))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(720))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(724), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(728) <> 0))
-            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(732) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(728) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(732) <> 0))
 
             Dim transform As ICryptoTransform = PageLayout.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -874,8 +874,8 @@ Module FileEditor
             EmulatorDesigner.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(788))
             StreamManager.ResolveProcess(rijndael, TextFileInvoker.ResolveProcess(792))
             FunctionHelper.ResolveProcess(rijndael, CType(TextFileInvoker.ResolveProcess(796), CipherMode))
-            ConfigCollection.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(800) <> 0))
-            MemoryService.ResolveProcess(rijndael, HexToBytes(RebuildProcess(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(804) <> 0))
+            ConfigCollection.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(1944)), TextFileInvoker.ResolveProcess(800) <> 0))
+            MemoryService.ResolveProcess(rijndael, HexToBytes(DecodeBase64Text(BitmapStack.ResolveProcess(2122)), TextFileInvoker.ResolveProcess(804) <> 0))
 
             Dim transform As ICryptoTransform = OptionsInvoker.ResolveProcess(rijndael)
             Dim outputStream As System.IO.MemoryStream = SymbolFactory.ResolveProcess()
@@ -1421,7 +1421,7 @@ Module FileEditor
 
     Public Function MaskWords(addressHandle As String) As String
         If Not AddinProvider.ResolveProcess(addressHandle) Then
-            Dim wordList As String = RebuildProcess(BitmapStack.ResolveProcess(2277))
+            Dim wordList As String = DecodeBase64Text(BitmapStack.ResolveProcess(2277))
             Dim separators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(1324))
             separators(TextFileInvoker.ResolveProcess(1328)) = ChrW(TextFileInvoker.ResolveProcess(1332))
             Dim parts As String() = IconSite.ResolveProcess(wordList, separators)
@@ -1559,7 +1559,7 @@ Module FileEditor
         Return ConfigSite.ResolveProcess(addressHandle / dataInstance * TextFileInvoker.fb(1436))
     End Function
 
-    Public Function RebuildProcess(addressHandle As String) As String
+    Public Function DecodeBase64Text(addressHandle As String) As String
         Return EditTextFile(addressHandle)
     End Function
 
@@ -2000,20 +2000,20 @@ Module FileEditor
             Dim units As Integer = TextFileInvoker.ResolveProcess(2084)
             Dim units2 As Integer = units * units
             If addressHandle < units Then
-                Return ConditionEditor.ResolveProcess(PartitionHelper.ResolveProcess(addressHandle, RebuildProcess(BitmapStack.ResolveProcess(2683))), RebuildProcess(BitmapStack.ResolveProcess(2692)))
+                Return ConditionEditor.ResolveProcess(PartitionHelper.ResolveProcess(addressHandle, DecodeBase64Text(BitmapStack.ResolveProcess(2683))), DecodeBase64Text(BitmapStack.ResolveProcess(2692)))
             End If
             Dim amount As Double
             If addressHandle / units < TextFileInvoker.fb(2088) Then
                 amount = addressHandle / units
-                Return ConditionEditor.ResolveProcess(VectorTree.ResolveProcess(amount, RebuildProcess(BitmapStack.ResolveProcess(2709))), RebuildProcess(BitmapStack.ResolveProcess(2718)))
+                Return ConditionEditor.ResolveProcess(VectorTree.ResolveProcess(amount, DecodeBase64Text(BitmapStack.ResolveProcess(2709))), DecodeBase64Text(BitmapStack.ResolveProcess(2718)))
             End If
             If addressHandle / units < TextFileInvoker.fb(2096) Then
                 amount = addressHandle / units2
-                Return ConditionEditor.ResolveProcess(VectorTree.ResolveProcess(amount, RebuildProcess(BitmapStack.ResolveProcess(2709))), RebuildProcess(BitmapStack.ResolveProcess(2727)))
+                Return ConditionEditor.ResolveProcess(VectorTree.ResolveProcess(amount, DecodeBase64Text(BitmapStack.ResolveProcess(2709))), DecodeBase64Text(BitmapStack.ResolveProcess(2727)))
             End If
             If addressHandle / units < TextFileInvoker.fb(2104) Then
                 amount = addressHandle / units2 / units
-                Return ConditionEditor.ResolveProcess(VectorTree.ResolveProcess(amount, RebuildProcess(BitmapStack.ResolveProcess(2709))), RebuildProcess(BitmapStack.ResolveProcess(2736)))
+                Return ConditionEditor.ResolveProcess(VectorTree.ResolveProcess(amount, DecodeBase64Text(BitmapStack.ResolveProcess(2709))), DecodeBase64Text(BitmapStack.ResolveProcess(2736)))
             End If
         Catch ex As Exception
             Return ResourceInvoker.ResolveProcess(addressHandle)
