@@ -313,7 +313,7 @@ Partial Public NotInheritable Class DialogDictionary
                         Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7348)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)) Then
-                            Dim img As Image = FileEditor.ResolveProcess(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).ResolveProcess(), CType(Nothing, Exception))
+                            Dim img As Image = FileEditor.ImageFromBytes(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).ResolveProcess(), CType(Nothing, Exception))
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13176))
                         End If
 

@@ -1684,7 +1684,7 @@ Module FileEditor
     ''' <param name="dataInstance">Maximum size</param>
     ''' <param name="childManager">Ignore the aspect ratio</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Image, dataInstance As Size, Optional childManager As Boolean = False) As Image
+    Public Function ResizeImage(addressHandle As Image, dataInstance As Size, Optional childManager As Boolean = False) As Image
         If addressHandle Is Nothing Then
             Return PageSite.addressHandle
         ElseIf IconType.ResolveProcess(addressHandle) <= Control.ResolveProcess(dataInstance) AndAlso ViewInfo.ResolveProcess(addressHandle) <= EditorOptions.ResolveProcess(dataInstance) Then
@@ -1707,7 +1707,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Image to convert</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Image) As Byte()
+    Public Function ImageToBytes(addressHandle As Image) As Byte()
         Dim tempFile As String = SelectionContext.ResolveProcess(ConditionEditor.ResolveProcess(MenuItemManager.ResolveProcess(), BitmapStack.ResolveProcess(2673)), BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300))
         Try
             If addressHandle IsNot Nothing Then
@@ -1736,7 +1736,7 @@ Module FileEditor
     ''' <param name="addressHandle">Image data</param>
     ''' <param name="dataInstance">Exception to catch</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Byte(), Optional ByRef dataInstance As Exception = Nothing) As Image
+    Public Function ImageFromBytes(addressHandle As Byte(), Optional ByRef dataInstance As Exception = Nothing) As Image
         Dim imageReader As EndianIO.EndianWriter = Nothing
         Try
             imageReader = New EndianIO.EndianWriter(TextFileInvoker.ResolveProcess(1736) <> 0, TextFileInvoker.ResolveProcess(1740) <> 0, addressHandle)
@@ -1764,7 +1764,7 @@ Module FileEditor
     ''' <param name="idPosition">Text to write on image</param>
     ''' <param name="previousValues">Text color</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Image, dataInstance As Image, childManager As Single, logMap As Font, idPosition As String, previousValues As Byte()) As Image
+    Public Function DrawLogoAndText(addressHandle As Image, dataInstance As Image, childManager As Single, logMap As Font, idPosition As String, previousValues As Byte()) As Image
         Dim baseImage As Image = addressHandle
         Dim logo As Image = dataInstance
         Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
@@ -1805,7 +1805,7 @@ Module FileEditor
     ''' <param name="childManager">Blue color value</param>
     ''' <param name="logMap">Image size</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Byte, dataInstance As Byte, childManager As Byte, logMap As Size) As Image
+    Public Function CreateColorImage(addressHandle As Byte, dataInstance As Byte, childManager As Byte, logMap As Size) As Image
         Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(Control.ResolveProcess(logMap), EditorOptions.ResolveProcess(logMap))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         ProcessContext.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1852), SmoothingMode))
@@ -1823,7 +1823,7 @@ Module FileEditor
     ''' <param name="addressHandle">Color</param>
     ''' <param name="dataInstance">Image size</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Color, dataInstance As Size) As Image
+    Public Function CreateColorImage(addressHandle As Color, dataInstance As Size) As Image
         Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(Control.ResolveProcess(dataInstance), EditorOptions.ResolveProcess(dataInstance))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
         ProcessContext.ResolveProcess(canvas, CType(TextFileInvoker.ResolveProcess(1872), SmoothingMode))
@@ -1845,7 +1845,7 @@ Module FileEditor
     ''' <param name="idPosition">Top position of the text</param>
     ''' <param name="previousValues">Text to write on image</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Image, dataInstance As Font, childManager As Byte(), logMap As Single, idPosition As Single, previousValues As String) As Image
+    Public Function DrawText(addressHandle As Image, dataInstance As Font, childManager As Byte(), logMap As Single, idPosition As Single, previousValues As String) As Image
         Dim baseImage As Image = addressHandle
         Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
@@ -1875,7 +1875,7 @@ Module FileEditor
     ''' <param name="childManager">Padding from left side</param>
     ''' <param name="logMap">Padding from top side</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Image, dataInstance As Image, childManager As Single, logMap As Single) As Image
+    Public Function DrawIcon(addressHandle As Image, dataInstance As Image, childManager As Single, logMap As Single) As Image
         Dim baseImage As Image = addressHandle
         Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
@@ -1893,7 +1893,7 @@ Module FileEditor
     ''' <param name="dataInstance">Array of icons</param>
     ''' <param name="childManager">Draw the background below the icons</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Image, dataInstance As Image(), Optional childManager As Boolean = True) As Image
+    Public Function DrawIcons(addressHandle As Image, dataInstance As Image(), Optional childManager As Boolean = True) As Image
         Try
             Dim baseImage As Image = addressHandle
             Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
@@ -1925,7 +1925,7 @@ Module FileEditor
     ''' <param name="dataInstance">Icon</param>
     ''' <param name="childManager">Locations of the icons</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As Image, dataInstance As Image, childManager As Point()) As Image
+    Public Function DrawIcon(addressHandle As Image, dataInstance As Image, childManager As Point()) As Image
         Dim baseImage As Image = addressHandle
         Dim result As System.Drawing.Bitmap = PaneProvider.ResolveProcess(IconType.ResolveProcess(baseImage), ViewInfo.ResolveProcess(baseImage))
         Dim canvas As Graphics = ComponentInvoker.ResolveProcess(result)
@@ -1950,7 +1950,7 @@ Module FileEditor
     ''' <param name="logMap">New image width</param>
     ''' <param name="idPosition">New image height</param>
     ''' <returns></returns>
-    Public Function ChangeConfig(addressHandle As Image, dataInstance As Integer, childManager As Integer, logMap As Integer, idPosition As Integer) As Image
+    Public Function CropImage(addressHandle As Image, dataInstance As Integer, childManager As Integer, logMap As Integer, idPosition As Integer) As Image
         Try
             If addressHandle IsNot Nothing Then
                 Dim source As System.Drawing.Bitmap = ProjectEditor.ResolveProcess(addressHandle)
@@ -1971,7 +1971,7 @@ Module FileEditor
     ''' <param name="logMap">New images height</param>
     ''' <param name="idPosition">Progress bar</param>
     ''' <returns></returns>
-    Public Function ResolveProcess(addressHandle As System.Drawing.Bitmap, dataInstance As Point(), childManager As Integer, logMap As Integer, Optional idPosition As ProgressBarX = Nothing) As Image()
+    Public Function CropImages(addressHandle As System.Drawing.Bitmap, dataInstance As Point(), childManager As Integer, logMap As Integer, Optional idPosition As ProgressBarX = Nothing) As Image()
         Try
             If addressHandle IsNot Nothing Then
                 Dim resultImages As List(Of Image) = EditorTree.ResolveProcess()

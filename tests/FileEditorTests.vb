@@ -180,15 +180,15 @@ Public Class FileEditorTests
             End Using
             Source.SetPixel(150, 60, Color.Red)
 
-            Dim Resized As Image = FileEditor.ResolveProcess(Source, New Size(50, 40))
+            Dim Resized As Image = FileEditor.ResizeImage(Source, New Size(50, 40))
             Assert.Equal(New Size(50, 40), Resized.Size)
             Assert.Equal(Color.Blue.ToArgb(), CType(Resized, System.Drawing.Bitmap).GetPixel(10, 10).ToArgb())
             ' No side larger than the limit: the same image comes back.
-            Assert.Same(Source, FileEditor.ResolveProcess(Source, New Size(400, 400)))
+            Assert.Same(Source, FileEditor.ResizeImage(Source, New Size(400, 400)))
             ' One side larger than the limit is enough to resize.
-            Assert.Equal(New Size(400, 50), FileEditor.ResolveProcess(Source, New Size(400, 50)).Size)
+            Assert.Equal(New Size(400, 50), FileEditor.ResizeImage(Source, New Size(400, 50)).Size)
 
-            Dim Cropped As Image = FileEditor.ChangeConfig(Source, 150, 60, 20, 10)
+            Dim Cropped As Image = FileEditor.CropImage(Source, 150, 60, 20, 10)
             Assert.Equal(New Size(20, 10), Cropped.Size)
             Assert.Equal(Color.Red.ToArgb(), CType(Cropped, System.Drawing.Bitmap).GetPixel(0, 0).ToArgb())
             Assert.Equal(Color.Blue.ToArgb(), CType(Cropped, System.Drawing.Bitmap).GetPixel(1, 1).ToArgb())
@@ -206,7 +206,7 @@ Public Class FileEditorTests
             End Using
         End Using
         Dim Failure As Exception = Nothing
-        Dim Loaded As Image = FileEditor.ResolveProcess(Png, Failure)
+        Dim Loaded As Image = FileEditor.ImageFromBytes(Png, Failure)
         Assert.Null(Failure)
         Assert.Equal(New Size(3, 2), Loaded.Size)
         Assert.Equal(Color.Red.ToArgb(), CType(Loaded, System.Drawing.Bitmap).GetPixel(2, 1).ToArgb())
@@ -222,7 +222,7 @@ Public Class FileEditorTests
     <Fact>
     Public Sub CropOutsideTheImageGivesNothing()
         Using Source As New System.Drawing.Bitmap(20, 20)
-            Assert.Null(FileEditor.ChangeConfig(Source, 15, 15, 10, 10))
+            Assert.Null(FileEditor.CropImage(Source, 15, 15, 10, 10))
         End Using
     End Sub
 
