@@ -1481,7 +1481,7 @@ Module FileEditor
     ''' <summary>
     '''     Sets the taskbar progress state
     ''' </summary>
-    Public Sub ReplaceDisk(Optional addressHandle As Boolean = False)
+    Public Sub SetTaskbarState(Optional addressHandle As Boolean = False)
         Try
             If DriveType.ResolveProcess() Then
                 If addressHandle Then
@@ -1510,7 +1510,7 @@ Module FileEditor
     ''' </summary>
     ''' <param name="addressHandle">Progress</param>
     ''' <param name="dataInstance">Total progress</param>
-    Public Sub ReplaceDisk(addressHandle As Integer, dataInstance As Integer)
+    Public Sub SetTaskbarProgress(addressHandle As Integer, dataInstance As Integer)
         Try
             If DriveType.ResolveProcess() Then
                 FileEditor.dataInstance = dataInstance
@@ -1520,7 +1520,7 @@ Module FileEditor
         End Try
     End Sub
 
-    Public Sub ResolveProcess(addressHandle As TaskbarProgressBarState)
+    Public Sub SetTaskbarState(addressHandle As TaskbarProgressBarState)
         Try
             If DriveType.ResolveProcess() Then
                 AddinSet.ResolveProcess(BuilderTable.ResolveProcess(), addressHandle)
@@ -1534,7 +1534,7 @@ Module FileEditor
         End Try
     End Sub
 
-    Public Sub ReplaceDisk(addressHandle As Integer, dataInstance As Integer, childManager As TaskbarProgressBarState)
+    Public Sub SetTaskbarProgress(addressHandle As Integer, dataInstance As Integer, childManager As TaskbarProgressBarState)
         Try
             If DriveType.ResolveProcess() Then
                 FileEditor.dataInstance = dataInstance
@@ -1545,17 +1545,17 @@ Module FileEditor
         End Try
     End Sub
 
-    Public Function ListServer(addressHandle As Single, dataInstance As Single) As String
+    Public Function GetPercentText(addressHandle As Single, dataInstance As Single) As String
         Dim percentage As Double = ConfigSite.ResolveProcess(addressHandle / dataInstance * TextFileInvoker.fa(1424))
         Return ConditionEditor.ResolveProcess(ConditionStream.ResolveProcess(percentage), BitmapStack.ResolveProcess(2658))
     End Function
 
-    Public Function ShowConnection(addressHandle As Long, dataInstance As Long) As String
+    Public Function GetPercentText(addressHandle As Long, dataInstance As Long) As String
         Dim percentage As Double = ConfigSite.ResolveProcess(addressHandle / dataInstance * TextFileInvoker.fb(1428))
         Return ConditionEditor.ResolveProcess(ConditionStream.ResolveProcess(percentage), BitmapStack.ResolveProcess(2658))
     End Function
 
-    Public Function ResolveProcess(addressHandle As Long, dataInstance As Long) As Double
+    Public Function GetPercentage(addressHandle As Long, dataInstance As Long) As Double
         Return ConfigSite.ResolveProcess(addressHandle / dataInstance * TextFileInvoker.fb(1436))
     End Function
 
@@ -2101,7 +2101,7 @@ Module FileEditor
     '''     Frees the rows of a grid from memory
     ''' </summary>
     ''' <param name="addressHandle">Rows to free</param>
-    Public Sub ResolveProcess(addressHandle As System.Windows.Forms.DataGridViewRowCollection)
+    Public Sub DisposeItems(addressHandle As System.Windows.Forms.DataGridViewRowCollection)
         If addressHandle IsNot Nothing Then
             If WindowScope.ResolveProcess(addressHandle) > TextFileInvoker.ResolveProcess(2200) Then
                 For rowIndex As Integer = TextFileInvoker.ResolveProcess(2208) To WindowScope.ResolveProcess(addressHandle) - TextFileInvoker.ResolveProcess(2204) Step TextFileInvoker.ResolveProcess(2224)
@@ -2129,7 +2129,7 @@ Module FileEditor
     '''     Frees a list of rows from memory
     ''' </summary>
     ''' <param name="addressHandle">Rows to free</param>
-    Public Sub ResolveProcess(addressHandle As List(Of System.Windows.Forms.DataGridViewRow))
+    Public Sub DisposeItems(addressHandle As List(Of System.Windows.Forms.DataGridViewRow))
         If addressHandle IsNot Nothing Then
             If Disk.ResolveProcess(addressHandle) > TextFileInvoker.ResolveProcess(2228) Then
                 For rowIndex As Integer = TextFileInvoker.ResolveProcess(2236) To Disk.ResolveProcess(addressHandle) - TextFileInvoker.ResolveProcess(2232) Step TextFileInvoker.ResolveProcess(2252)
@@ -2157,7 +2157,7 @@ Module FileEditor
     '''     Frees a list of combo box items from memory
     ''' </summary>
     ''' <param name="addressHandle">Items to free</param>
-    Public Sub ResolveProcess(addressHandle As List(Of ComboBoxItem))
+    Public Sub DisposeItems(addressHandle As List(Of ComboBoxItem))
         If addressHandle IsNot Nothing Then
             For index As Integer = TextFileInvoker.ResolveProcess(2260) To DatabaseEventArgs.ResolveProcess(addressHandle) - TextFileInvoker.ResolveProcess(2256) Step TextFileInvoker.ResolveProcess(2264)
                 Try
@@ -2175,7 +2175,7 @@ Module FileEditor
     '''     Frees a list of combo items from memory
     ''' </summary>
     ''' <param name="addressHandle">Items to free</param>
-    Public Sub ResolveProcess(addressHandle As List(Of DevComponents.Editors.ComboItem))
+    Public Sub DisposeItems(addressHandle As List(Of DevComponents.Editors.ComboItem))
         If addressHandle IsNot Nothing Then
             For index As Integer = TextFileInvoker.ResolveProcess(2272) To ToolboxInvoker.ResolveProcess(addressHandle) - TextFileInvoker.ResolveProcess(2268) Step TextFileInvoker.ResolveProcess(2276)
                 Try
@@ -2193,7 +2193,7 @@ Module FileEditor
     '''     Frees a list of controls from memory
     ''' </summary>
     ''' <param name="addressHandle">List to empty</param>
-    Public Sub ResolveProcess(addressHandle As List(Of System.Windows.Forms.Control))
+    Public Sub DisposeItems(addressHandle As List(Of System.Windows.Forms.Control))
         If addressHandle IsNot Nothing Then
             For index As Integer = TextFileInvoker.ResolveProcess(2284) To PcitureSerializer.ResolveProcess(addressHandle) - TextFileInvoker.ResolveProcess(2280) Step TextFileInvoker.ResolveProcess(2288)
                 Try
@@ -2211,7 +2211,7 @@ Module FileEditor
     '''     Frees an imageList with images from memory
     ''' </summary>
     ''' <param name="addressHandle">ImageList to empty</param>
-    Public Sub ResolveProcess(addressHandle As System.Windows.Forms.ImageList)
+    Public Sub DisposeItems(addressHandle As System.Windows.Forms.ImageList)
         If addressHandle IsNot Nothing Then
             If MethodFactory.ResolveProcess(addressHandle) IsNot Nothing Then
                 For index As Integer = TextFileInvoker.ResolveProcess(2296) To LineTree.ResolveProcess(MethodFactory.ResolveProcess(addressHandle)) - TextFileInvoker.ResolveProcess(2292) Step TextFileInvoker.ResolveProcess(2300)
@@ -2286,7 +2286,7 @@ Module FileEditor
     '''     Disposes all the objects from a combobox
     ''' </summary>
     ''' <param name="addressHandle">Combobox to clear</param>
-    Public Sub ResolveProcess(addressHandle As ComboBoxEx)
+    Public Sub DisposeItems(addressHandle As ComboBoxEx)
         Dim itemList As List(Of Object)
         Try
             If addressHandle IsNot Nothing Then
@@ -2316,7 +2316,7 @@ Module FileEditor
     '''     Disposes all the objects in an item array
     ''' </summary>
     ''' <param name="addressHandle">Items to dispose</param>
-    Public Sub ResolveProcess(addressHandle As ComboBoxItem())
+    Public Sub DisposeItems(addressHandle As ComboBoxItem())
         Try
             If addressHandle IsNot Nothing Then
                 For index As Integer = TextFileInvoker.ResolveProcess(2320) To addressHandle.Count() - TextFileInvoker.ResolveProcess(2316) Step TextFileInvoker.ResolveProcess(2324)

@@ -219,7 +219,7 @@ Public NotInheritable Class StoreSite
             ComponentConverter.ResolveProcess(File.ResolveProcess(Me), maximum)
         End If
         PcitureEventArgs.ResolveProcess(File.ResolveProcess(Me), value)
-        AspectQueue.ResolveProcess(PluginEventArgs.ResolveProcess(Me), FileEditor.ShowConnection(StreamOptions.ResolveProcess(File.ResolveProcess(Me)), SelectionFactory.ResolveProcess(File.ResolveProcess(Me))))
+        AspectQueue.ResolveProcess(PluginEventArgs.ResolveProcess(Me), FileEditor.GetPercentText(StreamOptions.ResolveProcess(File.ResolveProcess(Me)), SelectionFactory.ResolveProcess(File.ResolveProcess(Me))))
         AspectQueue.ResolveProcess(SymbolService.ResolveProcess(Me), ConditionEditor.ResolveProcess(FileEditor.FormatBytes(SelectionFactory.ResolveProcess(File.ResolveProcess(Me)) - StreamOptions.ResolveProcess(File.ResolveProcess(Me))), BitmapStack.ResolveProcess(3635)))
         ' Wrapped so a failure in this update does not stop RefreshForm from running.
         Try

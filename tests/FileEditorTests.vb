@@ -124,9 +124,9 @@ Public Class FileEditorTests
     <Fact>
     Public Sub PercentStringsAreRoundedPercentages()
         Dim Suffix As String = BitmapStack.ResolveProcess(2658)
-        Assert.Equal("25" & Suffix, FileEditor.ListServer(1.0F, 4.0F))
-        Assert.Equal("67" & Suffix, FileEditor.ShowConnection(2L, 3L))
-        Assert.Equal(33.0, FileEditor.ResolveProcess(1L, 3L))
+        Assert.Equal("25" & Suffix, FileEditor.GetPercentText(1.0F, 4.0F))
+        Assert.Equal("67" & Suffix, FileEditor.GetPercentText(2L, 3L))
+        Assert.Equal(33.0, FileEditor.GetPercentage(1L, 3L))
     End Sub
 
     ' ---- files
@@ -214,7 +214,7 @@ Public Class FileEditorTests
         Using Images As New System.Windows.Forms.ImageList()
             Images.Images.Add(Loaded)
             Images.Images.Add(New System.Drawing.Bitmap(4, 4))
-            FileEditor.ResolveProcess(Images)
+            FileEditor.DisposeItems(Images)
             Assert.Empty(Images.Images)
         End Using
     End Sub
