@@ -524,7 +524,7 @@ Partial Public NotInheritable Class DialogDictionary
     ''' working folder. With keepExtension the name ends with the address's own extension.
     ''' </summary>
     Public Shared Function ResolveProcess(ByVal address As String, ByVal keepExtension As Boolean) As String
-        Dim cacheName As String = FileEditor.BytesToHex(New FileEditor.ActivityStack().ResolveProcess(Encoding.UTF8.GetBytes(address)))
+        Dim cacheName As String = FileEditor.BytesToHex(New FileEditor.ActivityStack().ComputeHash(Encoding.UTF8.GetBytes(address)))
         If keepExtension Then cacheName &= Path.GetExtension(address)
         Return FileEditor.GetWorkingFolder() & cacheName
     End Function

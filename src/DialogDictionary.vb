@@ -35,7 +35,7 @@ Partial Public NotInheritable Class DialogDictionary
         Try
             Dim TempBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9310))
             Dim ActiveConfigs As Dictionary(Of String, String) = Form.ResolveProcess()
-            Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(9395)))).ReplaceDisk()
+            Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(9395)))).DownloadTextInBackground()
             If Not AddinProvider.ResolveProcess(ActiveLetter) Then
                 Dim PreviousHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9565))
                 Dim TotalHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9648))
@@ -251,7 +251,7 @@ Partial Public NotInheritable Class DialogDictionary
         nodes = New Dictionary(Of String, DevComponents.AdvTree.Node)
         FlowLayoutPanel_Editors.Controls.Clear()
         AdvTree_Editors.Nodes.Clear()
-        Dim List As String = (New FileEditor.DriveStack(My.Settings.ListAddress)).ResolveProcess()
+        Dim List As String = (New FileEditor.DriveStack(My.Settings.ListAddress)).DownloadText()
         For Each Line As String In If(List, "").Split(New Char() {ChrW(13), ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
             Dim Fields() As String = Line.Split("|"c)
             If Fields.Length >= 14 Then

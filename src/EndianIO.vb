@@ -25,7 +25,7 @@ Public NotInheritable Class EndianIO
         Dim tempPath As String = DomainAttribute.ResolveProcess()
         Dim deleted As Boolean = FileEditor.DeleteFile(tempPath)
         Dim generator As New FileEditor.ActivityStack()
-        Dim randomName As String = FileEditor.BytesToHex(generator.ResolveProcess(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(2348))))
+        Dim randomName As String = FileEditor.BytesToHex(generator.ComputeHash(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(2348))))
         tempPath = SelectionContext.ResolveProcess(tempPath, BitmapStack.ResolveProcess(2909), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(2920), randomName))
 
         Try
@@ -1092,7 +1092,7 @@ Public NotInheritable Class EndianIO
                 Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
                 Try
                     Dim generator As New FileEditor.ActivityStack()
-                    Dim randomName As String = FileEditor.BytesToHex(generator.ResolveProcess(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(9188))))
+                    Dim randomName As String = FileEditor.BytesToHex(generator.ComputeHash(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(9188))))
 
                     filePath = SelectionContext.ResolveProcess(filePath, BitmapStack.ResolveProcess(2909), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(2920), randomName))
 

@@ -300,7 +300,7 @@ Module FileEditor
                         Dim separators2 As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(256))
                         separators2(TextFileInvoker.ResolveProcess(260)) = CommandStream.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(853)))
                         Dim serverHash As String = IconSite.ResolveProcess(response, separators2)(TextFileInvoker.ResolveProcess(264))
-                        If PluginProvider.ResolveProcess(BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(ConditionEditor.ResolveProcess(salt, DecodeBase64Text(BitmapStack.ResolveProcess(862)))), CByte(TextFileInvoker.ResolveProcess(268)))), serverHash, TextFileInvoker.ResolveProcess(272) <> 0) = 0 Then
+                        If PluginProvider.ResolveProcess(BytesToHex(New ActivityStack().ComputeHash(StringToBytes(ConditionEditor.ResolveProcess(salt, DecodeBase64Text(BitmapStack.ResolveProcess(862)))), CByte(TextFileInvoker.ResolveProcess(268)))), serverHash, TextFileInvoker.ResolveProcess(272) <> 0) = 0 Then
                             requestText = SelectionContext.ResolveProcess(requestText, BitmapStack.ResolveProcess(731), salt)
                             requestId = TextFileAttribute.addressHandle
                             response = TextFileAttribute.addressHandle
@@ -308,7 +308,7 @@ Module FileEditor
                             serverHash = TextFileAttribute.addressHandle
                             ActivatorManager.ResolveProcess(client)
                             client = VectorDictionary.addressHandle
-                            childManager = MemorySite.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(927)), BytesToHex(CreateAccessKey(StringToBytes(requestText))), DecodeBase64Text(BitmapStack.ResolveProcess(853)), BytesToHex(New ActivityStack().ResolveProcess(StringToBytes(requestText), CByte(TextFileInvoker.ResolveProcess(276)))))
+                            childManager = MemorySite.ResolveProcess(DecodeBase64Text(BitmapStack.ResolveProcess(927)), BytesToHex(CreateAccessKey(StringToBytes(requestText))), DecodeBase64Text(BitmapStack.ResolveProcess(853)), BytesToHex(New ActivityStack().ComputeHash(StringToBytes(requestText), CByte(TextFileInvoker.ResolveProcess(276)))))
                             requestText = TextFileAttribute.addressHandle
                             Return TextFileInvoker.ResolveProcess(280) <> 0
                         End If
@@ -2337,7 +2337,7 @@ Module FileEditor
     '''     Calculates a checksum of a byte array
     ''' </summary>
     Public NotInheritable Class PaneAttribute
-        Public Function ResolveProcess(addressHandle As Byte()) As Byte()
+        Public Function ComputeChecksum(addressHandle As Byte()) As Byte()
             Dim checksum As UInteger = CUInt(TextFileInvoker.ResolveProcess(7988))
             For Each value As Byte In addressHandle
                 checksum = CUInt((checksum + value) And TextFileInvoker.ResolveProcess(7996))
@@ -2347,7 +2347,7 @@ Module FileEditor
             Return addressHandle
         End Function
 
-        Public Function ResolveProcess(addressHandle As Byte(), dataInstance As Long, childManager As Integer) As Byte()
+        Public Function ComputeChecksum(addressHandle As Byte(), dataInstance As Long, childManager As Integer) As Byte()
             Dim dataStream As System.IO.MemoryStream = DatabaseContext.ResolveProcess(addressHandle)
             Dim reader As BinaryReader = DatabaseSerializer.ResolveProcess(dataStream)
             TemplateContext.ResolveProcess(DeploymentConverter.ResolveProcess(reader), dataInstance)
@@ -2356,7 +2356,7 @@ Module FileEditor
             TreeNodeInvoker.ResolveProcess(dataStream)
             ControlCollection.ResolveProcess(reader)
             WindowSite.ResolveProcess(dataStream)
-            Return ResolveProcess(data)
+            Return ComputeChecksum(data)
         End Function
     End Class
 
@@ -2418,7 +2418,7 @@ Module FileEditor
     Public NotInheritable Class ActivityStack
         Private hashAlgorithm As New SHA1CryptoServiceProvider()
 
-        Public Function ResolveProcess(addressHandle As Byte(), Optional dataInstance As Byte = 0) As Byte()
+        Public Function ComputeHash(addressHandle As Byte(), Optional dataInstance As Byte = 0) As Byte()
             If dataInstance = 0 Then
                 Return EditorQueue.ResolveProcess(hashAlgorithm, addressHandle)
             Else
@@ -2441,7 +2441,7 @@ Module FileEditor
             Me.addressHandle = addressHandle
         End Sub
 
-        Public Function ResolveProcess() As String
+        Public Function DownloadText() As String
             Dim cacheFile As String = DialogDictionary.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(8036) <> 0)
             Dim content As String
             If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile) Then
@@ -2475,7 +2475,7 @@ Module FileEditor
             End Get
         End Property
 
-        Public Function ReplaceDisk() As String
+        Public Function DownloadTextInBackground() As String
             Dim cacheFile As String = DialogDictionary.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(8060) <> 0)
             Dim worker As BackgroundWorker
             Dim counter As Integer

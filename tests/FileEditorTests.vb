@@ -77,20 +77,20 @@ Public Class FileEditorTests
     <Fact>
     Public Sub Sha1HashesOnceOrRepeatedly()
         Dim Data As Byte() = Encoding.ASCII.GetBytes("abc")
-        Assert.Equal("A9993E364706816ABA3E25717850C26C9CD0D89D", BitConverter.ToString(New FileEditor.ActivityStack().ResolveProcess(Data)).Replace("-", ""))
+        Assert.Equal("A9993E364706816ABA3E25717850C26C9CD0D89D", BitConverter.ToString(New FileEditor.ActivityStack().ComputeHash(Data)).Replace("-", ""))
         Using Reference As SHA1 = SHA1.Create()
-            Assert.Equal(Reference.ComputeHash(Reference.ComputeHash(Data)), New FileEditor.ActivityStack().ResolveProcess(Data, 2))
+            Assert.Equal(Reference.ComputeHash(Reference.ComputeHash(Data)), New FileEditor.ActivityStack().ComputeHash(Data, 2))
         End Using
     End Sub
 
     <Fact>
     Public Sub ChecksumIsA16BitSumInBigEndianBytes()
         Dim Checksum As New FileEditor.PaneAttribute()
-        Assert.Equal(New Byte() {0, 0, 1, 0}, Checksum.ResolveProcess(New Byte() {1, 2, 3, 250}))
+        Assert.Equal(New Byte() {0, 0, 1, 0}, Checksum.ComputeChecksum(New Byte() {1, 2, 3, 250}))
         ' 300 x 255 = 76500, kept to 16 bits: 10964 = &H2AD4.
-        Assert.Equal(New Byte() {0, 0, &H2A, &HD4}, Checksum.ResolveProcess(Enumerable.Repeat(CByte(255), 300).ToArray()))
+        Assert.Equal(New Byte() {0, 0, &H2A, &HD4}, Checksum.ComputeChecksum(Enumerable.Repeat(CByte(255), 300).ToArray()))
         ' A section of the data: 2 bytes from offset 1.
-        Assert.Equal(New Byte() {0, 0, 0, 5}, Checksum.ResolveProcess(New Byte() {9, 2, 3, 9}, 1L, 2))
+        Assert.Equal(New Byte() {0, 0, 0, 5}, Checksum.ComputeChecksum(New Byte() {9, 2, 3, 9}, 1L, 2))
     End Sub
 
     ' ---- GZip
@@ -237,11 +237,11 @@ Public Class FileEditorTests
             Dim CacheFile As String = DialogDictionary.ResolveProcess(Address, False)
             Try
                 System.IO.File.WriteAllText(Served, "Café € Zoë" & vbLf & "beta")
-                Assert.Equal("Café € Zoë" & vbLf & "beta", New FileEditor.DriveStack(Address).ResolveProcess())
+                Assert.Equal("Café € Zoë" & vbLf & "beta", New FileEditor.DriveStack(Address).DownloadText())
                 Assert.True(System.IO.File.Exists(CacheFile))
                 ' The server now has other content: a fresh cache answers with what was downloaded.
                 System.IO.File.WriteAllText(Served, "changed")
-                Assert.Equal("Café € Zoë" & vbLf & "beta", New FileEditor.DriveStack(Address).ResolveProcess())
+                Assert.Equal("Café € Zoë" & vbLf & "beta", New FileEditor.DriveStack(Address).DownloadText())
             Finally
                 System.IO.File.Delete(CacheFile)
             End Try
@@ -251,7 +251,7 @@ Public Class FileEditorTests
     <Fact>
     Public Sub DriveStackWithNothingListeningGivesNothingAndCachesNothing()
         Dim Address As String = "http://127.0.0.1:" & ClosedPort() & "/list-" & Guid.NewGuid().ToString("N") & ".txt"
-        Assert.True(String.IsNullOrEmpty(New FileEditor.DriveStack(Address).ResolveProcess()))
+        Assert.True(String.IsNullOrEmpty(New FileEditor.DriveStack(Address).DownloadText()))
         Assert.False(System.IO.File.Exists(DialogDictionary.ResolveProcess(Address, False)))
     End Sub
 End Class
