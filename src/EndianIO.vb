@@ -23,7 +23,7 @@ Public NotInheritable Class EndianIO
         End If
 
         Dim tempPath As String = DomainAttribute.ResolveProcess()
-        Dim deleted As Boolean = FileEditor.DeleteFile(tempPath)
+        FileEditor.DeleteFile(tempPath)
         Dim generator As New FileEditor.ActivityStack()
         Dim randomName As String = FileEditor.BytesToHex(generator.ComputeHash(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(2348))))
         tempPath = SelectionContext.ResolveProcess(tempPath, BitmapStack.ResolveProcess(2909), ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(2920), randomName))
@@ -79,7 +79,7 @@ Public NotInheritable Class EndianIO
 
         ' A file that was created but failed or came out short is removed once released.
         If stream IsNot Nothing AndAlso tempPath <> createdPath Then
-            deleted = FileEditor.DeleteFile(createdPath)
+            FileEditor.DeleteFile(createdPath)
         End If
 
         stream = BuilderQueue.addressHandle
@@ -1089,7 +1089,7 @@ Public NotInheritable Class EndianIO
                 deleteOnClose = TextFileInvoker.ResolveProcess(9184) <> 0
 
                 filePath = DomainAttribute.ResolveProcess()
-                Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
+                FileEditor.DeleteFile(filePath)
                 Try
                     Dim generator As New FileEditor.ActivityStack()
                     Dim randomName As String = FileEditor.BytesToHex(generator.ComputeHash(ToolbarContext.ResolveProcess(StoreDesigner.ResolveProcess(), ConditionEditor.ResolveProcess(FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), PcitureSet.ResolveProcess())), CByte(TextFileInvoker.ResolveProcess(9188))))
@@ -1225,7 +1225,7 @@ Public NotInheritable Class EndianIO
         Public Sub WritePadding()
             If padded Then
                 Try
-                    Dim written As Boolean = WriteInt32(TextFileInvoker.ResolveProcess(8720), CType(TextFileInvoker.ResolveProcess(8724), EndianType))
+                    WriteInt32(TextFileInvoker.ResolveProcess(8720), CType(TextFileInvoker.ResolveProcess(8724), EndianType))
                 Catch ex As Exception
                 End Try
             End If
@@ -1273,7 +1273,7 @@ Public NotInheritable Class EndianIO
                     GroupHelper.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), filePath)
                 Catch ex As Exception
                 End Try
-                Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
+                FileEditor.DeleteFile(filePath)
             End If
             closed = TextFileInvoker.ResolveProcess(8740) <> 0
             If resetErrors Then ClearErrors()
@@ -1353,7 +1353,7 @@ Public NotInheritable Class EndianIO
                         ' On success the file just read back is deleted, and the writer moves to
                         ' a new path with deleteOnClose set, so later writes go to a new file.
                         If FileEditor.ReadFileBytes(filePath, data, CLng(TextFileInvoker.ResolveProcess(8756))) Then
-                            Dim deleted As Boolean = FileEditor.DeleteFile(filePath)
+                            FileEditor.DeleteFile(filePath)
                             mode = CType(TextFileInvoker.ResolveProcess(8760), StreamMode)
                             filePath = DomainAttribute.ResolveProcess()
                             deleteOnClose = TextFileInvoker.ResolveProcess(8764) <> 0
