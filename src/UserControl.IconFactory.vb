@@ -16,8 +16,8 @@ Partial Public NotInheritable Class IconFactory
     Dim Metalength As Long
 
     Private ImageBox(1) As Image
-    Dim isGrading As Boolean
-    Dim IsResolving As Boolean
+    Dim IsUninstalling As Boolean
+    Dim IsRunning As Boolean
 
     ''' <summary>
     ''' Installed is passed ByRef so a handler can report whether installation succeeded.
@@ -422,10 +422,10 @@ Partial Public NotInheritable Class IconFactory
             If Not String.IsNullOrEmpty(ExePath) Then
                 If My.Computer.FileSystem.FileExists(ExePath) Then
                     Try
-                        ' IsResolving is set before the worker starts and cleared only when it
+                        ' IsRunning is set before the worker starts and cleared only when it
                         ' completes. The worker waits for the game to exit, so further Run
                         ' clicks are ignored until then.
-                        If Not IsResolving Then
+                        If Not IsRunning Then
                             If Not BackgroundWorker_RUN.IsBusy Then
                                 Dim Program As New IO.FileInfo(ExePath)
                                 Dim StartInfo As New ProcessStartInfo()
@@ -434,7 +434,7 @@ Partial Public NotInheritable Class IconFactory
                                 StartInfo.WorkingDirectory = Program.Directory.FullName
                                 StartInfo.FileName = Program.FullName
                                 StartInfo.UseShellExecute = True
-                                IsResolving = True
+                                IsRunning = True
                                 Label_Uninstalling.Text = "Running Game....."
                                 Panel_Unlinstalling.Visible = True
                                 FileEditor.DoEvents()
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class IconFactory
     End Sub
 
     Private Sub Button_Uninstall_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Uninstall.Click
-        If Not isGrading Then
+        If Not IsUninstalling Then
             If Not BackgroundWorker_Uninstall.IsBusy Then
                 Dim UninstallString As String = GetUninstallString()
                 If Not String.IsNullOrEmpty(UninstallString) Then
@@ -481,7 +481,7 @@ Partial Public NotInheritable Class IconFactory
                         StartInfo.WorkingDirectory = Uninstaller.Directory.FullName
                         StartInfo.FileName = Uninstaller.FullName
                         StartInfo.UseShellExecute = True
-                        isGrading = True
+                        IsUninstalling = True
                         Label_Uninstalling.Text = "Uninstalling Game....."
                         Panel_Unlinstalling.Visible = True
                         FileEditor.DoEvents()
@@ -489,11 +489,11 @@ Partial Public NotInheritable Class IconFactory
                         Dim Ticks As Integer = 0
                         Dim Counter As Integer = 0
                         Dim Dots As Integer = 0
-                        ' isGrading is cleared only by RunWorkerCompleted, which runs on the
+                        ' IsUninstalling is cleared only by RunWorkerCompleted, which runs on the
                         ' UI thread. This loop blocks that thread, so the completion can only
                         ' arrive through the periodic FileEditor.DoEvents call. Without it the
                         ' loop never ends.
-                        While isGrading
+                        While IsUninstalling
                             ' Every 100000 passes the dot count steps 1, 2, 3, 4, 5, then back
                             ' to 1, animating the label.
                             If Counter >= 100000 Then
@@ -535,7 +535,7 @@ Partial Public NotInheritable Class IconFactory
     Private Sub BackgroundWorker_Uninstall_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorker_Uninstall.RunWorkerCompleted
         ' Clearing the flag first ends the wait loop in the click handler. RefreshState then
         ' re-reads the registry, so the tile reflects the removal.
-        isGrading = False
+        IsUninstalling = False
         Label_Uninstalling.Text = "Uninstalling Game....."
         Panel_Unlinstalling.Visible = False
         FileEditor.DoEvents()
@@ -558,7 +558,7 @@ Partial Public NotInheritable Class IconFactory
     End Sub
 
     Private Sub BackgroundWorker_RUN_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorker_RUN.RunWorkerCompleted
-        IsResolving = False
+        IsRunning = False
         ' The text is reset to the designer default shared with the uninstall overlay.
         Label_Uninstalling.Text = "Uninstalling Game....."
         Panel_Unlinstalling.Visible = False
