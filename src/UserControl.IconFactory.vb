@@ -147,7 +147,7 @@ Partial Public NotInheritable Class IconFactory
         ElseIf My.Computer.FileSystem.FileExists(ExePath) Then
             If LInstallerPath <> "ExternalTool" Then
                 ' The ExternalTool entry never offers Uninstall.
-                Dim Index As Integer = Button_InstallRun.SubItems.Add(Button_Uninstall)
+                Button_InstallRun.SubItems.Add(Button_Uninstall)
             End If
             Button_InstallRun.Image = My.Resources.play_g
             Button_InstallRun.HoverImage = My.Resources.play_b
@@ -174,7 +174,7 @@ Partial Public NotInheritable Class IconFactory
                 Button_InstallRun.Text = "Download"
             Else
                 Button_ExternalDownload.Tag = ServerInfo(5)
-                Dim Index As Integer = Button_InstallRun.SubItems.Add(Button_ExternalDownload)
+                Button_InstallRun.SubItems.Add(Button_ExternalDownload)
             End If
         End If
 
@@ -409,7 +409,7 @@ Partial Public NotInheritable Class IconFactory
             Dim Link As String = CStr(Label_SupportLink.Tag)
             If Not String.IsNullOrEmpty(Link) Then
                 If MessageBox.Show("Do you want to open the support page?" & vbNewLine & Link, "Support", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                    Dim Proc As Process = Process.Start(Link)
+                    Process.Start(Link)
                 End If
             End If
         Catch ex As Exception
@@ -442,14 +442,14 @@ Partial Public NotInheritable Class IconFactory
                             End If
                         End If
                     Catch ex As Exception
-                        Dim Result As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 End If
             End If
         ElseIf Button_InstallRun.Text.ToLower() = "download" Then
             If MessageBox.Show("Do you want to download " & Label_TitleName.Text & "?", "Download", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Try
-                    Dim Proc As Process = Process.Start(ServerInfo(4))
+                    Process.Start(ServerInfo(4))
                 Catch ex As Exception
                 End Try
             End If
@@ -523,7 +523,7 @@ Partial Public NotInheritable Class IconFactory
             Try
                 Dim Proc As New Process()
                 Proc.StartInfo = StartInfo
-                Dim Started As Boolean = Proc.Start()
+                Proc.Start()
                 ' Waiting for exit keeps the worker busy, so IsBusy blocks a second uninstall
                 ' until the uninstaller closes.
                 Proc.WaitForExit()
@@ -548,7 +548,7 @@ Partial Public NotInheritable Class IconFactory
             Try
                 Dim Proc As New Process()
                 Proc.StartInfo = StartInfo
-                Dim Started As Boolean = Proc.Start()
+                Proc.Start()
                 Proc.WaitForExit()
             Catch ex As Exception
                 ' The failure is handed on, and RunWorkerCompleted shows it on the UI thread.
@@ -564,7 +564,7 @@ Partial Public NotInheritable Class IconFactory
         Panel_Unlinstalling.Visible = False
         FileEditor.DoEvents()
         If TypeOf e.Result Is Exception Then
-            Dim Result As DialogResult = MessageBox.Show(CType(e.Result, Exception).Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(CType(e.Result, Exception).Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
 
@@ -583,7 +583,7 @@ Partial Public NotInheritable Class IconFactory
         Dim Link As String = CStr(Button_ExternalDownload.Tag)
         If Not String.IsNullOrEmpty(Link) Then
             If MessageBox.Show("Do you want to download " & Label_TitleName.Text & " from the external link?", "External Link", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                Dim Proc As Process = Process.Start(Link)
+                Process.Start(Link)
             End If
         End If
     End Sub
