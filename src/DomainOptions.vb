@@ -47,7 +47,7 @@ Public NotInheritable Class DomainOptions
 
     Public Sub DeleteLog()
         If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), logPath) = True Then
-            Dim deleted As Boolean = FileEditor.DeleteFile(logPath)
+            FileEditor.DeleteFile(logPath)
         End If
     End Sub
 
@@ -65,7 +65,7 @@ Public NotInheritable Class DomainOptions
 
             Dim header As String = SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(3045), PcitureSet.ResolveProcess(), BitmapStack.ResolveProcess(3138))
             header = MemorySite.ResolveProcess(header, BitmapStack.ResolveProcess(3185), DockingPaneConverter.ResolveProcess(PartitionToken.ResolveProcess(EditorLoader.ResolveProcess())), BitmapStack.ResolveProcess(3246))
-            Dim written As Boolean = FileEditor.WriteFileBytes(logPath, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), header), TextFileInvoker.ResolveProcess(2384))
+            FileEditor.WriteFileBytes(logPath, ToolbarContext.ResolveProcess(SolutionStream.ResolveProcess(), header), TextFileInvoker.ResolveProcess(2384))
         End If
 
     End Sub
