@@ -5,8 +5,8 @@ Imports Microsoft.Win32
 
 Partial Public NotInheritable Class IconFactory
 
-    Dim LInstallerPath As String = String.Empty
-    Dim GInstallerPath As String = String.Empty
+    Dim ShortName As String = String.Empty
+    Dim UninstallKeyName As String = String.Empty
 
     ''' <summary>
     ''' Indices read by this class: 0 server version, 1 download size, 4 download link, 5
@@ -59,9 +59,9 @@ Partial Public NotInheritable Class IconFactory
         ' becomes "FooBar".
         If name.Contains("(") Then
             Dim Separator() As Char = {"("c}
-            LInstallerPath = name.Split(Separator)(0).Remove(0, 0)
+            ShortName = name.Split(Separator)(0).Remove(0, 0)
         Else
-            LInstallerPath = name
+            ShortName = name
         End If
 
         'Load Image
@@ -71,9 +71,9 @@ Partial Public NotInheritable Class IconFactory
         Label_LastUpdatedDate.Text = ServerInfo(9).Insert(ServerInfo(9).Length - 2, "-")
         Label_InitialReleaseDate.Text = ServerInfo(9).Insert(ServerInfo(9).Length - 2, "-")
 
-        LInstallerPath = LInstallerPath.Replace("-", "")
-        ' e.g. "Tool+&X-1" gives LInstallerPath "Tool+&X1" and GInstallerPath "ToolPlusAndX1".
-        GInstallerPath = LInstallerPath.Replace("+", "Plus").Replace("&", "And")
+        ShortName = ShortName.Replace("-", "")
+        ' e.g. "Tool+&X-1" gives ShortName "Tool+&X1" and UninstallKeyName "ToolPlusAndX1".
+        UninstallKeyName = ShortName.Replace("+", "Plus").Replace("&", "And")
         RefreshState()
     End Sub
 
@@ -81,9 +81,9 @@ Partial Public NotInheritable Class IconFactory
         Dim Installed As Boolean
         Dim ExePath As String
 
-        ' LInstallerPath keeps "ExternalTool" for the special-case checks below. Only
-        ' GInstallerPath is replaced by the scan.
-        If GInstallerPath = "ExternalTool" Then
+        ' ShortName keeps "ExternalTool" for the special-case checks below. Only
+        ' UninstallKeyName is replaced by the scan.
+        If UninstallKeyName = "ExternalTool" Then
             Dim UninstallKey As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall")
             If UninstallKey IsNot Nothing Then
                 For Each SubKey As String In UninstallKey.GetSubKeyNames()
@@ -95,11 +95,11 @@ Partial Public NotInheritable Class IconFactory
                             Dim Publisher As String = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\" & SubKey, "Publisher", ""))
                             If Not String.IsNullOrEmpty(Publisher) Then
                                 If Publisher.StartsWith("ExternalTool Software") Then
-                                    ' From here GInstallerPath holds the uninstall subkey name
+                                    ' From here UninstallKeyName holds the uninstall subkey name
                                     ' instead of the product name. The check above then stops
                                     ' matching, so the scan does not repeat unless the subkey
                                     ' itself is named ExternalTool.
-                                    GInstallerPath = SubKey
+                                    UninstallKeyName = SubKey
                                     Exit For
                                 End If
                             End If
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class IconFactory
                 Button_InstallRun.HoverImage = ImageBox(1)
             End If
         ElseIf My.Computer.FileSystem.FileExists(ExePath) Then
-            If LInstallerPath <> "ExternalTool" Then
+            If ShortName <> "ExternalTool" Then
                 ' The ExternalTool entry never offers Uninstall.
                 Button_InstallRun.SubItems.Add(Button_Uninstall)
             End If
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class IconFactory
         If Button_InstallRun.Text <> "Run" Then
             ' ExternalTool turns the main button into Download, which opens ServerInfo(4).
             ' Other products get the External Link subitem, which opens ServerInfo(5).
-            If LInstallerPath = "ExternalTool" Then
+            If ShortName = "ExternalTool" Then
                 Button_InstallRun.Text = "Download"
             Else
                 Button_ExternalDownload.Tag = ServerInfo(5)
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class IconFactory
         End If
 
         ' This runs last so these fixed values override whatever the registry supplied above.
-        If LInstallerPath = "ExternalTool" Then
+        If ShortName = "ExternalTool" Then
             Label_SupportLink.Text = "support.example"
             Label_SupportLink.Tag = "http://support.example/"
             Label_Developer.Text = "ExternalTool Software"
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class IconFactory
     ''' Reads one value of this editor's uninstall entry, or the default.
     ''' </summary>
     Private Function ReadValue(ByVal valueName As String, ByVal defaultValue As String) As String
-        Return ReadRegistryValue(GInstallerPath, valueName, defaultValue)
+        Return ReadRegistryValue(UninstallKeyName, valueName, defaultValue)
     End Function
 
     ''' <summary>
@@ -288,7 +288,7 @@ Partial Public NotInheritable Class IconFactory
 
     Private Function GetExecutablePath() As String
         Dim Result As String
-        If LInstallerPath = "ExternalTool" Then
+        If ShortName = "ExternalTool" Then
             Result = FindSpecialInstall()
         Else
             Result = ReadValue("DisplayIcon", "")
