@@ -43,10 +43,10 @@ Public NotInheritable Class StoreSite
         applyAttributes = setAttributes
         Try
             Using _WebClient As New WebClient
-                Dim newx As Integer = TextFileInvoker.ResolveProcess(2712)
-                If Integer.TryParse(_WebClient.DownloadString(sizeUrl), newx) = True Then
-                    If newx > TextFileInvoker.ResolveProcess(2716) Then
-                        totalSize = newx
+                Dim parsedSize As Integer = TextFileInvoker.ResolveProcess(2712)
+                If Integer.TryParse(_WebClient.DownloadString(sizeUrl), parsedSize) = True Then
+                    If parsedSize > TextFileInvoker.ResolveProcess(2716) Then
+                        totalSize = parsedSize
                     End If
                 End If
             End Using
