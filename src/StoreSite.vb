@@ -70,7 +70,7 @@ Public NotInheritable Class StoreSite
         End Try
 
         Me.Visible() = TextFileInvoker.ResolveProcess(2612)
-        Dim newplace As System.IO.Stream = Nothing
+        Dim downloadStream As System.IO.Stream = Nothing
         ' Both streams are declared outside the checks so the closing steps at the end of the
         ' method can reach them.
         Dim fs As System.IO.FileStream = Nothing
@@ -100,7 +100,7 @@ Public NotInheritable Class StoreSite
                                 ' first read.
                                 Dim length As Integer = TextFileInvoker.ResolveProcess(2624)
                                 Dim fullLength As Integer = TextFileInvoker.ResolveProcess(2628)
-                                newplace = AssemblyToken.ResolveProcess(wClient, remoteUrl)
+                                downloadStream = AssemblyToken.ResolveProcess(wClient, remoteUrl)
                                 fs = MethodSite.ResolveProcess(localPath, TextFileInvoker.ResolveProcess(2632), TextFileInvoker.ResolveProcess(2636))
                                 ActionHelper.ResolveProcess(fs, TextFileInvoker.ResolveProcess(2640))
                                 UpdateProgress(TextFileInvoker.ResolveProcess(2644), totalSize)
@@ -108,7 +108,7 @@ Public NotInheritable Class StoreSite
                                 ' The loop ends on the first read count not above the threshold.
                                 ' fullLength adds every count, including that last one.
                                 Do While length > TextFileInvoker.ResolveProcess(2664)
-                                    length = ConfigFactory.ResolveProcess(newplace, buffer, TextFileInvoker.ResolveProcess(2648), RegistryEditor.ResolveProcess(buffer))
+                                    length = ConfigFactory.ResolveProcess(downloadStream, buffer, TextFileInvoker.ResolveProcess(2648), RegistryEditor.ResolveProcess(buffer))
 
                                     ' Only counts above the threshold are written to the file.
                                     If length > TextFileInvoker.ResolveProcess(2652) Then
@@ -124,12 +124,12 @@ Public NotInheritable Class StoreSite
 
                                 'close the download stream
                                 Try
-                                    TreeNodeInvoker.ResolveProcess(newplace)
+                                    TreeNodeInvoker.ResolveProcess(downloadStream)
                                 Catch ex As System.Exception
                                 End Try
 
                                 Try
-                                    WindowSite.ResolveProcess(newplace)
+                                    WindowSite.ResolveProcess(downloadStream)
                                 Catch ex As System.Exception
                                 End Try
 
@@ -168,12 +168,12 @@ Public NotInheritable Class StoreSite
         Finally
             'close the download stream
             Try
-                TreeNodeInvoker.ResolveProcess(newplace)
+                TreeNodeInvoker.ResolveProcess(downloadStream)
             Catch ex As System.Exception
             End Try
 
             Try
-                WindowSite.ResolveProcess(newplace)
+                WindowSite.ResolveProcess(downloadStream)
             Catch ex As System.Exception
             End Try
 
