@@ -19,7 +19,7 @@ Public Class DomainOptionsTests
     End Sub
 
     Private Function NewLog(Optional resetLog As Boolean = True) As DomainOptions
-        Return New DomainOptions("t1log", resetLog, folder & Path.DirectorySeparatorChar)
+        Return New DomainOptions("obteza-log", resetLog, folder & Path.DirectorySeparatorChar)
     End Function
 
     <Fact>

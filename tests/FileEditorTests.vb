@@ -13,7 +13,7 @@ Public Class FileEditorTests
     Private Shared ReadOnly ProgramPath As String = GetType(ObteZa.EndianIO).Assembly.Location
 
     Private Shared Function TempPath(ByVal name As String) As String
-        Return Path.Combine(Path.GetTempPath(), "obteza-t2-" & Guid.NewGuid().ToString("N") & "-" & name)
+        Return Path.Combine(Path.GetTempPath(), "obteza-file-" & Guid.NewGuid().ToString("N") & "-" & name)
     End Function
 
     Private Shared Function Pattern(ByVal length As Integer) As Byte()
