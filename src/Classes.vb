@@ -437,7 +437,7 @@ End Class
 
 Friend NotInheritable Class CommandTable
     Friend Shared ReadOnly addressHandle As CommandTable
-    ' Path of the file eq() reads its version bytes from: taken as the program's own executable.
+    ' Path of the file ReadServerVersion() reads its version bytes from: taken as the program's own executable.
     Friend Shared Function ResolveProcess() As String
         Return System.Windows.Forms.Application.ExecutablePath
     End Function
@@ -721,7 +721,7 @@ End Class
 
 Friend NotInheritable Class ControlSite
     Friend Shared ReadOnly addressHandle As ControlSite
-    ' Inverse of the Base64 decode on the encrypt side (EncryptData/DecodeText).
+    ' Inverse of the Base64 decode on the encrypt side (DecryptText/DecodeText).
     Friend Shared Function ResolveProcess(data As Byte()) As String
         Return System.Convert.ToBase64String(data)
     End Function
@@ -974,7 +974,7 @@ End Class
 
 Friend NotInheritable Class DomainAttribute
     Friend Shared ReadOnly addressHandle As DomainAttribute
-    ' Callers delete the returned path right away (FileEditor.ep), so it is a created temp file.
+    ' Callers delete the returned path right away (FileEditor.DeleteFile), so it is a created temp file.
     Friend Shared Function ResolveProcess() As String
         Return System.IO.Path.GetTempFileName()
     End Function

@@ -268,7 +268,7 @@ Module FileEditor
     ''' <param name="idPosition">Secure timer value</param>
     ''' <param name="previousValues">Exception</param>
     ''' <returns></returns>
-    Public Function CheckLogin(addressHandle As String, dataInstance As String, ByRef childManager As String, logMap As Long, idPosition As Long, ByRef previousValues As Exception) As Boolean
+    Public Function ResolveProcess(addressHandle As String, dataInstance As String, ByRef childManager As String, logMap As Long, idPosition As Long, ByRef previousValues As Exception) As Boolean
         Dim client As WebClient = VectorDictionary.addressHandle
         Try
             If IsNetworkAvailable(BitmapStack.ResolveProcess(666)) Then
