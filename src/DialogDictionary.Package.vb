@@ -85,10 +85,10 @@ Partial Public NotInheritable Class DialogDictionary
                 Dim filebuffer As Byte() = XmlFileEditor.ResolveProcess(TextFileInvoker.ResolveProcess(7196))
 
                 Try
-                    proc.ResolveProcess = TextFileInvoker.ResolveProcess(7200)
+                    proc.Value = TextFileInvoker.ResolveProcess(7200)
                     ' If this conversion or the progress setup throws, only the progress display
                     ' is skipped and decryption continues.
-                    proc.ReplaceDisk = CInt(IconLoader.ResolveProcess(fullPackageStream))
+                    proc.Maximum = CInt(IconLoader.ResolveProcess(fullPackageStream))
                     FileEditor.DoEvents()
                 Catch oft As Exception
                 End Try
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class DialogDictionary
                     TotalBytesRead = TotalBytesRead + bufferSize
 
                     Try
-                        proc.ResolveProcess = TotalBytesRead
+                        proc.Value = TotalBytesRead
                     Catch oft As Exception
                     End Try
 
@@ -224,8 +224,8 @@ Partial Public NotInheritable Class DialogDictionary
                             Throw StoreScope.ResolveProcess(BitmapStack.ResolveProcess(12959))
                         End If
 
-                        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(7280)
-                        Progress.ReplaceDisk = declaration_table + TextFileInvoker.ResolveProcess(7284)
+                        Progress.Value = TextFileInvoker.ResolveProcess(7280)
+                        Progress.Maximum = declaration_table + TextFileInvoker.ResolveProcess(7284)
 
                         ed = OutlineTree.ResolveProcess()
                         Dim d As Integer
@@ -252,11 +252,11 @@ Partial Public NotInheritable Class DialogDictionary
                             Else
                                 PackageCollection.ResolveProcess(ed, myDataHolder.addressHandle, myDataHolder)
                             End If
-                            Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7312)
+                            Progress.Value += TextFileInvoker.ResolveProcess(7312)
                             FileEditor.DoEvents()
                         Next
 
-                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7320)
+                        Progress.Value += TextFileInvoker.ResolveProcess(7320)
 
                         DIA = ActivitySerializer.ResolveProcess()
 
@@ -275,7 +275,7 @@ Partial Public NotInheritable Class DialogDictionary
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13002))
                         End If
 
-                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7328)
+                        Progress.Value += TextFileInvoker.ResolveProcess(7328)
 
                         PN = TextFileAttribute.addressHandle
 
@@ -294,7 +294,7 @@ Partial Public NotInheritable Class DialogDictionary
                             sn = BitmapStack.ResolveProcess(13032)
                         End If
 
-                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7340)
+                        Progress.Value += TextFileInvoker.ResolveProcess(7340)
 
                         tn = TextFileAttribute.addressHandle
 
@@ -303,21 +303,21 @@ Partial Public NotInheritable Class DialogDictionary
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13146))
                         End If
 
-                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7344)
+                        Progress.Value += TextFileInvoker.ResolveProcess(7344)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)) Then
                             Dim eID As String = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)).ResolveProcess())
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13161))
                         End If
 
-                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7348)
+                        Progress.Value += TextFileInvoker.ResolveProcess(7348)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)) Then
                             Dim img As Image = FileEditor.ImageFromBytes(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).ResolveProcess(), CType(Nothing, Exception))
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13176))
                         End If
 
-                        Progress.ResolveProcess += TextFileInvoker.ResolveProcess(7352)
+                        Progress.Value += TextFileInvoker.ResolveProcess(7352)
 
                         added = FileEditor.DeleteFile(tDir)
 
@@ -347,8 +347,8 @@ Partial Public NotInheritable Class DialogDictionary
                         Next
 
                         OK = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
-                        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(7364)
-                        Progress.ReplaceDisk = ecount
+                        Progress.Value = TextFileInvoker.ResolveProcess(7364)
+                        Progress.Maximum = ecount
 
                         appDir = SelectionContext.ResolveProcess(MenuItemManager.ResolveProcess(), BitmapStack.ResolveProcess(11295), "")
 

@@ -143,7 +143,7 @@ Partial Public NotInheritable Class DialogDictionary
                                     ' Progress is handed to the writer here, so the bar must
                                     ' already exist before this call.
                                     If FileEditor.WriteFileBytes(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
-                                        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(6520)
+                                        Progress.Value = TextFileInvoker.ResolveProcess(6520)
                                         Dim ResolveBoo As DialogResult = ActivityQueue.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10803)), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
                                         IconResolver.ResolveProcess(BookmarkFactory.ResolveProcess())
                                         ' Exit Sub is taken only after the package has been
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class DialogDictionary
         End If
         ' The progress value is reset when the key is missing, when cn is false, or when the
         ' install did not finish.
-        Progress.ResolveProcess = TextFileInvoker.ResolveProcess(6532)
+        Progress.Value = TextFileInvoker.ResolveProcess(6532)
     End Sub
 
     ''' <summary>
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class DialogDictionary
     Private Sub ReportProgress(ByVal status As String, ByVal value As Long)
         ' CInt throws OverflowException for values outside the Int32 range, so callers must keep
         ' value and the maximum within that range.
-        Progress.ResolveProcess = CInt(value)
+        Progress.Value = CInt(value)
         If Not AddinProvider.ResolveProcess(status) Then
             Dim LogBoo As Boolean = ck.WriteLog(status)
         End If
@@ -201,10 +201,10 @@ Partial Public NotInheritable Class DialogDictionary
     End Sub
 
     Private Sub SetProgress(ByVal value As Long)
-        Progress.ResolveProcess = CInt(value)
+        Progress.Value = CInt(value)
         ' The logged figure is the maximum minus the current value. For example, a maximum of 1000
         ' at 250 logs 750.
-        Dim ParseBoo As Boolean = ck.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.FormatBytes(CLng(Progress.ReplaceDisk - Progress.ResolveProcess)), BitmapStack.ResolveProcess(3635)))
+        Dim ParseBoo As Boolean = ck.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.FormatBytes(CLng(Progress.Maximum - Progress.Value)), BitmapStack.ResolveProcess(3635)))
         FileEditor.DoEvents()
     End Sub
 
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class DialogDictionary
     Private Sub SetProgressMaximum(ByVal value As Long)
         ' This maximum is the one SetProgress subtracts from. Set it before reporting progress, or
         ' the remaining figure is computed against the old maximum.
-        Progress.ReplaceDisk = CInt(value)
+        Progress.Maximum = CInt(value)
     End Sub
 
     ''' <summary>

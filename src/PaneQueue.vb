@@ -1,7 +1,7 @@
 Imports DevComponents.DotNetBar.Controls
 
 ''' <summary>
-''' The progress that the forms hand around: ResolveProcess is its value and ReplaceDisk its maximum,
+''' The progress that the forms hand around: its Value and its Maximum,
 ''' both shown on the ProgressBarX it was made on. It converts to that bar wherever one is taken.
 ''' </summary>
 Public NotInheritable Class PaneQueue
@@ -14,7 +14,7 @@ Public NotInheritable Class PaneQueue
     ''' <summary>
     ''' The value is kept between the bar's minimum and maximum.
     ''' </summary>
-    Public Property ResolveProcess As Integer
+    Public Property Value As Integer
         Get
             Return bar.Value
         End Get
@@ -23,7 +23,7 @@ Public NotInheritable Class PaneQueue
         End Set
     End Property
 
-    Public Property ReplaceDisk As Integer
+    Public Property Maximum As Integer
         Get
             Return bar.Maximum
         End Get
