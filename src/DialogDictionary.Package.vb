@@ -205,11 +205,11 @@ Partial Public NotInheritable Class DialogDictionary
 
                 Try
 
-                    Dim NomOK As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(12865))
+                    Dim NomOK As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(12865))
 
                     If ResolveProcess(Progress, strFile, myPkg) Then
 
-                        OK = ck.WriteLog(BitmapStack.ResolveProcess(12912))
+                        OK = logger.WriteLog(BitmapStack.ResolveProcess(12912))
 
                         Dim packageLength As Long = myPkg.Length
                         ' The position is set to a fixed start before the count is read, and every
@@ -346,7 +346,7 @@ Partial Public NotInheritable Class DialogDictionary
                             FileEditor.DoEvents()
                         Next
 
-                        OK = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
+                        OK = logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
                         Progress.Value = TextFileInvoker.ResolveProcess(7364)
                         Progress.Maximum = ecount
 
@@ -400,7 +400,7 @@ Partial Public NotInheritable Class DialogDictionary
                                         ' anything else, this check no longer covers it.
                                         If Not AddinProvider.ResolveProcess(targetDir) AndAlso StaysInside(targetDir, SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""), pbd.Value.addressHandle) Then
 
-                                            OK = ck.WriteLog(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), pbd.Value.addressHandle))
+                                            OK = logger.WriteLog(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), pbd.Value.addressHandle))
 
                                             If AddinProvider.ResolveProcess(SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")) Then
                                                 pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(targetDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7448)))

@@ -4,14 +4,14 @@ Partial Public NotInheritable Class DialogDictionary
     Private addressHandle As System.ComponentModel.IContainer
     Friend WithEvents Label_CydeZo As DevComponents.DotNetBar.LabelX
 
-    Private ck As DomainOptions
-    Private cl As PaneQueue
-    Private cm As Dictionary(Of String, String)
-    Private cn As Boolean
+    Private logger As DomainOptions
+    Private progressQueue As PaneQueue
+    Private updateInfo As Dictionary(Of String, String)
+    Private updateAvailable As Boolean
 
     Public ReadOnly Property Progress As PaneQueue
         Get
-            Return cl
+            Return progressQueue
         End Get
     End Property
 
@@ -33,12 +33,12 @@ Partial Public NotInheritable Class DialogDictionary
 
     Public Sub InstallExternalDownload() Handles Button_InstallExternalDownload.Click
         Try
-            Dim TempBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9310))
+            Dim TempBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9310))
             Dim ActiveConfigs As Dictionary(Of String, String) = Form.ResolveProcess()
             Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(9395)))).DownloadTextInBackground()
             If Not AddinProvider.ResolveProcess(ActiveLetter) Then
-                Dim PreviousHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9565))
-                Dim TotalHandle As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9648))
+                Dim PreviousHandle As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9565))
+                Dim TotalHandle As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9648))
                 If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(6850)) Then
                     If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(9729)) Then
                         Dim LineSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(6380))
@@ -75,42 +75,42 @@ Partial Public NotInheritable Class DialogDictionary
                             FileEditor.DoEvents()
                             LineIndex += TextFileInvoker.ResolveProcess(6444)
                         Loop
-                        ' cm is replaced only after every line has been read. An exception partway
-                        ' through leaves the previous table in place, and the package step is
+                        ' updateInfo is replaced only after every line has been read. An exception
+                        ' partway through leaves the previous table in place, and the package step is
                         ' skipped.
-                        cm = ActiveConfigs
-                        Dim AnalyzeBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9754))
-                        Dim DevicesBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9833))
+                        updateInfo = ActiveConfigs
+                        Dim AnalyzeBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9754))
+                        Dim DevicesBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9833))
                         DisposeXmlFile()
                     Else
-                        Dim InvalidBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(9930))
+                        Dim InvalidBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9930))
                     End If
                 Else
-                    Dim InvalidBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10045))
+                    Dim InvalidBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10045))
                 End If
             Else
-                Dim EmptyBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10160))
+                Dim EmptyBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10160))
             End If
         Catch ex As Exception
-            Dim EnterData As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10259))
+            Dim EnterData As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10259))
         End Try
     End Sub
 
     Private Sub DisposeXmlFile()
         ' Nothing here runs unless the parsed table holds this key, so an empty or unparsed list
         ' never offers a package.
-        If AssemblyEventArgs.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)) Then
+        If AssemblyEventArgs.ResolveProcess(updateInfo, BitmapStack.ResolveProcess(10376)) Then
             ' The same comparison is made again in each branch with the same arguments. Only the
-            ' sign and size of the result decide cn.
-            If PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6448) <> 0) = 0 Then
-                cn = TextFileInvoker.ResolveProcess(6452) <> 0
-            ElseIf PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6456) <> 0) > TextFileInvoker.ResolveProcess(6460) Then
-                cn = TextFileInvoker.ResolveProcess(6464) <> 0
-            ElseIf PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(cm, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6468) <> 0) < TextFileInvoker.ResolveProcess(6472) Then
-                cn = TextFileInvoker.ResolveProcess(6476) <> 0
+            ' sign and size of the result decide updateAvailable.
+            If PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(updateInfo, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6448) <> 0) = 0 Then
+                updateAvailable = TextFileInvoker.ResolveProcess(6452) <> 0
+            ElseIf PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(updateInfo, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6456) <> 0) > TextFileInvoker.ResolveProcess(6460) Then
+                updateAvailable = TextFileInvoker.ResolveProcess(6464) <> 0
+            ElseIf PluginProvider.ResolveProcess(PcitureSet.ResolveProcess(), ServerProvider.ResolveProcess(updateInfo, BitmapStack.ResolveProcess(10376)), TextFileInvoker.ResolveProcess(6468) <> 0) < TextFileInvoker.ResolveProcess(6472) Then
+                updateAvailable = TextFileInvoker.ResolveProcess(6476) <> 0
             End If
 
-            If cn Then
+            If updateAvailable Then
                 ' SaveFile is the temporary download path. It is built from three parts, then has
                 ' one substring replaced.
                 Dim SaveFile As String = SelectionSettings.ResolveProcess(SelectionContext.ResolveProcess(MenuItemManager.ResolveProcess(), BitmapStack.ResolveProcess(10391), ""), FunctionQueue.ResolveProcess(ImageInfo.ResolveProcess(Project.ResolveProcess)), BitmapStack.ResolveProcess(10400))
@@ -133,10 +133,10 @@ Partial Public NotInheritable Class DialogDictionary
                             End If
                             RegistryLayout.ResolveProcess(Me, TextFileInvoker.ResolveProcess(6500) <> 0)
                             DeviceEventArgs.ResolveProcess(Me, TextFileInvoker.ResolveProcess(6504) <> 0)
-                            Destination = SelectionSettings.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10646)), ServerProvider.ResolveProcess(cm, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10679))), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10712)))
+                            Destination = SelectionSettings.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10646)), ServerProvider.ResolveProcess(updateInfo, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10679))), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10712)))
                             ' The download goes to SaveFile first. Its bytes are read back into
                             ' SaveBury and only then written to the path the user chose.
-                            If FileEditor.DownloadFile(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(cm, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
+                            If FileEditor.DownloadFile(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(updateInfo, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
                                 Dim SaveBury As Byte() = ServerConverter.addressHandle
                                 If FileEditor.ReadFileBytes(SaveFile, SaveBury, CLng(TextFileInvoker.ResolveProcess(6512))) Then
                                     Dim Delete As Boolean = FileEditor.DeleteFile(SaveFile)
@@ -164,11 +164,11 @@ Partial Public NotInheritable Class DialogDictionary
                 ' or an exception. It does not run after success.
                 Dim RemoveBoo As Boolean = FileEditor.DeleteFile(SaveFile)
             Else
-                Dim InvalidBoo As Boolean = ck.WriteLog(BitmapStack.ResolveProcess(10852))
+                Dim InvalidBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10852))
             End If
         End If
-        ' The progress value is reset when the key is missing, when cn is false, or when the
-        ' install did not finish.
+        ' The progress value is reset when the key is missing, when updateAvailable is false, or
+        ' when the install did not finish.
         Progress.Value = TextFileInvoker.ResolveProcess(6532)
     End Sub
 
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class DialogDictionary
         ' value and the maximum within that range.
         Progress.Value = CInt(value)
         If Not AddinProvider.ResolveProcess(status) Then
-            Dim LogBoo As Boolean = ck.WriteLog(status)
+            Dim LogBoo As Boolean = logger.WriteLog(status)
         End If
         FileEditor.DoEvents()
     End Sub
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class DialogDictionary
         Progress.Value = CInt(value)
         ' The logged figure is the maximum minus the current value. For example, a maximum of 1000
         ' at 250 logs 750.
-        Dim ParseBoo As Boolean = ck.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.FormatBytes(CLng(Progress.Maximum - Progress.Value)), BitmapStack.ResolveProcess(3635)))
+        Dim ParseBoo As Boolean = logger.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.FormatBytes(CLng(Progress.Maximum - Progress.Value)), BitmapStack.ResolveProcess(3635)))
         FileEditor.DoEvents()
     End Sub
 
@@ -213,13 +213,13 @@ Partial Public NotInheritable Class DialogDictionary
 
     Private Sub ShowError(ByVal ex As Exception)
         FileEditor.DoEvents()
-        Dim SegmentBoo As Boolean = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
+        Dim SegmentBoo As Boolean = logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
         Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(SymbolInfo.ResolveProcess(ex), BitmapStack.ResolveProcess(11069), CType(TextFileInvoker.ResolveProcess(6552), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6556), MessageBoxIcon))
     End Sub
 
     Private Sub ShowInstallError(ByVal ex As Exception)
         FileEditor.DoEvents()
-        Dim SegmentBoo As Boolean = ck.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
+        Dim SegmentBoo As Boolean = logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
         Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11155), SymbolInfo.ResolveProcess(ex)), BitmapStack.ResolveProcess(11242), CType(TextFileInvoker.ResolveProcess(6560), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6564), MessageBoxIcon))
     End Sub
 
@@ -234,9 +234,9 @@ Partial Public NotInheritable Class DialogDictionary
     ''' the editors are read once the window loads.
     ''' </summary>
     Private Sub DialogDictionary_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        ck = New DomainOptions()
-        AddHandler ck.LogWritten, AddressOf SetStatus
-        cl = New PaneQueue(ProgressBar1)
+        logger = New DomainOptions()
+        AddHandler logger.LogWritten, AddressOf SetStatus
+        progressQueue = New PaneQueue(ProgressBar1)
         Label_Version.Text = "Version " & Application.ProductVersion
         LoadEditors()
     End Sub
@@ -270,9 +270,9 @@ Partial Public NotInheritable Class DialogDictionary
             End If
         Next
         If icons.Count = 0 Then
-            ck.WriteLog("No editors could be read from " & My.Settings.ListAddress)
+            logger.WriteLog("No editors could be read from " & My.Settings.ListAddress)
         Else
-            ck.WriteLog("Loaded " & icons.Count & " editors")
+            logger.WriteLog("Loaded " & icons.Count & " editors")
         End If
     End Sub
 
@@ -291,7 +291,7 @@ Partial Public NotInheritable Class DialogDictionary
                 Download.ShowDialog(Me)
             End Using
             OPEN_PACKAGE(Package, Installed)
-            If Not Installed Then ck.WriteLog("Install failed: " & Info(4))
+            If Not Installed Then logger.WriteLog("Install failed: " & Info(4))
         Catch ex As Exception
             Installed = False
             ShowInstallError(ex)
