@@ -45,7 +45,7 @@ Partial Public NotInheritable Class DialogDictionary
     ''' for mpkg. Every exception is swallowed, mpkg is set to Nothing and the final value is
     ''' returned.
     ''' </summary>
-    Public Shared Function ResolveProcess(ByVal proc As PaneQueue, ByVal pFile As String, ByRef mpkg As EndianIO.EndianReader) As Boolean
+    Public Shared Function OpenPackageReader(ByVal proc As PaneQueue, ByVal pFile As String, ByRef mpkg As EndianIO.EndianReader) As Boolean
         Dim fullPackageStream As System.IO.FileStream = BuilderQueue.addressHandle
         Dim packageDefinitionStream As System.IO.FileStream = BuilderQueue.addressHandle
         Dim myPass As String = DomainAttribute.ResolveProcess()
@@ -207,7 +207,7 @@ Partial Public NotInheritable Class DialogDictionary
 
                     Dim NomOK As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(12865))
 
-                    If ResolveProcess(Progress, strFile, myPkg) Then
+                    If OpenPackageReader(Progress, strFile, myPkg) Then
 
                         OK = logger.WriteLog(BitmapStack.ResolveProcess(12912))
 
@@ -490,8 +490,8 @@ Partial Public NotInheritable Class DialogDictionary
                             PageContext.ResolveProcess(ed, ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))).ResolveProcess(utn, Progress, CBool(TextFileInvoker.ResolveProcess(7520)))
                         End If
 
-                        Me.ResolveProcess(utn, sn, ecount, tn)
-                        Dim shortcutOK As Boolean = Me.ResolveProcess(utn, sn, DIA, Progress)
+                        Me.WriteUninstallEntry(utn, sn, ecount, tn)
+                        Dim shortcutOK As Boolean = Me.CreateShortcut(utn, sn, DIA, Progress)
 
                         ' The success path leaves here, so the statements after the outer If run
                         ' only when the package did not open or an exception was caught.
@@ -523,7 +523,7 @@ Partial Public NotInheritable Class DialogDictionary
     ''' The local cache file of a downloaded address: the SHA1 of the address under the launcher's
     ''' working folder. With keepExtension the name ends with the address's own extension.
     ''' </summary>
-    Public Shared Function ResolveProcess(ByVal address As String, ByVal keepExtension As Boolean) As String
+    Public Shared Function GetCacheFile(ByVal address As String, ByVal keepExtension As Boolean) As String
         Dim cacheName As String = FileEditor.BytesToHex(New FileEditor.ActivityStack().ComputeHash(Encoding.UTF8.GetBytes(address)))
         If keepExtension Then cacheName &= Path.GetExtension(address)
         Return FileEditor.GetWorkingFolder() & cacheName
@@ -533,7 +533,7 @@ Partial Public NotInheritable Class DialogDictionary
     ''' Writes the installed editor's uninstall entry, under the key that IconFactory reads it from,
     ''' with the launcher's uninstaller (the Uninstall resource) beside the executable.
     ''' </summary>
-    Friend Sub ResolveProcess(ByVal exePath As String, ByVal name As String, ByVal size As Integer, ByVal version As String)
+    Friend Sub WriteUninstallEntry(ByVal exePath As String, ByVal name As String, ByVal size As Integer, ByVal version As String)
         Using entry As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\" & name)
             entry.SetValue("DisplayName", name)
             entry.SetValue("DisplayIcon", exePath)
@@ -552,7 +552,7 @@ Partial Public NotInheritable Class DialogDictionary
     ''' Makes the editor's shortcut on the desktop as an Internet Shortcut file, which needs no COM,
     ''' with the package's icon beside the executable. Says whether it was written.
     ''' </summary>
-    Private Function ResolveProcess(ByVal exePath As String, ByVal name As String, ByVal icon As Icon, ByVal progress As PaneQueue) As Boolean
+    Private Function CreateShortcut(ByVal exePath As String, ByVal name As String, ByVal icon As Icon, ByVal progress As PaneQueue) As Boolean
         Try
             Dim iconPath As String = exePath
             If icon IsNot Nothing Then

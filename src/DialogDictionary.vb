@@ -81,7 +81,7 @@ Partial Public NotInheritable Class DialogDictionary
                         updateInfo = ActiveConfigs
                         Dim AnalyzeBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9754))
                         Dim DevicesBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9833))
-                        DisposeXmlFile()
+                        DownloadUpdate()
                     Else
                         Dim InvalidBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9930))
                     End If
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class DialogDictionary
         End Try
     End Sub
 
-    Private Sub DisposeXmlFile()
+    Private Sub DownloadUpdate()
         ' Nothing here runs unless the parsed table holds this key, so an empty or unparsed list
         ' never offers a package.
         If AssemblyEventArgs.ResolveProcess(updateInfo, BitmapStack.ResolveProcess(10376)) Then
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class DialogDictionary
         FileEditor.DoEvents()
     End Sub
 
-    Private Sub EditTextFile() Handles Label_CydeZo.Click
+    Private Sub Label_CydeZo_Click() Handles Label_CydeZo.Click
     End Sub
 
     Private Sub ShowError(ByVal ex As Exception)

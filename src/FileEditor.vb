@@ -1572,7 +1572,7 @@ Module FileEditor
     End Function
 
     Public Function DownloadFile(addressHandle As String, dataInstance As String, childManager As String, logMap As String, idPosition As Boolean) As Boolean
-        Dim cacheFile As String = DialogDictionary.ResolveProcess(childManager, TextFileInvoker.ResolveProcess(1452) <> 0)
+        Dim cacheFile As String = DialogDictionary.GetCacheFile(childManager, TextFileInvoker.ResolveProcess(1452) <> 0)
         If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile) Then
             MenuItemEditor.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile, dataInstance)
             Return ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), dataInstance)
@@ -1608,7 +1608,7 @@ Module FileEditor
     End Function
 
     Public Function DownloadFile(addressHandle As String, dataInstance As String, childManager As String, logMap As Integer, idPosition As Boolean) As Boolean
-        Dim cacheFile As String = DialogDictionary.ResolveProcess(childManager, TextFileInvoker.ResolveProcess(1524) <> 0)
+        Dim cacheFile As String = DialogDictionary.GetCacheFile(childManager, TextFileInvoker.ResolveProcess(1524) <> 0)
         If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile) Then
             MenuItemEditor.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile, dataInstance)
             Return ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), dataInstance)
@@ -2442,7 +2442,7 @@ Module FileEditor
         End Sub
 
         Public Function DownloadText() As String
-            Dim cacheFile As String = DialogDictionary.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(8036) <> 0)
+            Dim cacheFile As String = DialogDictionary.GetCacheFile(addressHandle, TextFileInvoker.ResolveProcess(8036) <> 0)
             Dim content As String
             If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile) Then
                 Dim lastWrite As Date = ToolboxSerializer.ResolveProcess(VectorProvider.ResolveProcess(cacheFile))
@@ -2476,7 +2476,7 @@ Module FileEditor
         End Property
 
         Public Function DownloadTextInBackground() As String
-            Dim cacheFile As String = DialogDictionary.ResolveProcess(addressHandle, TextFileInvoker.ResolveProcess(8060) <> 0)
+            Dim cacheFile As String = DialogDictionary.GetCacheFile(addressHandle, TextFileInvoker.ResolveProcess(8060) <> 0)
             Dim worker As BackgroundWorker
             Dim counter As Integer
             If ImageConverter.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), cacheFile) Then

@@ -234,7 +234,7 @@ Public Class FileEditorTests
         Using Server As New LocalServer()
             Dim Served As String = Path.Combine(Server.Folder, Name)
             Dim Address As String = Server.Url(Name)
-            Dim CacheFile As String = DialogDictionary.ResolveProcess(Address, False)
+            Dim CacheFile As String = DialogDictionary.GetCacheFile(Address, False)
             Try
                 System.IO.File.WriteAllText(Served, "Café € Zoë" & vbLf & "beta")
                 Assert.Equal("Café € Zoë" & vbLf & "beta", New FileEditor.DriveStack(Address).DownloadText())
@@ -252,6 +252,6 @@ Public Class FileEditorTests
     Public Sub DriveStackWithNothingListeningGivesNothingAndCachesNothing()
         Dim Address As String = "http://127.0.0.1:" & ClosedPort() & "/list-" & Guid.NewGuid().ToString("N") & ".txt"
         Assert.True(String.IsNullOrEmpty(New FileEditor.DriveStack(Address).DownloadText()))
-        Assert.False(System.IO.File.Exists(DialogDictionary.ResolveProcess(Address, False)))
+        Assert.False(System.IO.File.Exists(DialogDictionary.GetCacheFile(Address, False)))
     End Sub
 End Class

@@ -18,11 +18,11 @@ Public Class PackageTests
     <Fact>
     Public Sub CachePathOfAnAddress()
         Dim Address As String = "http://127.0.0.1/list/editors.txt"
-        Dim Cache As String = DialogDictionary.ResolveProcess(Address, False)
+        Dim Cache As String = DialogDictionary.GetCacheFile(Address, False)
         Assert.StartsWith(FileEditor.GetWorkingFolder(), Cache)
-        Assert.Equal(Cache, DialogDictionary.ResolveProcess(Address, False))
-        Assert.NotEqual(Cache, DialogDictionary.ResolveProcess(Address & "2", False))
-        Assert.EndsWith(".txt", DialogDictionary.ResolveProcess(Address, True))
+        Assert.Equal(Cache, DialogDictionary.GetCacheFile(Address, False))
+        Assert.NotEqual(Cache, DialogDictionary.GetCacheFile(Address & "2", False))
+        Assert.EndsWith(".txt", DialogDictionary.GetCacheFile(Address, True))
     End Sub
 
     <Fact>
@@ -32,7 +32,7 @@ Public Class PackageTests
         Dim Exe As String = Path.Combine(Folder, "TestEditor.exe")
         System.IO.File.Copy(GetType(EndianIO).Assembly.Location, Exe)
         Dim Launcher As New DialogDictionary()
-        Launcher.ResolveProcess(Exe, "TestEditor", 4096, "1.0.0.0")
+        Launcher.WriteUninstallEntry(Exe, "TestEditor", 4096, "1.0.0.0")
         Try
             Dim Info() As String = {"1.0.0.0", "4096", "", "", "http://127.0.0.1/e.pkg", "http://127.0.0.1/", "", "", "", "20240115"}
             Dim Tile As New IconFactory(New System.Drawing.Bitmap(1, 1), "Test Editor", "", "", 4096, Info)
@@ -56,12 +56,12 @@ Public Class PackageTests
     <Fact>
     Public Sub PackageThatDoesNotOpen()
         Dim Package As EndianIO.EndianReader = New EndianIO.EndianReader(New Byte() {1}, False)
-        Assert.False(DialogDictionary.ResolveProcess(Nothing, Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N")), Package))
+        Assert.False(DialogDictionary.OpenPackageReader(Nothing, Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N")), Package))
         Assert.Null(Package)
         Dim Junk As String = Path.GetTempFileName()
         System.IO.File.WriteAllBytes(Junk, New Byte(63) {})
         Package = New EndianIO.EndianReader(New Byte() {1}, False)
-        Assert.False(DialogDictionary.ResolveProcess(Nothing, Junk, Package))
+        Assert.False(DialogDictionary.OpenPackageReader(Nothing, Junk, Package))
         Assert.Null(Package)
         System.IO.File.Delete(Junk)
     End Sub
