@@ -213,7 +213,7 @@ Partial Public NotInheritable Class DialogDictionary
 
                         Dim packageLength As Long = myPkg.Length
                         ' The position is set to a fixed start before the count is read, and every
-                        ' later read and every cu offset depends on it.
+                        ' later read and every Offset depends on it.
                         myPkg.Position = CLng(TextFileInvoker.ResolveProcess(7268))
                         declaration_table = myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7272), EndianIO.EndianReader.EndianType))
 
@@ -232,25 +232,25 @@ Partial Public NotInheritable Class DialogDictionary
                         For d = TextFileInvoker.ResolveProcess(7288) To declaration_table Step TextFileInvoker.ResolveProcess(7316)
 
                             Dim myDataHolder As New RegistryType
-                            myDataHolder.cw = myPkg
-                            myDataHolder.addressHandle = myPkg.ReadString(myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7292), EndianIO.EndianReader.EndianType)), CType(TextFileInvoker.ResolveProcess(7296), EndianIO.EndianReader.EndianType))
-                            myDataHolder.dataInstance = myPkg.ReadString(myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7300), EndianIO.EndianReader.EndianType)), CType(TextFileInvoker.ResolveProcess(7304), EndianIO.EndianReader.EndianType))
-                            myDataHolder.cv = myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7308), EndianIO.EndianReader.EndianType))
+                            myDataHolder.Reader = myPkg
+                            myDataHolder.EntryName = myPkg.ReadString(myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7292), EndianIO.EndianReader.EndianType)), CType(TextFileInvoker.ResolveProcess(7296), EndianIO.EndianReader.EndianType))
+                            myDataHolder.Folder = myPkg.ReadString(myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7300), EndianIO.EndianReader.EndianType)), CType(TextFileInvoker.ResolveProcess(7304), EndianIO.EndianReader.EndianType))
+                            myDataHolder.Length = myPkg.ReadInt32(CType(TextFileInvoker.ResolveProcess(7308), EndianIO.EndianReader.EndianType))
 
-                            ' cu records the position before it is advanced by cv, so the next
-                            ' entry is read cv bytes further on. For example, at position 120 with
-                            ' cv 30, cu is 120 and reading resumes at 150.
-                            myDataHolder.cu = myPkg.Position
+                            ' Offset records the position before it is advanced by Length, so the next
+                            ' entry is read Length bytes further on. For example, at position 120 with
+                            ' Length 30, Offset is 120 and reading resumes at 150.
+                            myDataHolder.Offset = myPkg.Position
 
-                            myPkg.Position = myPkg.Position + myDataHolder.cv
+                            myPkg.Position = myPkg.Position + myDataHolder.Length
 
-                            ' Entries whose dataInstance passes this check are keyed by
-                            ' dataInstance joined with the name; all others are keyed by the name
+                            ' Entries whose Folder passes this check are keyed by
+                            ' Folder joined with the name; all others are keyed by the name
                             ' alone.
-                            If PcitureResolver.ResolveProcess(myDataHolder.dataInstance, BitmapStack.ResolveProcess(1300)) Then
-                                PackageCollection.ResolveProcess(ed, ConditionEditor.ResolveProcess(myDataHolder.dataInstance, myDataHolder.addressHandle), myDataHolder)
+                            If PcitureResolver.ResolveProcess(myDataHolder.Folder, BitmapStack.ResolveProcess(1300)) Then
+                                PackageCollection.ResolveProcess(ed, ConditionEditor.ResolveProcess(myDataHolder.Folder, myDataHolder.EntryName), myDataHolder)
                             Else
-                                PackageCollection.ResolveProcess(ed, myDataHolder.addressHandle, myDataHolder)
+                                PackageCollection.ResolveProcess(ed, myDataHolder.EntryName, myDataHolder)
                             End If
                             Progress.Value += TextFileInvoker.ResolveProcess(7312)
                             FileEditor.DoEvents()
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class DialogDictionary
                         ' InvalidOperationException when it changes during enumeration.
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)) Then
 
-                            If FileEditor.WriteFileBytes(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).ResolveProcess(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
+                            If FileEditor.WriteFileBytes(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).GetBytes(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
                                 ' DIA keeps the default from ActivitySerializer unless this call
                                 ' returns True.
                                 DIA = OutlineFactory.ResolveProcess(tDir)
@@ -280,7 +280,7 @@ Partial Public NotInheritable Class DialogDictionary
                         PN = TextFileAttribute.addressHandle
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13017)) Then
-                            PN = SelectionContext.ResolveProcess(AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13017)).ResolveProcess()), BitmapStack.ResolveProcess(10400), "")
+                            PN = SelectionContext.ResolveProcess(AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13017)).GetBytes()), BitmapStack.ResolveProcess(10400), "")
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13017))
                         End If
 
@@ -299,21 +299,21 @@ Partial Public NotInheritable Class DialogDictionary
                         tn = TextFileAttribute.addressHandle
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)) Then
-                            tn = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)).ResolveProcess())
+                            tn = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)).GetBytes())
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13146))
                         End If
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7344)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)) Then
-                            Dim eID As String = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)).ResolveProcess())
+                            Dim eID As String = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)).GetBytes())
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13161))
                         End If
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7348)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)) Then
-                            Dim img As Image = FileEditor.ImageFromBytes(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).ResolveProcess(), CType(Nothing, Exception))
+                            Dim img As Image = FileEditor.ImageFromBytes(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).GetBytes(), CType(Nothing, Exception))
                             removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13176))
                         End If
 
@@ -339,10 +339,10 @@ Partial Public NotInheritable Class DialogDictionary
 
                         ecount = TextFileInvoker.ResolveProcess(7360)
 
-                        ' ecount sums cv over the entries still in ed, after the special entries
+                        ' ecount sums Length over the entries still in ed, after the special entries
                         ' were removed, and becomes the progress maximum for the install phase.
-                        For Each tvp As KeyValuePair(Of String, RegistryType) In ed
-                            ecount = CInt(ecount + tvp.Value.cv)
+                        For Each entry As KeyValuePair(Of String, RegistryType) In ed
+                            ecount = CInt(ecount + entry.Value.Length)
                             FileEditor.DoEvents()
                         Next
 
@@ -352,10 +352,10 @@ Partial Public NotInheritable Class DialogDictionary
 
                         appDir = SelectionContext.ResolveProcess(MenuItemManager.ResolveProcess(), BitmapStack.ResolveProcess(11295), "")
 
-                        For Each pbd As KeyValuePair(Of String, RegistryType) In ed
+                        For Each entry As KeyValuePair(Of String, RegistryType) In ed
 
                             ' Entries named exactly PN are skipped here.
-                            If PluginProvider.ResolveProcess(DeploymentManager.ResolveProcess(pbd.Value.addressHandle), DeploymentManager.ResolveProcess(PN), CBool(TextFileInvoker.ResolveProcess(7368))) <> 0 Then
+                            If PluginProvider.ResolveProcess(DeploymentManager.ResolveProcess(entry.Value.EntryName), DeploymentManager.ResolveProcess(PN), CBool(TextFileInvoker.ResolveProcess(7368))) <> 0 Then
 
                                 Dim found As Boolean = CBool(TextFileInvoker.ResolveProcess(7372))
                                 Dim targets As String() = ActionToken.ResolveProcess(TextFileInvoker.ResolveProcess(7376))
@@ -372,7 +372,7 @@ Partial Public NotInheritable Class DialogDictionary
                                 ' match.
                                 For Each target As String In targets
 
-                                    If Toolbar.ResolveProcess(AspectCollection.ResolveProcess(pbd.Value.dataInstance), AspectCollection.ResolveProcess(target)) Then
+                                    If Toolbar.ResolveProcess(AspectCollection.ResolveProcess(entry.Value.Folder), AspectCollection.ResolveProcess(target)) Then
 
                                         found = CBool(TextFileInvoker.ResolveProcess(7412))
                                         Dim targetDir As String = TextFileAttribute.addressHandle
@@ -398,14 +398,14 @@ Partial Public NotInheritable Class DialogDictionary
                                         ' writes below use: targetDir, the same SelectionContext
                                         ' result and the entry name. If a write path is built from
                                         ' anything else, this check no longer covers it.
-                                        If Not AddinProvider.ResolveProcess(targetDir) AndAlso StaysInside(targetDir, SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""), pbd.Value.addressHandle) Then
+                                        If Not AddinProvider.ResolveProcess(targetDir) AndAlso StaysInside(targetDir, SelectionContext.ResolveProcess(entry.Value.Folder, target, ""), entry.Value.EntryName) Then
 
-                                            OK = logger.WriteLog(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), pbd.Value.addressHandle))
+                                            OK = logger.WriteLog(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), entry.Value.EntryName))
 
-                                            If AddinProvider.ResolveProcess(SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")) Then
-                                                pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(targetDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7448)))
-                                            ElseIf PcitureResolver.ResolveProcess(pbd.Value.dataInstance, BitmapStack.ResolveProcess(1300)) Then
-                                                Dim subPath As String = SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")
+                                            If AddinProvider.ResolveProcess(SelectionContext.ResolveProcess(entry.Value.Folder, target, "")) Then
+                                                entry.Value.WriteTo(ConditionEditor.ResolveProcess(targetDir, entry.Value.EntryName), Progress, CBool(TextFileInvoker.ResolveProcess(7448)))
+                                            ElseIf PcitureResolver.ResolveProcess(entry.Value.Folder, BitmapStack.ResolveProcess(1300)) Then
+                                                Dim subPath As String = SelectionContext.ResolveProcess(entry.Value.Folder, target, "")
                                                 ' subPath is split on these separators and each
                                                 ' level is created in turn, so nested folders exist
                                                 ' before the write.
@@ -425,15 +425,15 @@ Partial Public NotInheritable Class DialogDictionary
                                                     targetDir = ConditionEditor.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300))
                                                     FileEditor.DoEvents()
                                                 Next
-                                                pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(targetDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7472)))
+                                                entry.Value.WriteTo(ConditionEditor.ResolveProcess(targetDir, entry.Value.EntryName), Progress, CBool(TextFileInvoker.ResolveProcess(7472)))
                                             Else
                                                 Try
-                                                    If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), SelectionSettings.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300), SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""))) Then
-                                                        ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), SelectionSettings.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300), SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, "")))
+                                                    If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), SelectionSettings.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300), SelectionContext.ResolveProcess(entry.Value.Folder, target, ""))) Then
+                                                        ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), SelectionSettings.ResolveProcess(targetDir, BitmapStack.ResolveProcess(1300), SelectionContext.ResolveProcess(entry.Value.Folder, target, "")))
                                                     End If
                                                 Catch dirEx As Exception
                                                 End Try
-                                                pbd.Value.ResolveProcess(MemorySite.ResolveProcess(targetDir, SelectionContext.ResolveProcess(pbd.Value.dataInstance, target, ""), BitmapStack.ResolveProcess(1300), pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7476)))
+                                                entry.Value.WriteTo(MemorySite.ResolveProcess(targetDir, SelectionContext.ResolveProcess(entry.Value.Folder, target, ""), BitmapStack.ResolveProcess(1300), entry.Value.EntryName), Progress, CBool(TextFileInvoker.ResolveProcess(7476)))
                                             End If
                                         End If
                                     End If
@@ -443,16 +443,16 @@ Partial Public NotInheritable Class DialogDictionary
                                 ' Only entries that matched at least one target, and are not the
                                 ' PN-with-suffix entry, get a second copy under the local folder.
                                 If found Then
-                                    If PluginProvider.ResolveProcess(DeploymentManager.ResolveProcess(pbd.Value.addressHandle), DeploymentManager.ResolveProcess(ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))), CBool(TextFileInvoker.ResolveProcess(7484))) <> 0 Then
-                                        If Not AddinProvider.ResolveProcess(pbd.Value.dataInstance) Then
+                                    If PluginProvider.ResolveProcess(DeploymentManager.ResolveProcess(entry.Value.EntryName), DeploymentManager.ResolveProcess(ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))), CBool(TextFileInvoker.ResolveProcess(7484))) <> 0 Then
+                                        If Not AddinProvider.ResolveProcess(entry.Value.Folder) Then
                                             Dim localDir As String = SelectionContext.ResolveProcess(MethodConverter.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7488), Environment.SpecialFolder)), BitmapStack.ResolveProcess(13349), "")
                                             ' Same rule as the target check above: these arguments
                                             ' must match the pieces the writes below join onto
                                             ' localDir.
-                                            If Not StaysInside(localDir, pbd.Value.dataInstance, pbd.Value.addressHandle) Then
+                                            If Not StaysInside(localDir, entry.Value.Folder, entry.Value.EntryName) Then
                                                 ' Entries that resolve outside the local folder are not installed.
-                                            ElseIf PcitureResolver.ResolveProcess(pbd.Value.dataInstance, BitmapStack.ResolveProcess(1300)) Then
-                                                Dim dataPath As String = pbd.Value.dataInstance
+                                            ElseIf PcitureResolver.ResolveProcess(entry.Value.Folder, BitmapStack.ResolveProcess(1300)) Then
+                                                Dim dataPath As String = entry.Value.Folder
                                                 Dim pathSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(7492))
                                                 pathSeparators(TextFileInvoker.ResolveProcess(7496)) = ChrW(TextFileInvoker.ResolveProcess(7500))
                                                 For Each folderPart As String In IconSite.ResolveProcess(dataPath, pathSeparators)
@@ -466,16 +466,16 @@ Partial Public NotInheritable Class DialogDictionary
                                                     localDir = ConditionEditor.ResolveProcess(localDir, BitmapStack.ResolveProcess(1300))
                                                     FileEditor.DoEvents()
                                                 Next
-                                                pbd.Value.ResolveProcess(ConditionEditor.ResolveProcess(localDir, pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7512)))
+                                                entry.Value.WriteTo(ConditionEditor.ResolveProcess(localDir, entry.Value.EntryName), Progress, CBool(TextFileInvoker.ResolveProcess(7512)))
                                             Else
-                                                localDir = ConditionEditor.ResolveProcess(localDir, pbd.Value.dataInstance)
+                                                localDir = ConditionEditor.ResolveProcess(localDir, entry.Value.Folder)
                                                 Try
                                                     If Not TreeNodeList.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localDir) Then
                                                         ContextResolver.ResolveProcess(Database.ResolveProcess(Project.ResolveProcess), localDir)
                                                     End If
                                                 Catch dirEx As Exception
                                                 End Try
-                                                pbd.Value.ResolveProcess(SelectionSettings.ResolveProcess(localDir, BitmapStack.ResolveProcess(1300), pbd.Value.addressHandle), Progress, CBool(TextFileInvoker.ResolveProcess(7516)))
+                                                entry.Value.WriteTo(SelectionSettings.ResolveProcess(localDir, BitmapStack.ResolveProcess(1300), entry.Value.EntryName), Progress, CBool(TextFileInvoker.ResolveProcess(7516)))
                                             End If
                                         End If
                                     End If
@@ -487,7 +487,7 @@ Partial Public NotInheritable Class DialogDictionary
                         ' The PN-with-suffix entry, which the local copy above skips, is written
                         ' to utn after all other entries.
                         If BookmarkResolver.ResolveProcess(ed, ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))) Then
-                            PageContext.ResolveProcess(ed, ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))).ResolveProcess(utn, Progress, CBool(TextFileInvoker.ResolveProcess(7520)))
+                            PageContext.ResolveProcess(ed, ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))).WriteTo(utn, Progress, CBool(TextFileInvoker.ResolveProcess(7520)))
                         End If
 
                         Me.WriteUninstallEntry(utn, sn, ecount, tn)

@@ -8,9 +8,9 @@ Public Class PackageTests
         Writer.WriteString("HEADER")
         Writer.WriteBytes(New Byte() {1, 2, 3, 4, 5})
         Writer.WriteString("TAIL")
-        Dim Entry As New RegistryType With {.cw = New EndianIO.EndianReader(Writer.ToArray(), False), .addressHandle = "data.bin", .cu = 6, .cv = 5}
+        Dim Entry As New RegistryType With {.Reader = New EndianIO.EndianReader(Writer.ToArray(), False), .EntryName = "data.bin", .Offset = 6, .Length = 5}
         Dim Target As String = Path.GetTempFileName()
-        Assert.True(Entry.ResolveProcess(Target, Nothing, False))
+        Assert.True(Entry.WriteTo(Target, Nothing, False))
         Assert.Equal(New Byte() {1, 2, 3, 4, 5}, System.IO.File.ReadAllBytes(Target))
         System.IO.File.Delete(Target)
     End Sub
