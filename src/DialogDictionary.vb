@@ -33,12 +33,12 @@ Partial Public NotInheritable Class DialogDictionary
 
     Public Sub InstallExternalDownload() Handles Button_InstallExternalDownload.Click
         Try
-            Dim TempBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9310))
+            logger.WriteLog(BitmapStack.ResolveProcess(9310))
             Dim ActiveConfigs As Dictionary(Of String, String) = Form.ResolveProcess()
             Dim ActiveLetter As String = (New FileEditor.DriveStack(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(9395)))).DownloadTextInBackground()
             If Not AddinProvider.ResolveProcess(ActiveLetter) Then
-                Dim PreviousHandle As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9565))
-                Dim TotalHandle As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9648))
+                logger.WriteLog(BitmapStack.ResolveProcess(9565))
+                logger.WriteLog(BitmapStack.ResolveProcess(9648))
                 If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(6850)) Then
                     If PcitureResolver.ResolveProcess(ActiveLetter, BitmapStack.ResolveProcess(9729)) Then
                         Dim LineSeparators As Char() = Context.ResolveProcess(TextFileInvoker.ResolveProcess(6380))
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class DialogDictionary
                         Dim Lines As String() = IconSite.ResolveProcess(ActiveLetter, LineSeparators)
                         Dim LineIndex As Integer = TextFileInvoker.ResolveProcess(6392)
                         ' The line count is evaluated again on every pass of the loop.
-                        Do While LineIndex < CInt(DomainInvoker.ResolveProcess(Lines))
+                        Do While LineIndex < DomainInvoker.ResolveProcess(Lines)
                             Dim SubInfo As String = Lines(LineIndex)
                             If Not AddinProvider.ResolveProcess(SubInfo) Then
                                 ' Three substrings are removed before the emptiness and marker
@@ -79,20 +79,20 @@ Partial Public NotInheritable Class DialogDictionary
                         ' partway through leaves the previous table in place, and the package step is
                         ' skipped.
                         updateInfo = ActiveConfigs
-                        Dim AnalyzeBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9754))
-                        Dim DevicesBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9833))
+                        logger.WriteLog(BitmapStack.ResolveProcess(9754))
+                        logger.WriteLog(BitmapStack.ResolveProcess(9833))
                         DownloadUpdate()
                     Else
-                        Dim InvalidBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(9930))
+                        logger.WriteLog(BitmapStack.ResolveProcess(9930))
                     End If
                 Else
-                    Dim InvalidBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10045))
+                    logger.WriteLog(BitmapStack.ResolveProcess(10045))
                 End If
             Else
-                Dim EmptyBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10160))
+                logger.WriteLog(BitmapStack.ResolveProcess(10160))
             End If
         Catch ex As Exception
-            Dim EnterData As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10259))
+            logger.WriteLog(BitmapStack.ResolveProcess(10259))
         End Try
     End Sub
 
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class DialogDictionary
                 SaveFile = SelectionContext.ResolveProcess(SaveFile, BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300))
                 Try
                     If ServerInfo.ResolveProcess(SelectionSettings.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10409)), BitmapStack.ResolveProcess(10458), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10467))), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10564)), CType(TextFileInvoker.ResolveProcess(6480), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6484), MessageBoxIcon), CType(TextFileInvoker.ResolveProcess(6488), MessageBoxDefaultButton)) = TextFileInvoker.ResolveProcess(6492) Then
-                        Dim SetupBool As Boolean = FileEditor.DeleteFile(SaveFile)
+                        FileEditor.DeleteFile(SaveFile)
                         FileEditor.DoEvents()
                         Dim Destination As String = TextFileAttribute.addressHandle
                         Dim SaveMe As SaveFileDialog = DeviceFactory.ResolveProcess()
@@ -139,12 +139,12 @@ Partial Public NotInheritable Class DialogDictionary
                             If FileEditor.DownloadFile(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), SaveFile, Destination, QueueScope.ResolveProcess(ServerProvider.ResolveProcess(updateInfo, FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10770)))), TextFileInvoker.ResolveProcess(6508) <> 0) Then
                                 Dim SaveBury As Byte() = ServerConverter.addressHandle
                                 If FileEditor.ReadFileBytes(SaveFile, SaveBury, CLng(TextFileInvoker.ResolveProcess(6512))) Then
-                                    Dim Delete As Boolean = FileEditor.DeleteFile(SaveFile)
+                                    FileEditor.DeleteFile(SaveFile)
                                     ' Progress is handed to the writer here, so the bar must
                                     ' already exist before this call.
                                     If FileEditor.WriteFileBytes(FileResult, SaveBury, Progress, TextFileInvoker.ResolveProcess(6516) <> 0) Then
                                         Progress.Value = TextFileInvoker.ResolveProcess(6520)
-                                        Dim ResolveBoo As DialogResult = ActivityQueue.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10803)), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
+                                        ActivityQueue.ResolveProcess(FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10803)), FileEditor.DecodeBase64Text(BitmapStack.ResolveProcess(10729)), CType(TextFileInvoker.ResolveProcess(6524), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6528), MessageBoxIcon))
                                         IconResolver.ResolveProcess(BookmarkFactory.ResolveProcess())
                                         ' Exit Sub is taken only after the package has been
                                         ' fetched, read and written in full. It skips the cleanup
@@ -162,9 +162,9 @@ Partial Public NotInheritable Class DialogDictionary
                 End Try
                 ' This runs after a declined confirmation, a cancelled save dialog, a failed step
                 ' or an exception. It does not run after success.
-                Dim RemoveBoo As Boolean = FileEditor.DeleteFile(SaveFile)
+                FileEditor.DeleteFile(SaveFile)
             Else
-                Dim InvalidBoo As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(10852))
+                logger.WriteLog(BitmapStack.ResolveProcess(10852))
             End If
         End If
         ' The progress value is reset when the key is missing, when updateAvailable is false, or
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class DialogDictionary
         ' value and the maximum within that range.
         Progress.Value = CInt(value)
         If Not AddinProvider.ResolveProcess(status) Then
-            Dim LogBoo As Boolean = logger.WriteLog(status)
+            logger.WriteLog(status)
         End If
         FileEditor.DoEvents()
     End Sub
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class DialogDictionary
         Progress.Value = CInt(value)
         ' The logged figure is the maximum minus the current value. For example, a maximum of 1000
         ' at 250 logs 750.
-        Dim ParseBoo As Boolean = logger.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.FormatBytes(CLng(Progress.Maximum - Progress.Value)), BitmapStack.ResolveProcess(3635)))
+        logger.WriteLog(SelectionSettings.ResolveProcess(BitmapStack.ResolveProcess(10981), FileEditor.FormatBytes(CLng(Progress.Maximum - Progress.Value)), BitmapStack.ResolveProcess(3635)))
         FileEditor.DoEvents()
     End Sub
 
@@ -213,14 +213,14 @@ Partial Public NotInheritable Class DialogDictionary
 
     Private Sub ShowError(ByVal ex As Exception)
         FileEditor.DoEvents()
-        Dim SegmentBoo As Boolean = logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
-        Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(SymbolInfo.ResolveProcess(ex), BitmapStack.ResolveProcess(11069), CType(TextFileInvoker.ResolveProcess(6552), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6556), MessageBoxIcon))
+        logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11036), SymbolInfo.ResolveProcess(ex)))
+        ActivityQueue.ResolveProcess(SymbolInfo.ResolveProcess(ex), BitmapStack.ResolveProcess(11069), CType(TextFileInvoker.ResolveProcess(6552), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6556), MessageBoxIcon))
     End Sub
 
     Private Sub ShowInstallError(ByVal ex As Exception)
         FileEditor.DoEvents()
-        Dim SegmentBoo As Boolean = logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
-        Dim ArgumentBoo As DialogResult = ActivityQueue.ResolveProcess(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11155), SymbolInfo.ResolveProcess(ex)), BitmapStack.ResolveProcess(11242), CType(TextFileInvoker.ResolveProcess(6560), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6564), MessageBoxIcon))
+        logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11098), SymbolInfo.ResolveProcess(ex)))
+        ActivityQueue.ResolveProcess(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(11155), SymbolInfo.ResolveProcess(ex)), BitmapStack.ResolveProcess(11242), CType(TextFileInvoker.ResolveProcess(6560), MessageBoxButtons), CType(TextFileInvoker.ResolveProcess(6564), MessageBoxIcon))
     End Sub
 
     Private Sub SetProgressMaximum(ByVal value As Long)
