@@ -181,7 +181,7 @@ Partial Public NotInheritable Class DialogDictionary
         Dim net As Exception = ImageCollection.addressHandle
         Dim tDir As String = DomainAttribute.ResolveProcess()
 
-        Dim added As Boolean = FileEditor.DeleteFile(tDir)
+        FileEditor.DeleteFile(tDir)
 
         Dim myPkg As EndianIO.EndianReader
         Dim declaration_table As Integer
@@ -194,8 +194,6 @@ Partial Public NotInheritable Class DialogDictionary
         Dim utn As String
         Dim ecount As Integer
         Dim appDir As String
-        Dim OK As Boolean
-        Dim removed As Boolean
 
         If Not AddinProvider.ResolveProcess(strFile) Then
 
@@ -205,11 +203,11 @@ Partial Public NotInheritable Class DialogDictionary
 
                 Try
 
-                    Dim NomOK As Boolean = logger.WriteLog(BitmapStack.ResolveProcess(12865))
+                    logger.WriteLog(BitmapStack.ResolveProcess(12865))
 
                     If OpenPackageReader(Progress, strFile, myPkg) Then
 
-                        OK = logger.WriteLog(BitmapStack.ResolveProcess(12912))
+                        logger.WriteLog(BitmapStack.ResolveProcess(12912))
 
                         Dim packageLength As Long = myPkg.Length
                         ' The position is set to a fixed start before the count is read, and every
@@ -271,8 +269,8 @@ Partial Public NotInheritable Class DialogDictionary
                                 ' returns True.
                                 DIA = OutlineFactory.ResolveProcess(tDir)
                             End If
-                            added = FileEditor.DeleteFile(tDir)
-                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13002))
+                            FileEditor.DeleteFile(tDir)
+                            ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13002))
                         End If
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7328)
@@ -281,7 +279,7 @@ Partial Public NotInheritable Class DialogDictionary
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13017)) Then
                             PN = SelectionContext.ResolveProcess(AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13017)).GetBytes()), BitmapStack.ResolveProcess(10400), "")
-                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13017))
+                            ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13017))
                         End If
 
                         sn = PN
@@ -300,26 +298,26 @@ Partial Public NotInheritable Class DialogDictionary
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)) Then
                             tn = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)).GetBytes())
-                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13146))
+                            ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13146))
                         End If
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7344)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)) Then
                             Dim eID As String = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13161)).GetBytes())
-                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13161))
+                            ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13161))
                         End If
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7348)
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)) Then
                             Dim img As Image = FileEditor.ImageFromBytes(PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13176)).GetBytes(), CType(Nothing, Exception))
-                            removed = ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13176))
+                            ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13176))
                         End If
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7352)
 
-                        added = FileEditor.DeleteFile(tDir)
+                        FileEditor.DeleteFile(tDir)
 
                         pfix = ConditionEditor.ResolveProcess(MethodConverter.ResolveProcess(CType(TextFileInvoker.ResolveProcess(7356), Environment.SpecialFolder)), SelectionContext.ReplaceDisk(BitmapStack.ResolveProcess(2805), BitmapStack.ResolveProcess(2678), BitmapStack.ResolveProcess(1300)))
 
@@ -342,11 +340,11 @@ Partial Public NotInheritable Class DialogDictionary
                         ' ecount sums Length over the entries still in ed, after the special entries
                         ' were removed, and becomes the progress maximum for the install phase.
                         For Each entry As KeyValuePair(Of String, RegistryType) In ed
-                            ecount = CInt(ecount + entry.Value.Length)
+                            ecount = ecount + entry.Value.Length
                             FileEditor.DoEvents()
                         Next
 
-                        OK = logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
+                        logger.WriteLog(ConditionEditor.ResolveProcess(BitmapStack.ResolveProcess(13191), sn))
                         Progress.Value = TextFileInvoker.ResolveProcess(7364)
                         Progress.Maximum = ecount
 
@@ -400,7 +398,7 @@ Partial Public NotInheritable Class DialogDictionary
                                         ' anything else, this check no longer covers it.
                                         If Not AddinProvider.ResolveProcess(targetDir) AndAlso StaysInside(targetDir, SelectionContext.ResolveProcess(entry.Value.Folder, target, ""), entry.Value.EntryName) Then
 
-                                            OK = logger.WriteLog(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), entry.Value.EntryName))
+                                            logger.WriteLog(MemorySite.ResolveProcess(BitmapStack.ResolveProcess(13191), sn, BitmapStack.ResolveProcess(13342), entry.Value.EntryName))
 
                                             If AddinProvider.ResolveProcess(SelectionContext.ResolveProcess(entry.Value.Folder, target, "")) Then
                                                 entry.Value.WriteTo(ConditionEditor.ResolveProcess(targetDir, entry.Value.EntryName), Progress, CBool(TextFileInvoker.ResolveProcess(7448)))
@@ -491,7 +489,7 @@ Partial Public NotInheritable Class DialogDictionary
                         End If
 
                         Me.WriteUninstallEntry(utn, sn, ecount, tn)
-                        Dim shortcutOK As Boolean = Me.CreateShortcut(utn, sn, DIA, Progress)
+                        Me.CreateShortcut(utn, sn, DIA, Progress)
 
                         ' The success path leaves here, so the statements after the outer If run
                         ' only when the package did not open or an exception was caught.
@@ -511,7 +509,7 @@ Partial Public NotInheritable Class DialogDictionary
 
         bSuc = CBool(TextFileInvoker.ResolveProcess(7528))
 
-        added = FileEditor.DeleteFile(tDir)
+        FileEditor.DeleteFile(tDir)
 
         If net IsNot Nothing Then
             Throw net
