@@ -41,11 +41,11 @@ Partial Public NotInheritable Class DialogDictionary
 
     ''' <summary>
     ''' Pushes pFile through the decryptor into the location held in myPass and hands that location
-    ''' to mpkg. On success it returns before the cleanup at the end, so the written file is left
-    ''' for mpkg. Every exception is swallowed, mpkg is set to Nothing and the final value is
+    ''' to reader. On success it returns before the cleanup at the end, so the written file is left
+    ''' for reader. Every exception is swallowed, reader is set to Nothing and the final value is
     ''' returned.
     ''' </summary>
-    Public Shared Function OpenPackageReader(ByVal proc As PaneQueue, ByVal pFile As String, ByRef mpkg As EndianIO.EndianReader) As Boolean
+    Public Shared Function OpenPackageReader(ByVal proc As PaneQueue, ByVal pFile As String, ByRef reader As EndianIO.EndianReader) As Boolean
         Dim fullPackageStream As System.IO.FileStream = BuilderQueue.addressHandle
         Dim packageDefinitionStream As System.IO.FileStream = BuilderQueue.addressHandle
         Dim myPass As String = DomainAttribute.ResolveProcess()
@@ -139,9 +139,9 @@ Partial Public NotInheritable Class DialogDictionary
                 Catch oft As Exception
                 End Try
 
-                ' myPass is handed to mpkg, and the file at that location is left in place on this
+                ' myPass is handed to reader, and the file at that location is left in place on this
                 ' path.
-                mpkg = New EndianIO.EndianReader(myPass, CBool(TextFileInvoker.ResolveProcess(7212)), CBool(TextFileInvoker.ResolveProcess(7216)))
+                reader = New EndianIO.EndianReader(myPass, CBool(TextFileInvoker.ResolveProcess(7212)), CBool(TextFileInvoker.ResolveProcess(7216)))
                 Return CBool(TextFileInvoker.ResolveProcess(7220))
 
             Catch ex As Exception
@@ -165,8 +165,8 @@ Partial Public NotInheritable Class DialogDictionary
         Catch oft As Exception
         End Try
 
-        ' Callers must treat mpkg as Nothing whenever this final value is returned.
-        mpkg = Nothing
+        ' Callers must treat reader as Nothing whenever this final value is returned.
+        reader = Nothing
 
         Return CBool(TextFileInvoker.ResolveProcess(7224))
 
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class DialogDictionary
         Dim DIA As Icon
         Dim PN As String
         Dim sn As String
-        Dim tn As String
+        Dim editorVersion As String
         Dim pfix As String
         Dim utn As String
         Dim ecount As Integer
@@ -294,10 +294,10 @@ Partial Public NotInheritable Class DialogDictionary
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7340)
 
-                        tn = TextFileAttribute.addressHandle
+                        editorVersion = TextFileAttribute.addressHandle
 
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)) Then
-                            tn = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)).GetBytes())
+                            editorVersion = AspectTable.ResolveProcess(SolutionStream.ResolveProcess(), PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13146)).GetBytes())
                             ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13146))
                         End If
 
@@ -488,7 +488,7 @@ Partial Public NotInheritable Class DialogDictionary
                             PageContext.ResolveProcess(ed, ConditionEditor.ResolveProcess(PN, BitmapStack.ResolveProcess(10400))).WriteTo(utn, Progress, CBool(TextFileInvoker.ResolveProcess(7520)))
                         End If
 
-                        Me.WriteUninstallEntry(utn, sn, ecount, tn)
+                        Me.WriteUninstallEntry(utn, sn, ecount, editorVersion)
                         Me.CreateShortcut(utn, sn, DIA, Progress)
 
                         ' The success path leaves here, so the statements after the outer If run
