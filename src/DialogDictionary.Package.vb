@@ -186,7 +186,7 @@ Partial Public NotInheritable Class DialogDictionary
         Dim myPkg As EndianIO.EndianReader
         Dim declaration_table As Integer
         Dim ed As Dictionary(Of String, RegistryType)
-        Dim DIA As Icon
+        Dim shortcutIcon As Icon
         Dim PN As String
         Dim sn As String
         Dim editorVersion As String
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class DialogDictionary
 
                         Progress.Value += TextFileInvoker.ResolveProcess(7320)
 
-                        DIA = ActivitySerializer.ResolveProcess()
+                        shortcutIcon = ActivitySerializer.ResolveProcess()
 
                         ' Each special entry is read and then removed from ed, so the install
                         ' loops below, which walk every remaining entry, never see it. Removal
@@ -265,9 +265,9 @@ Partial Public NotInheritable Class DialogDictionary
                         If BookmarkResolver.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)) Then
 
                             If FileEditor.WriteFileBytes(tDir, PageContext.ResolveProcess(ed, BitmapStack.ResolveProcess(13002)).GetBytes(), Nothing, CBool(TextFileInvoker.ResolveProcess(7324))) Then
-                                ' DIA keeps the default from ActivitySerializer unless this call
-                                ' returns True.
-                                DIA = OutlineFactory.ResolveProcess(tDir)
+                                ' shortcutIcon keeps the default from ActivitySerializer unless this
+                                ' call returns True.
+                                shortcutIcon = OutlineFactory.ResolveProcess(tDir)
                             End If
                             FileEditor.DeleteFile(tDir)
                             ConfigLoader.ResolveProcess(ed, BitmapStack.ResolveProcess(13002))
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class DialogDictionary
                         End If
 
                         Me.WriteUninstallEntry(utn, sn, ecount, editorVersion)
-                        Me.CreateShortcut(utn, sn, DIA, Progress)
+                        Me.CreateShortcut(utn, sn, shortcutIcon, Progress)
 
                         ' The success path leaves here, so the statements after the outer If run
                         ' only when the package did not open or an exception was caught.
