@@ -721,7 +721,7 @@ End Class
 
 Friend NotInheritable Class ControlSite
     Friend Shared ReadOnly addressHandle As ControlSite
-    ' Inverse of the Base64 decode on the encrypt side (DecryptText/DecodeText).
+    ' Inverse of the Base64 decode in DecryptText and DecodeText: EncryptText ends with it.
     Friend Shared Function ResolveProcess(data As Byte()) As String
         Return System.Convert.ToBase64String(data)
     End Function
